@@ -1,0 +1,4 @@
+Partial Class PED01
+    Inherits System.Windows.Forms.Form
+
+End Class

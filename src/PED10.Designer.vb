@@ -1,0 +1,374 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PED10
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl
+        Me.PanelControl5 = New DevExpress.XtraEditors.PanelControl
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl
+        Me.TbxUpdateTime = New DevExpress.XtraEditors.TextEdit
+        Me.TbxUpdateUser = New DevExpress.XtraEditors.TextEdit
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl
+        Me.TbxYEAR = New DevExpress.XtraEditors.TextEdit
+        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl
+        Me.BtnClear = New DevExpress.XtraEditors.SimpleButton
+        Me.BtnSave = New DevExpress.XtraEditors.SimpleButton
+        Me.PanelControl4 = New DevExpress.XtraEditors.PanelControl
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl
+        Me.DataSet1 = New System.Data.DataSet
+        Me.DataTable1 = New System.Data.DataTable
+        Me.DataColumn1 = New System.Data.DataColumn
+        Me.DataColumn2 = New System.Data.DataColumn
+        Me.DataColumn3 = New System.Data.DataColumn
+        Me.DataColumn4 = New System.Data.DataColumn
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.colMONTH = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.ResMonth = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+        Me.colQTY_DAY = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.ResNumber = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.sqlconn = New System.Data.SqlClient.SqlConnection
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.PanelControl5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl5.SuspendLayout()
+        CType(Me.TbxUpdateTime.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TbxUpdateUser.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.TbxYEAR.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl4.SuspendLayout()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ResMonth, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ResNumber, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("EucrosiaUPC", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.Controls.Add(Me.PanelControl5)
+        Me.GroupControl1.Controls.Add(Me.PanelControl1)
+        Me.GroupControl1.Controls.Add(Me.BtnClear)
+        Me.GroupControl1.Controls.Add(Me.BtnSave)
+        Me.GroupControl1.Controls.Add(Me.PanelControl4)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(682, 487)
+        Me.GroupControl1.TabIndex = 2
+        Me.GroupControl1.Text = "[PED10]  MASTER DATA WORK DAYS - แฟ้มจำนวนวันทำงาน"
+        '
+        'PanelControl5
+        '
+        Me.PanelControl5.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.PanelControl5.Controls.Add(Me.LabelControl6)
+        Me.PanelControl5.Controls.Add(Me.LabelControl5)
+        Me.PanelControl5.Controls.Add(Me.TbxUpdateTime)
+        Me.PanelControl5.Controls.Add(Me.TbxUpdateUser)
+        Me.PanelControl5.Location = New System.Drawing.Point(12, 434)
+        Me.PanelControl5.Name = "PanelControl5"
+        Me.PanelControl5.Size = New System.Drawing.Size(447, 41)
+        Me.PanelControl5.TabIndex = 8
+        Me.PanelControl5.Text = "PanelControl5"
+        '
+        'LabelControl6
+        '
+        Me.LabelControl6.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl6.Appearance.Options.UseFont = True
+        Me.LabelControl6.Appearance.Options.UseTextOptions = True
+        Me.LabelControl6.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.LabelControl6.Location = New System.Drawing.Point(220, 11)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(51, 16)
+        Me.LabelControl6.TabIndex = 0
+        Me.LabelControl6.Text = "วันที่ เวลา"
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl5.Appearance.Options.UseFont = True
+        Me.LabelControl5.Appearance.Options.UseTextOptions = True
+        Me.LabelControl5.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.LabelControl5.Location = New System.Drawing.Point(14, 11)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(83, 16)
+        Me.LabelControl5.TabIndex = 0
+        Me.LabelControl5.Text = "แก้ไขล่าสุดโดย"
+        '
+        'TbxUpdateTime
+        '
+        Me.TbxUpdateTime.EnterMoveNextControl = True
+        Me.TbxUpdateTime.Location = New System.Drawing.Point(277, 9)
+        Me.TbxUpdateTime.Name = "TbxUpdateTime"
+        Me.TbxUpdateTime.Properties.ReadOnly = True
+        Me.TbxUpdateTime.Size = New System.Drawing.Size(158, 20)
+        Me.TbxUpdateTime.TabIndex = 1
+        '
+        'TbxUpdateUser
+        '
+        Me.TbxUpdateUser.EnterMoveNextControl = True
+        Me.TbxUpdateUser.Location = New System.Drawing.Point(103, 9)
+        Me.TbxUpdateUser.Name = "TbxUpdateUser"
+        Me.TbxUpdateUser.Properties.ReadOnly = True
+        Me.TbxUpdateUser.Size = New System.Drawing.Size(101, 20)
+        Me.TbxUpdateUser.TabIndex = 1
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PanelControl1.Controls.Add(Me.TbxYEAR)
+        Me.PanelControl1.Controls.Add(Me.LabelControl10)
+        Me.PanelControl1.Location = New System.Drawing.Point(12, 43)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(658, 51)
+        Me.PanelControl1.TabIndex = 0
+        Me.PanelControl1.Text = "PanelControl1"
+        '
+        'TbxYEAR
+        '
+        Me.TbxYEAR.EnterMoveNextControl = True
+        Me.TbxYEAR.Location = New System.Drawing.Point(130, 14)
+        Me.TbxYEAR.Name = "TbxYEAR"
+        Me.TbxYEAR.Properties.Appearance.BackColor = System.Drawing.Color.Azure
+        Me.TbxYEAR.Properties.Appearance.Options.UseBackColor = True
+        Me.TbxYEAR.Properties.Mask.EditMask = "\d\d\d\d"
+        Me.TbxYEAR.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.TbxYEAR.Properties.Mask.ShowPlaceHolders = False
+        Me.TbxYEAR.Size = New System.Drawing.Size(56, 20)
+        Me.TbxYEAR.TabIndex = 1
+        '
+        'LabelControl10
+        '
+        Me.LabelControl10.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl10.Appearance.Options.UseFont = True
+        Me.LabelControl10.Location = New System.Drawing.Point(116, 16)
+        Me.LabelControl10.Name = "LabelControl10"
+        Me.LabelControl10.Size = New System.Drawing.Size(9, 16)
+        Me.LabelControl10.TabIndex = 20
+        Me.LabelControl10.Text = "ปี"
+        '
+        'BtnClear
+        '
+        Me.BtnClear.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BtnClear.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnClear.Appearance.Options.UseFont = True
+        Me.BtnClear.Location = New System.Drawing.Point(470, 434)
+        Me.BtnClear.Name = "BtnClear"
+        Me.BtnClear.Size = New System.Drawing.Size(86, 41)
+        Me.BtnClear.TabIndex = 3
+        Me.BtnClear.Text = "CLEAR"
+        '
+        'BtnSave
+        '
+        Me.BtnSave.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BtnSave.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnSave.Appearance.ForeColor = System.Drawing.Color.Navy
+        Me.BtnSave.Appearance.Options.UseFont = True
+        Me.BtnSave.Appearance.Options.UseForeColor = True
+        Me.BtnSave.Location = New System.Drawing.Point(562, 434)
+        Me.BtnSave.Name = "BtnSave"
+        Me.BtnSave.Size = New System.Drawing.Size(108, 41)
+        Me.BtnSave.TabIndex = 2
+        Me.BtnSave.Text = "SAVE"
+        '
+        'PanelControl4
+        '
+        Me.PanelControl4.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PanelControl4.Controls.Add(Me.GridControl1)
+        Me.PanelControl4.Location = New System.Drawing.Point(12, 100)
+        Me.PanelControl4.Name = "PanelControl4"
+        Me.PanelControl4.Size = New System.Drawing.Size(658, 328)
+        Me.PanelControl4.TabIndex = 1
+        Me.PanelControl4.Text = "PanelControl4"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.GridControl1.DataMember = "Table1"
+        Me.GridControl1.DataSource = Me.DataSet1
+        Me.GridControl1.EmbeddedNavigator.Name = ""
+        Me.GridControl1.Location = New System.Drawing.Point(130, 5)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.ResMonth, Me.ResNumber})
+        Me.GridControl1.Size = New System.Drawing.Size(317, 318)
+        Me.GridControl1.TabIndex = 0
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1, Me.GridView2})
+        '
+        'DataSet1
+        '
+        Me.DataSet1.DataSetName = "NewDataSet"
+        Me.DataSet1.Tables.AddRange(New System.Data.DataTable() {Me.DataTable1})
+        '
+        'DataTable1
+        '
+        Me.DataTable1.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn1, Me.DataColumn2, Me.DataColumn3, Me.DataColumn4})
+        Me.DataTable1.TableName = "Table1"
+        '
+        'DataColumn1
+        '
+        Me.DataColumn1.ColumnName = "YEAR"
+        '
+        'DataColumn2
+        '
+        Me.DataColumn2.ColumnName = "MONTH"
+        '
+        'DataColumn3
+        '
+        Me.DataColumn3.ColumnName = "QTY_DAY"
+        '
+        'DataColumn4
+        '
+        Me.DataColumn4.ColumnName = "TOTAL_DAY"
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridView1.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView1.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView1.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colMONTH, Me.colQTY_DAY})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsCustomization.AllowColumnMoving = False
+        Me.GridView1.OptionsCustomization.AllowFilter = False
+        Me.GridView1.OptionsCustomization.AllowGroup = False
+        Me.GridView1.OptionsCustomization.AllowSort = False
+        Me.GridView1.OptionsView.ShowFooter = True
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.GridView1.OptionsView.ShowIndicator = False
+        '
+        'colMONTH
+        '
+        Me.colMONTH.Caption = "เดือน"
+        Me.colMONTH.ColumnEdit = Me.ResMonth
+        Me.colMONTH.FieldName = "MONTH"
+        Me.colMONTH.Name = "colMONTH"
+        Me.colMONTH.OptionsColumn.AllowEdit = False
+        Me.colMONTH.OptionsColumn.AllowFocus = False
+        Me.colMONTH.Visible = True
+        Me.colMONTH.VisibleIndex = 0
+        Me.colMONTH.Width = 150
+        '
+        'ResMonth
+        '
+        Me.ResMonth.AutoHeight = False
+        Me.ResMonth.Mask.EditMask = "([1-9]|1[012])"
+        Me.ResMonth.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.ResMonth.Name = "ResMonth"
+        '
+        'colQTY_DAY
+        '
+        Me.colQTY_DAY.Caption = "จำนวนวันทำงานในเดือน"
+        Me.colQTY_DAY.ColumnEdit = Me.ResNumber
+        Me.colQTY_DAY.FieldName = "QTY_DAY"
+        Me.colQTY_DAY.Name = "colQTY_DAY"
+        Me.colQTY_DAY.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+        Me.colQTY_DAY.Visible = True
+        Me.colQTY_DAY.VisibleIndex = 1
+        Me.colQTY_DAY.Width = 242
+        '
+        'ResNumber
+        '
+        Me.ResNumber.AutoHeight = False
+        Me.ResNumber.Mask.EditMask = "d"
+        Me.ResNumber.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.ResNumber.Name = "ResNumber"
+        '
+        'GridView2
+        '
+        Me.GridView2.GridControl = Me.GridControl1
+        Me.GridView2.Name = "GridView2"
+        '
+        'sqlconn
+        '
+        Me.sqlconn.FireInfoMessageEventOnUserErrors = False
+        '
+        'PED10
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(682, 487)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Name = "PED10"
+        Me.Text = "PED10"
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.PanelControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl5.ResumeLayout(False)
+        Me.PanelControl5.PerformLayout()
+        CType(Me.TbxUpdateTime.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TbxUpdateUser.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.PanelControl1.PerformLayout()
+        CType(Me.TbxYEAR.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl4.ResumeLayout(False)
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ResMonth, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ResNumber, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TbxUpdateTime As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxUpdateUser As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TbxYEAR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DataSet1 As System.Data.DataSet
+    Friend WithEvents DataTable1 As System.Data.DataTable
+    Friend WithEvents DataColumn1 As System.Data.DataColumn
+    Friend WithEvents DataColumn2 As System.Data.DataColumn
+    Friend WithEvents DataColumn3 As System.Data.DataColumn
+    Friend WithEvents DataColumn4 As System.Data.DataColumn
+    Friend WithEvents colMONTH As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQTY_DAY As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ResMonth As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResNumber As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents sqlconn As System.Data.SqlClient.SqlConnection
+End Class
