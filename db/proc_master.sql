@@ -1,0 +1,477 @@
+-- BrimeLia database: stored procedures of the master-data screens (PED00, PED01, PED04, PED07, PED08,
+-- PED09, PED10, PED12_EDIT, PED21, HOLIDAY), in MariaDB's SQL. Loaded after schema.sql.
+-- The SQL Server stand-in calls them by parameter name (without '@', case-insensitively; a parameter
+-- the caller does not send arrives as NULL). Every value arrives as text: '' or NULL when blank, masked
+-- numbers maybe with ',' separators, dates 'yyyy-MM-dd' (PED08's @p_POS_DATE 'dd/MM/yyyy').
+-- The callers run these inside their own transactions: no COMMIT/ROLLBACK here; errors are raised.
+USE BRIMELIA;
+
+DELIMITER $$
+
+-- Helpers: text to number / integer / date; '' and NULL give NULL, anything unreadable raises an error.
+CREATE OR REPLACE FUNCTION PM_NUM(p_VALUE varchar(255)) RETURNS decimal(18,4)
+    DETERMINISTIC NO SQL
+BEGIN
+    DECLARE v varchar(255) DEFAULT TRIM(REPLACE(p_VALUE, ',', ''));
+    DECLARE msg varchar(255);
+    IF v IS NULL OR v = '' THEN
+        RETURN NULL;
+    END IF;
+    IF v NOT REGEXP '^[-+]?([0-9]+[.]?[0-9]*|[.][0-9]+)$' THEN
+        SET msg = CONCAT('Invalid number: ', p_VALUE);
+        SIGNAL SQLSTATE '22007' SET MESSAGE_TEXT = msg;
+    END IF;
+    RETURN CAST(v AS decimal(18,4));
+END$$
+
+CREATE OR REPLACE FUNCTION PM_INT(p_VALUE varchar(255)) RETURNS int
+    DETERMINISTIC NO SQL
+BEGIN
+    RETURN CAST(ROUND(PM_NUM(p_VALUE)) AS signed);
+END$$
+
+-- Accepts 'yyyy-MM-dd' (a time part is ignored) and 'dd/MM/yyyy'.
+CREATE OR REPLACE FUNCTION PM_DATE(p_VALUE varchar(255)) RETURNS datetime
+    DETERMINISTIC NO SQL
+BEGIN
+    DECLARE v varchar(255) DEFAULT TRIM(p_VALUE);
+    DECLARE d datetime;
+    DECLARE msg varchar(255);
+    IF v IS NULL OR v = '' THEN
+        RETURN NULL;
+    END IF;
+    IF v REGEXP '^[0-9]{1,2}/[0-9]{1,2}/[0-9]{4}$' THEN
+        SET d = STR_TO_DATE(v, '%d/%m/%Y') + INTERVAL 0 DAY;
+    ELSEIF v REGEXP '^[0-9]{4}-[0-9]{1,2}-[0-9]{1,2}' THEN
+        SET d = STR_TO_DATE(SUBSTRING_INDEX(v, ' ', 1), '%Y-%m-%d') + INTERVAL 0 DAY;
+    END IF;
+    IF d IS NULL THEN
+        SET msg = CONCAT('Invalid date: ', p_VALUE);
+        SIGNAL SQLSTATE '22007' SET MESSAGE_TEXT = msg;
+    END IF;
+    RETURN d;
+END$$
+
+-- Raises an error when a key value is missing.
+CREATE OR REPLACE PROCEDURE PM_REQUIRE(p_VALUE varchar(255), p_NAME varchar(64))
+BEGIN
+    DECLARE msg varchar(255);
+    IF p_VALUE IS NULL OR TRIM(p_VALUE) = '' THEN
+        SET msg = CONCAT(p_NAME, ' is required');
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = msg;
+    END IF;
+END$$
+
+-- Appends the current CS_EMPLOYEE row to the history that PED22 lists.
+CREATE OR REPLACE PROCEDURE PM_EMPLOYEE_HISTORY(p_PCODE varchar(20), p_TRANS_TYPE char(1))
+BEGIN
+    INSERT INTO CS_EMPLOYEE2 (PCODE, TRANS_DATE, TRANS_TIME, TRANS_TYPE, NUMBER, FIRST_NAME, PNAME, ENG_TITLE, ENG_NAME, SEX_FLAG
+        , GCODE, GPOSITION, GNAME, YEAR, BIRTHDAY, AGE, ADDRESS, ADDRESS2, DATE_HIRE1, DATE_HIRE2, ENG_AMT, POS_AMT, ATM_AMT, SALARY, ACCT_NO
+        , CITIZEN_ID, TAX_ID, SW_ID, ED_CODE, ED_NAME, CANCEL_FLAG, OUT_DATE, MB_OK_FLAG, EMPLOYEE_CLASS, EMPLOYEE_TYPE, OWN_FLAG, FOREIGN_FLAG
+        , SALARY_FLAG, OFFICE_FLAG, HEAD_FLAG, ATM_FLAG, MB_FLAG, FUND_FLAG, SW_FLAG, USER_ID, UPDATE_TIME, FUND_DATE, RELIGION, EMPLOYEE_BRANCH)
+    SELECT PCODE, CURDATE(), DATE_FORMAT(NOW(), '%H:%i:%s'), p_TRANS_TYPE, NUMBER, FIRST_NAME, PNAME, ENG_TITLE, ENG_NAME, SEX_FLAG
+        , GCODE, GPOSITION, GNAME, YEAR, BIRTHDAY, AGE, ADDRESS, ADDRESS2, DATE_HIRE1, DATE_HIRE2, ENG_AMT, POS_AMT, ATM_AMT, SALARY, ACCT_NO
+        , CITIZEN_ID, TAX_ID, SW_ID, ED_CODE, ED_NAME, CANCEL_FLAG, OUT_DATE, MB_OK_FLAG, EMPLOYEE_CLASS, EMPLOYEE_TYPE, OWN_FLAG, FOREIGN_FLAG
+        , SALARY_FLAG, OFFICE_FLAG, HEAD_FLAG, ATM_FLAG, MB_FLAG, FUND_FLAG, SW_FLAG, USER_ID, UPDATE_TIME, FUND_DATE, RELIGION, EMPLOYEE_BRANCH
+    FROM CS_EMPLOYEE
+    WHERE PCODE = p_PCODE;
+END$$
+
+-- PED00 save: 'A' adds, 'U' updates a department; either one works whether or not the row exists.
+CREATE OR REPLACE PROCEDURE PED00_PROC001(
+    p_ACTION varchar(1), p_GCODE varchar(255), p_GNAME varchar(255), p_GNAME_ENG varchar(255),
+    p_GPOSITION varchar(255), p_GPOSIT_ENG varchar(255), p_USER_ID varchar(255))
+BEGIN
+    CALL PM_REQUIRE(p_GCODE, 'GCODE');
+    IF EXISTS (SELECT 1 FROM CS_DEPARTMENT WHERE GCODE = p_GCODE) THEN
+        UPDATE CS_DEPARTMENT
+           SET GNAME = NULLIF(p_GNAME, ''), GNAME_ENG = NULLIF(p_GNAME_ENG, '')
+             , GPOSITION = NULLIF(p_GPOSITION, ''), GPOSIT_ENG = NULLIF(p_GPOSIT_ENG, '')
+             , USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE GCODE = p_GCODE;
+    ELSE
+        INSERT INTO CS_DEPARTMENT (GCODE, GNAME, GNAME_ENG, GPOSITION, GPOSIT_ENG, CANCEL_FLAG, CANCEL_DATE, USER_ID, UPDATE_TIME)
+        VALUES (TRIM(p_GCODE), NULLIF(p_GNAME, ''), NULLIF(p_GNAME_ENG, ''), NULLIF(p_GPOSITION, ''), NULLIF(p_GPOSIT_ENG, '')
+              , NULL, NULL, p_USER_ID, NOW());
+    END IF;
+END$$
+
+-- PED00 delete: marks the department cancelled (the screen then offers RE-USE).
+CREATE OR REPLACE PROCEDURE PED00_PROC002(p_GCODE varchar(255), p_USER_ID varchar(255))
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM CS_DEPARTMENT WHERE GCODE = p_GCODE) THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Department not found';
+    END IF;
+    UPDATE CS_DEPARTMENT
+       SET CANCEL_FLAG = '*', CANCEL_DATE = CURDATE(), USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+     WHERE GCODE = p_GCODE;
+END$$
+
+-- PED00 re-use: clears the cancel mark.
+CREATE OR REPLACE PROCEDURE PED00_PROC003(p_GCODE varchar(255), p_USER_ID varchar(255))
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM CS_DEPARTMENT WHERE GCODE = p_GCODE) THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Department not found';
+    END IF;
+    UPDATE CS_DEPARTMENT
+       SET CANCEL_FLAG = NULL, CANCEL_DATE = NULL, USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+     WHERE GCODE = p_GCODE;
+END$$
+
+-- PED01 save: adds or updates the employee (whichever applies) and appends a history row
+-- (TRANS_TYPE 'A' for a new employee, 'U' for a change).
+CREATE OR REPLACE PROCEDURE PED01_PROC001(
+    p_ACTION varchar(1), p_PCODE varchar(255), p_NUMBER varchar(255), p_FIRST_NAME varchar(255),
+    p_PNAME varchar(255), p_ENG_TITLE varchar(255), p_ENG_NAME varchar(255), p_SEX_FLAG varchar(1),
+    p_GCODE varchar(255), p_GPOSITION varchar(255), p_GNAME varchar(255), p_YEAR varchar(255),
+    p_BIRTHDAY varchar(255), p_ADDRESS varchar(255), p_ADDRESS2 varchar(255), p_DATE_HIRE1 varchar(255),
+    p_DATE_HIRE2 varchar(255), p_ENG_AMT varchar(255), p_POS_AMT varchar(255), p_ATM_AMT varchar(255),
+    p_SALARY varchar(255), p_ACCT_NO varchar(255), p_CITIZEN_ID varchar(255), p_TAX_ID varchar(255),
+    p_SW_ID varchar(255), p_ED_CODE varchar(255), p_ED_NAME varchar(255), p_EMPLOYEE_CLASS varchar(255),
+    p_EMPLOYEE_TYPE varchar(255), p_OWN_FLAG varchar(1), p_FOREIGN_FLAG varchar(1), p_SALARY_FLAG varchar(1),
+    p_OFFICE_FLAG varchar(1), p_HEAD_FLAG varchar(1), p_ATM_FLAG varchar(1), p_MB_FLAG varchar(1),
+    p_FUND_FLAG varchar(1), p_SW_FLAG varchar(1), p_DEP_GCODE varchar(255), p_SEC_GCODE varchar(255),
+    p_SUB_GCODE varchar(255), p_SUB_ED varchar(255), p_FUND_DATE varchar(255), p_RELIGION varchar(255),
+    p_EMPLOYEE_BRANCH varchar(255), p_CANCEL_FLAG varchar(1), p_OUT_DATE varchar(255), p_MC_CODE varchar(255),
+    P_PHOTO longblob, p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_BIRTHDAY datetime DEFAULT PM_DATE(p_BIRTHDAY);
+    DECLARE v_TYPE char(1) DEFAULT 'A';
+    CALL PM_REQUIRE(p_PCODE, 'PCODE');
+    IF EXISTS (SELECT 1 FROM CS_EMPLOYEE WHERE PCODE = p_PCODE) THEN
+        SET v_TYPE = 'U';
+        UPDATE CS_EMPLOYEE
+           SET NUMBER = NULLIF(p_NUMBER, ''), FIRST_NAME = NULLIF(p_FIRST_NAME, ''), PNAME = NULLIF(p_PNAME, '')
+             , ENG_TITLE = NULLIF(p_ENG_TITLE, ''), ENG_NAME = NULLIF(p_ENG_NAME, ''), SEX_FLAG = NULLIF(p_SEX_FLAG, '')
+             , GCODE = NULLIF(p_GCODE, ''), GPOSITION = NULLIF(p_GPOSITION, ''), GNAME = NULLIF(p_GNAME, '')
+             , YEAR = PM_INT(p_YEAR), BIRTHDAY = v_BIRTHDAY, AGE = TIMESTAMPDIFF(YEAR, v_BIRTHDAY, CURDATE())
+             , ADDRESS = NULLIF(p_ADDRESS, ''), ADDRESS2 = NULLIF(p_ADDRESS2, '')
+             , DATE_HIRE1 = PM_DATE(p_DATE_HIRE1), DATE_HIRE2 = PM_DATE(p_DATE_HIRE2)
+             , ENG_AMT = PM_NUM(p_ENG_AMT), POS_AMT = PM_NUM(p_POS_AMT), ATM_AMT = PM_NUM(p_ATM_AMT), SALARY = PM_NUM(p_SALARY)
+             , ACCT_NO = NULLIF(p_ACCT_NO, ''), CITIZEN_ID = NULLIF(p_CITIZEN_ID, ''), TAX_ID = NULLIF(p_TAX_ID, '')
+             , SW_ID = NULLIF(p_SW_ID, ''), ED_CODE = NULLIF(p_ED_CODE, ''), ED_NAME = NULLIF(p_ED_NAME, '')
+             , EMPLOYEE_CLASS = NULLIF(p_EMPLOYEE_CLASS, ''), EMPLOYEE_TYPE = NULLIF(p_EMPLOYEE_TYPE, '')
+             , OWN_FLAG = NULLIF(p_OWN_FLAG, ''), FOREIGN_FLAG = NULLIF(p_FOREIGN_FLAG, ''), SALARY_FLAG = NULLIF(p_SALARY_FLAG, '')
+             , OFFICE_FLAG = NULLIF(p_OFFICE_FLAG, ''), HEAD_FLAG = NULLIF(p_HEAD_FLAG, ''), ATM_FLAG = NULLIF(p_ATM_FLAG, '')
+             , MB_FLAG = NULLIF(p_MB_FLAG, ''), FUND_FLAG = NULLIF(p_FUND_FLAG, ''), SW_FLAG = NULLIF(p_SW_FLAG, '')
+             , DEP_GCODE = NULLIF(p_DEP_GCODE, ''), SEC_GCODE = NULLIF(p_SEC_GCODE, ''), SUB_GCODE = NULLIF(p_SUB_GCODE, '')
+             , SUB_ED = NULLIF(p_SUB_ED, ''), FUND_DATE = PM_DATE(p_FUND_DATE), RELIGION = NULLIF(p_RELIGION, '')
+             , EMPLOYEE_BRANCH = NULLIF(p_EMPLOYEE_BRANCH, ''), CANCEL_FLAG = NULLIF(p_CANCEL_FLAG, '')
+             , OUT_DATE = PM_DATE(p_OUT_DATE), MC_CODE = NULLIF(p_MC_CODE, ''), PHOTO = P_PHOTO
+             , USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE PCODE = p_PCODE;
+    ELSE
+        INSERT INTO CS_EMPLOYEE (PCODE, NUMBER, FIRST_NAME, PNAME, ENG_TITLE, ENG_NAME, SEX_FLAG, GCODE, GPOSITION, GNAME
+            , YEAR, BIRTHDAY, AGE, ADDRESS, ADDRESS2, DATE_HIRE1, DATE_HIRE2, ENG_AMT, POS_AMT, ATM_AMT, SALARY
+            , ACCT_NO, CITIZEN_ID, TAX_ID, SW_ID, ED_CODE, ED_NAME, EMPLOYEE_CLASS, EMPLOYEE_TYPE
+            , OWN_FLAG, FOREIGN_FLAG, SALARY_FLAG, OFFICE_FLAG, HEAD_FLAG, ATM_FLAG, MB_FLAG, FUND_FLAG, SW_FLAG
+            , DEP_GCODE, SEC_GCODE, SUB_GCODE, SUB_ED, FUND_DATE, RELIGION, EMPLOYEE_BRANCH, CANCEL_FLAG, OUT_DATE
+            , MC_CODE, PHOTO, USER_ID, UPDATE_TIME)
+        VALUES (TRIM(p_PCODE), NULLIF(p_NUMBER, ''), NULLIF(p_FIRST_NAME, ''), NULLIF(p_PNAME, ''), NULLIF(p_ENG_TITLE, '')
+            , NULLIF(p_ENG_NAME, ''), NULLIF(p_SEX_FLAG, ''), NULLIF(p_GCODE, ''), NULLIF(p_GPOSITION, ''), NULLIF(p_GNAME, '')
+            , PM_INT(p_YEAR), v_BIRTHDAY, TIMESTAMPDIFF(YEAR, v_BIRTHDAY, CURDATE()), NULLIF(p_ADDRESS, ''), NULLIF(p_ADDRESS2, '')
+            , PM_DATE(p_DATE_HIRE1), PM_DATE(p_DATE_HIRE2), PM_NUM(p_ENG_AMT), PM_NUM(p_POS_AMT), PM_NUM(p_ATM_AMT), PM_NUM(p_SALARY)
+            , NULLIF(p_ACCT_NO, ''), NULLIF(p_CITIZEN_ID, ''), NULLIF(p_TAX_ID, ''), NULLIF(p_SW_ID, ''), NULLIF(p_ED_CODE, '')
+            , NULLIF(p_ED_NAME, ''), NULLIF(p_EMPLOYEE_CLASS, ''), NULLIF(p_EMPLOYEE_TYPE, '')
+            , NULLIF(p_OWN_FLAG, ''), NULLIF(p_FOREIGN_FLAG, ''), NULLIF(p_SALARY_FLAG, ''), NULLIF(p_OFFICE_FLAG, '')
+            , NULLIF(p_HEAD_FLAG, ''), NULLIF(p_ATM_FLAG, ''), NULLIF(p_MB_FLAG, ''), NULLIF(p_FUND_FLAG, ''), NULLIF(p_SW_FLAG, '')
+            , NULLIF(p_DEP_GCODE, ''), NULLIF(p_SEC_GCODE, ''), NULLIF(p_SUB_GCODE, ''), NULLIF(p_SUB_ED, '')
+            , PM_DATE(p_FUND_DATE), NULLIF(p_RELIGION, ''), NULLIF(p_EMPLOYEE_BRANCH, ''), NULLIF(p_CANCEL_FLAG, '')
+            , PM_DATE(p_OUT_DATE), NULLIF(p_MC_CODE, ''), P_PHOTO, p_USER_ID, NOW());
+    END IF;
+    CALL PM_EMPLOYEE_HISTORY(p_PCODE, v_TYPE);
+END$$
+
+-- PED01 delete: marks the employee resigned/cancelled (OUT_DATE today unless already set); history 'D'.
+CREATE OR REPLACE PROCEDURE PED01_PROC002(p_PCODE varchar(255), p_USER_ID varchar(255))
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM CS_EMPLOYEE WHERE PCODE = p_PCODE) THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Employee not found';
+    END IF;
+    UPDATE CS_EMPLOYEE
+       SET CANCEL_FLAG = '*', OUT_DATE = COALESCE(OUT_DATE, CURDATE()), USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+     WHERE PCODE = p_PCODE;
+    CALL PM_EMPLOYEE_HISTORY(p_PCODE, 'D');
+END$$
+
+-- PED01 re-use: clears the cancel mark and the out date; history 'R'.
+CREATE OR REPLACE PROCEDURE PED01_PROC003(p_PCODE varchar(255), p_USER_ID varchar(255))
+BEGIN
+    IF NOT EXISTS (SELECT 1 FROM CS_EMPLOYEE WHERE PCODE = p_PCODE) THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Employee not found';
+    END IF;
+    UPDATE CS_EMPLOYEE
+       SET CANCEL_FLAG = NULL, OUT_DATE = NULL, USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+     WHERE PCODE = p_PCODE;
+    CALL PM_EMPLOYEE_HISTORY(p_PCODE, 'R');
+END$$
+
+-- PED01: the employee's provident-fund number and date (dd/mm/yyyy). Always one row, NULLs when the
+-- employee is unknown or not enrolled, so the screen never keeps another employee's number.
+CREATE OR REPLACE PROCEDURE GET_FUND_NO(PCODE varchar(255))
+BEGIN
+    SELECT E.FUND_NO FUND_NO, DATE_FORMAT(E.FUND_DATE, '%d/%m/%Y') FUND_DATE
+    FROM (SELECT 1 X) ONE_ROW
+    LEFT JOIN CS_EMPLOYEE E ON E.PCODE = PCODE;
+END$$
+
+-- PED01: enrols the employee in the fund: the next fund number (kept if one exists), FUND_FLAG '*',
+-- FUND_DATE.
+CREATE OR REPLACE PROCEDURE CS_CREATE_FUND_NO(p_PCODE varchar(255), p_FUND_DATE varchar(255), p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_FUND_DATE datetime DEFAULT PM_DATE(p_FUND_DATE);
+    DECLARE v_NEXT varchar(20);
+    CALL PM_REQUIRE(p_FUND_DATE, 'FUND_DATE');
+    IF NOT EXISTS (SELECT 1 FROM CS_EMPLOYEE WHERE PCODE = p_PCODE) THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Employee not found';
+    END IF;
+    SELECT LPAD(COALESCE(MAX(CAST(FUND_NO AS unsigned)), 0) + 1, 6, '0') INTO v_NEXT
+    FROM CS_EMPLOYEE WHERE FUND_NO REGEXP '^[0-9]+$';
+    UPDATE CS_EMPLOYEE
+       SET FUND_NO = COALESCE(FUND_NO, v_NEXT), FUND_FLAG = '*', FUND_DATE = v_FUND_DATE
+         , USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+     WHERE PCODE = p_PCODE;
+END$$
+
+-- PED21 save: 'A'/'U' both insert or update CS_EMPLOYEE_STATUS (the screen sends 'U' for any existing
+-- employee, with or without a status row).
+CREATE OR REPLACE PROCEDURE PED21_PROC001(
+    p_ACTION varchar(1), p_PCODE varchar(255), p_MARRY_FLAG1 varchar(1), p_MARRY_FLAG2 varchar(1),
+    p_CHD_ED varchar(255), p_CHD_ND varchar(255), p_MARRY_NAME varchar(255),
+    p_CHD_NAME1 varchar(255), p_CHD_SCHOOL1 varchar(255), p_CHD_BIRTHDAY1 varchar(255),
+    p_CHD_NAME2 varchar(255), p_CHD_SCHOOL2 varchar(255), p_CHD_BIRTHDAY2 varchar(255),
+    p_CHD_NAME3 varchar(255), p_CHD_SCHOOL3 varchar(255), p_CHD_BIRTHDAY3 varchar(255),
+    p_LOAN_PCODE varchar(255), p_FINA_LOAN_FLAG varchar(1), p_COMR_LOAN_FLAG varchar(1),
+    p_PREMIUM_FLAG varchar(1), p_PREMIUM_AMT varchar(255), p_INTEREST_FLAG varchar(1),
+    p_INTERST_AMT varchar(255), p_USER_ID varchar(255))
+BEGIN
+    CALL PM_REQUIRE(p_PCODE, 'PCODE');
+    IF EXISTS (SELECT 1 FROM CS_EMPLOYEE_STATUS WHERE PCODE = p_PCODE) THEN
+        UPDATE CS_EMPLOYEE_STATUS
+           SET MARRY_FLAG1 = NULLIF(p_MARRY_FLAG1, ''), MARRY_FLAG2 = NULLIF(p_MARRY_FLAG2, '')
+             , CHD_ED = PM_INT(p_CHD_ED), CHD_ND = PM_INT(p_CHD_ND), MARRY_NAME = NULLIF(p_MARRY_NAME, '')
+             , CHD_NAME1 = NULLIF(p_CHD_NAME1, ''), CHD_SCHOOL1 = NULLIF(p_CHD_SCHOOL1, ''), CHD_BIRTHDAY1 = PM_DATE(p_CHD_BIRTHDAY1)
+             , CHD_NAME2 = NULLIF(p_CHD_NAME2, ''), CHD_SCHOOL2 = NULLIF(p_CHD_SCHOOL2, ''), CHD_BIRTHDAY2 = PM_DATE(p_CHD_BIRTHDAY2)
+             , CHD_NAME3 = NULLIF(p_CHD_NAME3, ''), CHD_SCHOOL3 = NULLIF(p_CHD_SCHOOL3, ''), CHD_BIRTHDAY3 = PM_DATE(p_CHD_BIRTHDAY3)
+             , LOAN_PCODE = NULLIF(p_LOAN_PCODE, ''), FINA_LOAN_FLAG = NULLIF(p_FINA_LOAN_FLAG, '')
+             , COMR_LOAN_FLAG = NULLIF(p_COMR_LOAN_FLAG, ''), PREMIUM_FLAG = NULLIF(p_PREMIUM_FLAG, '')
+             , PREMIUM_AMT = PM_NUM(p_PREMIUM_AMT), INTEREST_FLAG = NULLIF(p_INTEREST_FLAG, '')
+             , INTERST_AMT = PM_NUM(p_INTERST_AMT), USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE PCODE = p_PCODE;
+    ELSE
+        INSERT INTO CS_EMPLOYEE_STATUS (PCODE, MARRY_FLAG1, MARRY_FLAG2, CHD_ED, CHD_ND, MARRY_NAME
+            , CHD_NAME1, CHD_SCHOOL1, CHD_BIRTHDAY1, CHD_NAME2, CHD_SCHOOL2, CHD_BIRTHDAY2
+            , CHD_NAME3, CHD_SCHOOL3, CHD_BIRTHDAY3, LOAN_PCODE, FINA_LOAN_FLAG, COMR_LOAN_FLAG
+            , PREMIUM_FLAG, PREMIUM_AMT, INTEREST_FLAG, INTERST_AMT, USER_ID, UPDATE_TIME)
+        VALUES (TRIM(p_PCODE), NULLIF(p_MARRY_FLAG1, ''), NULLIF(p_MARRY_FLAG2, ''), PM_INT(p_CHD_ED), PM_INT(p_CHD_ND)
+            , NULLIF(p_MARRY_NAME, '')
+            , NULLIF(p_CHD_NAME1, ''), NULLIF(p_CHD_SCHOOL1, ''), PM_DATE(p_CHD_BIRTHDAY1)
+            , NULLIF(p_CHD_NAME2, ''), NULLIF(p_CHD_SCHOOL2, ''), PM_DATE(p_CHD_BIRTHDAY2)
+            , NULLIF(p_CHD_NAME3, ''), NULLIF(p_CHD_SCHOOL3, ''), PM_DATE(p_CHD_BIRTHDAY3)
+            , NULLIF(p_LOAN_PCODE, ''), NULLIF(p_FINA_LOAN_FLAG, ''), NULLIF(p_COMR_LOAN_FLAG, '')
+            , NULLIF(p_PREMIUM_FLAG, ''), PM_NUM(p_PREMIUM_AMT), NULLIF(p_INTEREST_FLAG, ''), PM_NUM(p_INTERST_AMT)
+            , p_USER_ID, NOW());
+    END IF;
+END$$
+
+-- PED04 save: inserts or updates CS_YEARLY_DAYOFF(PCODE, YEAR). 'U' can come for a year with no row
+-- (the screen only checks that the employee has some row), so the action letter is not trusted.
+CREATE OR REPLACE PROCEDURE PED04_PROC001(
+    p_ACTION varchar(1), p_PCODE varchar(255), p_YEAR varchar(255),
+    p_NW_HOUR1 varchar(255), p_NW_HOUR2 varchar(255), p_NW_HOUR3 varchar(255), p_NW_HOUR4 varchar(255),
+    p_NW_HOUR5 varchar(255), p_NW_HOUR6 varchar(255), p_NW_HOUR7 varchar(255), p_NW_HOUR8 varchar(255),
+    p_NW_HOUR9 varchar(255), p_NW_HOUR10 varchar(255), p_NW_TOTAL varchar(255), p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_YEAR int;
+    CALL PM_REQUIRE(p_PCODE, 'PCODE');
+    CALL PM_REQUIRE(p_YEAR, 'YEAR');
+    SET v_YEAR = PM_INT(p_YEAR);
+    IF EXISTS (SELECT 1 FROM CS_YEARLY_DAYOFF WHERE PCODE = p_PCODE AND YEAR = v_YEAR) THEN
+        UPDATE CS_YEARLY_DAYOFF
+           SET NW_HOUR1 = PM_NUM(p_NW_HOUR1), NW_HOUR2 = PM_NUM(p_NW_HOUR2), NW_HOUR3 = PM_NUM(p_NW_HOUR3)
+             , NW_HOUR4 = PM_NUM(p_NW_HOUR4), NW_HOUR5 = PM_NUM(p_NW_HOUR5), NW_HOUR6 = PM_NUM(p_NW_HOUR6)
+             , NW_HOUR7 = PM_NUM(p_NW_HOUR7), NW_HOUR8 = PM_NUM(p_NW_HOUR8), NW_HOUR9 = PM_NUM(p_NW_HOUR9)
+             , NW_HOUR10 = PM_NUM(p_NW_HOUR10), NW_TOTAL = PM_NUM(p_NW_TOTAL)
+             , USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE PCODE = p_PCODE AND YEAR = v_YEAR;
+    ELSE
+        INSERT INTO CS_YEARLY_DAYOFF (PCODE, YEAR, NW_HOUR1, NW_HOUR2, NW_HOUR3, NW_HOUR4, NW_HOUR5
+            , NW_HOUR6, NW_HOUR7, NW_HOUR8, NW_HOUR9, NW_HOUR10, NW_TOTAL, USER_ID, UPDATE_TIME)
+        VALUES (TRIM(p_PCODE), v_YEAR, PM_NUM(p_NW_HOUR1), PM_NUM(p_NW_HOUR2), PM_NUM(p_NW_HOUR3), PM_NUM(p_NW_HOUR4)
+            , PM_NUM(p_NW_HOUR5), PM_NUM(p_NW_HOUR6), PM_NUM(p_NW_HOUR7), PM_NUM(p_NW_HOUR8), PM_NUM(p_NW_HOUR9)
+            , PM_NUM(p_NW_HOUR10), PM_NUM(p_NW_TOTAL), p_USER_ID, NOW());
+    END IF;
+END$$
+
+-- PED07 save: updates the period row (PCODE, BEGIN_DATE, END_DATE); the screen saves only a loaded
+-- row, so a missing row is an error.
+CREATE OR REPLACE PROCEDURE PED07_PROC001(
+    p_PCODE varchar(255), p_BEGIN_DATE varchar(255), p_END_DATE varchar(255),
+    p_NW_HOUR1 varchar(255), p_NW_HOUR2 varchar(255), p_NW_HOUR3 varchar(255), p_NW_HOUR4 varchar(255),
+    p_NW_OTHER1 varchar(255), p_NW_OTHER2 varchar(255), p_NW_HOUR9 varchar(255), p_NW_HOUR10 varchar(255),
+    p_NW_TOTAL varchar(255), p_NW_HOUR5 varchar(255), p_NW_HOUR6 varchar(255), p_NW_HOUR7 varchar(255),
+    p_NW_HOUR8 varchar(255), p_HOUR_OT0 varchar(255), p_HOUR_OT1 varchar(255), p_HOUR_OT2 varchar(255),
+    p_HOUR_OT3 varchar(255), p_MARK_TYPE varchar(1), p_OT_PLUS varchar(255), p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_BEGIN datetime DEFAULT PM_DATE(p_BEGIN_DATE);
+    DECLARE v_END datetime DEFAULT PM_DATE(p_END_DATE);
+    IF NOT EXISTS (SELECT 1 FROM CS_ROUND_DAYOFF WHERE PCODE = p_PCODE AND BEGIN_DATE = v_BEGIN AND END_DATE = v_END) THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'CS_ROUND_DAYOFF row not found';
+    END IF;
+    UPDATE CS_ROUND_DAYOFF
+       SET NW_HOUR1 = PM_NUM(p_NW_HOUR1), NW_HOUR2 = PM_NUM(p_NW_HOUR2), NW_HOUR3 = PM_NUM(p_NW_HOUR3)
+         , NW_HOUR4 = PM_NUM(p_NW_HOUR4), NW_HOUR5 = PM_NUM(p_NW_HOUR5), NW_HOUR6 = PM_NUM(p_NW_HOUR6)
+         , NW_HOUR7 = PM_NUM(p_NW_HOUR7), NW_HOUR8 = PM_NUM(p_NW_HOUR8), NW_HOUR9 = PM_NUM(p_NW_HOUR9)
+         , NW_HOUR10 = PM_NUM(p_NW_HOUR10), NW_OTHER1 = PM_NUM(p_NW_OTHER1), NW_OTHER2 = PM_NUM(p_NW_OTHER2)
+         , NW_TOTAL = PM_NUM(p_NW_TOTAL), HOUR_OT0 = PM_NUM(p_HOUR_OT0), HOUR_OT1 = PM_NUM(p_HOUR_OT1)
+         , HOUR_OT2 = PM_NUM(p_HOUR_OT2), HOUR_OT3 = PM_NUM(p_HOUR_OT3), MARK_TYPE = NULLIF(p_MARK_TYPE, '')
+         , OT_PLUS = PM_NUM(p_OT_PLUS), USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+     WHERE PCODE = p_PCODE AND BEGIN_DATE = v_BEGIN AND END_DATE = v_END;
+END$$
+
+-- PED08 save: updates (or, if the key was changed to a new one, adds) CS_SALARY(PCODE, YEAR, POS_DATE).
+-- @p_POS_DATE arrives as the box text 'dd/MM/yyyy' (PM_DATE reads it with STR_TO_DATE).
+CREATE OR REPLACE PROCEDURE PED08_PROC001(
+    p_PCODE varchar(255), p_YEAR varchar(255), p_POS_DATE varchar(255), p_NUMBER varchar(255),
+    p_GCODE varchar(255), p_GPOSITION varchar(255), p_ED_CODE varchar(255), p_ED_NAME varchar(255),
+    p_GRADE varchar(255), p_POS_RATE varchar(255), p_NEW_RATE varchar(255), p_POS_INCREMENT varchar(255),
+    p_POS_SALARY varchar(255), p_INCREMENT varchar(255), p_EXTRA_INCREMENT varchar(255), p_NEW_SALARY varchar(255),
+    p_SALARY_FLAG varchar(1), p_FUND_FLAG varchar(1), p_EMPLOYEE_CLASS varchar(255), p_LEVEL varchar(255),
+    p_SCORE varchar(255), p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_YEAR int;
+    DECLARE v_POS_DATE datetime;
+    DECLARE v_GCODE varchar(10) DEFAULT NULLIF(p_GCODE, '');
+    CALL PM_REQUIRE(p_PCODE, 'PCODE');
+    CALL PM_REQUIRE(p_YEAR, 'YEAR');
+    CALL PM_REQUIRE(p_POS_DATE, 'POS_DATE');
+    SET v_YEAR = PM_INT(p_YEAR);
+    SET v_POS_DATE = PM_DATE(p_POS_DATE);
+    IF EXISTS (SELECT 1 FROM CS_SALARY WHERE PCODE = p_PCODE AND YEAR = v_YEAR AND POS_DATE = v_POS_DATE) THEN
+        UPDATE CS_SALARY
+           SET NUMBER = NULLIF(p_NUMBER, ''), GCODE = v_GCODE, GPOSITION = NULLIF(p_GPOSITION, '')
+             , ED_CODE = NULLIF(p_ED_CODE, ''), ED_NAME = NULLIF(p_ED_NAME, ''), GRADE = NULLIF(p_GRADE, '')
+             , POS_RATE = PM_NUM(p_POS_RATE), NEW_RATE = PM_NUM(p_NEW_RATE), POS_INCREMENT = PM_NUM(p_POS_INCREMENT)
+             , POS_SALARY = PM_NUM(p_POS_SALARY), INCREMENT = PM_NUM(p_INCREMENT)
+             , EXTRA_INCREMENT = PM_NUM(p_EXTRA_INCREMENT), NEW_SALARY = PM_NUM(p_NEW_SALARY)
+             , SALARY_FLAG = NULLIF(p_SALARY_FLAG, ''), FUND_FLAG = NULLIF(p_FUND_FLAG, '')
+             , EMPLOYEE_CLASS = NULLIF(p_EMPLOYEE_CLASS, ''), LEVEL = NULLIF(p_LEVEL, ''), SCORE = PM_NUM(p_SCORE)
+             , DEP_GCODE = LEFT(v_GCODE, 1), SEC_GCODE = LEFT(v_GCODE, 2), SUB_GCODE = LEFT(v_GCODE, 3)
+             , USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE PCODE = p_PCODE AND YEAR = v_YEAR AND POS_DATE = v_POS_DATE;
+    ELSE
+        INSERT INTO CS_SALARY (PCODE, YEAR, POS_DATE, NUMBER, GCODE, GPOSITION, ED_CODE, ED_NAME, GRADE
+            , POS_RATE, NEW_RATE, POS_INCREMENT, POS_SALARY, INCREMENT, EXTRA_INCREMENT, NEW_SALARY
+            , SALARY_FLAG, FUND_FLAG, EMPLOYEE_CLASS, LEVEL, SCORE, DEP_GCODE, SEC_GCODE, SUB_GCODE, USER_ID, UPDATE_TIME)
+        VALUES (TRIM(p_PCODE), v_YEAR, v_POS_DATE, NULLIF(p_NUMBER, ''), v_GCODE, NULLIF(p_GPOSITION, '')
+            , NULLIF(p_ED_CODE, ''), NULLIF(p_ED_NAME, ''), NULLIF(p_GRADE, '')
+            , PM_NUM(p_POS_RATE), PM_NUM(p_NEW_RATE), PM_NUM(p_POS_INCREMENT), PM_NUM(p_POS_SALARY), PM_NUM(p_INCREMENT)
+            , PM_NUM(p_EXTRA_INCREMENT), PM_NUM(p_NEW_SALARY), NULLIF(p_SALARY_FLAG, ''), NULLIF(p_FUND_FLAG, '')
+            , NULLIF(p_EMPLOYEE_CLASS, ''), NULLIF(p_LEVEL, ''), PM_NUM(p_SCORE)
+            , LEFT(v_GCODE, 1), LEFT(v_GCODE, 2), LEFT(v_GCODE, 3), p_USER_ID, NOW());
+    END IF;
+END$$
+
+-- PED12_EDIT save, one call per loaded day: updates CS_DAILY_DAYOFF(PCODE, VACATION_DATE); a day with
+-- no row is added with the employee's NUMBER/GCODE and the date's month/year.
+CREATE OR REPLACE PROCEDURE PEP12_EDIT_PROC001(
+    p_PCODE varchar(255), p_USER_ID varchar(255), p_VACATION_DATE varchar(255),
+    p_VACATION_TYPE1 varchar(255), p_VACATION_HOUR1 varchar(255), p_VACATION_TYPE2 varchar(255),
+    p_VACATION_HOUR2 varchar(255), p_VACATION_TYPE3 varchar(255), p_VACATION_HOUR3 varchar(255),
+    p_OT0 varchar(255), p_OT1 varchar(255), p_OT2 varchar(255), p_OT3 varchar(255),
+    p_OT_PLUS varchar(255), p_HOLIDAY_FLAG varchar(255))
+BEGIN
+    DECLARE v_DATE datetime;
+    CALL PM_REQUIRE(p_PCODE, 'PCODE');
+    CALL PM_REQUIRE(p_VACATION_DATE, 'VACATION_DATE');
+    SET v_DATE = PM_DATE(p_VACATION_DATE);
+    IF EXISTS (SELECT 1 FROM CS_DAILY_DAYOFF WHERE PCODE = p_PCODE AND VACATION_DATE = v_DATE) THEN
+        UPDATE CS_DAILY_DAYOFF
+           SET VACATION_TYPE1 = NULLIF(p_VACATION_TYPE1, ''), VACATION_HOUR1 = PM_NUM(p_VACATION_HOUR1)
+             , VACATION_TYPE2 = NULLIF(p_VACATION_TYPE2, ''), VACATION_HOUR2 = PM_NUM(p_VACATION_HOUR2)
+             , VACATION_TYPE3 = NULLIF(p_VACATION_TYPE3, ''), VACATION_HOUR3 = PM_NUM(p_VACATION_HOUR3)
+             , OT0 = PM_NUM(p_OT0), OT1 = PM_NUM(p_OT1), OT2 = PM_NUM(p_OT2), OT3 = PM_NUM(p_OT3)
+             , OT_PLUS = PM_NUM(p_OT_PLUS), HOLIDAY_FLAG = NULLIF(p_HOLIDAY_FLAG, '')
+             , USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE PCODE = p_PCODE AND VACATION_DATE = v_DATE;
+    ELSE
+        INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_MONTH, VACATION_YEAR, NUMBER, GCODE
+            , VACATION_TYPE1, VACATION_HOUR1, VACATION_TYPE2, VACATION_HOUR2, VACATION_TYPE3, VACATION_HOUR3
+            , OT0, OT1, OT2, OT3, OT_PLUS, HOLIDAY_FLAG, SUB_GCODE, SEC_GCODE, DEP_GCODE, USER_ID, UPDATE_TIME)
+        SELECT TRIM(p_PCODE), v_DATE, MONTH(v_DATE), YEAR(v_DATE), E.NUMBER, E.GCODE
+            , NULLIF(p_VACATION_TYPE1, ''), PM_NUM(p_VACATION_HOUR1), NULLIF(p_VACATION_TYPE2, ''), PM_NUM(p_VACATION_HOUR2)
+            , NULLIF(p_VACATION_TYPE3, ''), PM_NUM(p_VACATION_HOUR3)
+            , PM_NUM(p_OT0), PM_NUM(p_OT1), PM_NUM(p_OT2), PM_NUM(p_OT3), PM_NUM(p_OT_PLUS), NULLIF(p_HOLIDAY_FLAG, '')
+            , LEFT(E.GCODE, 3), LEFT(E.GCODE, 2), LEFT(E.GCODE, 1), p_USER_ID, NOW()
+        FROM (SELECT 1 X) ONE_ROW
+        LEFT JOIN CS_EMPLOYEE E ON E.PCODE = p_PCODE;
+    END IF;
+END$$
+
+-- PED09 save, one call per period row (blank rows too): inserts or updates CS_ROUND(BONUS_YEAR, PERIOD_NO).
+CREATE OR REPLACE PROCEDURE PED09_PROC001(
+    p_BONUS_YEAR varchar(255), p_PERIOD_NO varchar(255), p_BEGIN_DATE varchar(255), p_END_DATE varchar(255),
+    p_BEGIN_DATE1 varchar(255), p_END_DATE1 varchar(255), p_MONTH1 varchar(255), p_YEAR1 varchar(255),
+    p_BEGIN_DATE2 varchar(255), p_END_DATE2 varchar(255), p_MONTH2 varchar(255), p_YEAR2 varchar(255),
+    p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_YEAR int;
+    DECLARE v_PERIOD int;
+    CALL PM_REQUIRE(p_BONUS_YEAR, 'BONUS_YEAR');
+    CALL PM_REQUIRE(p_PERIOD_NO, 'PERIOD_NO');
+    SET v_YEAR = PM_INT(p_BONUS_YEAR);
+    SET v_PERIOD = PM_INT(p_PERIOD_NO);
+    IF EXISTS (SELECT 1 FROM CS_ROUND WHERE BONUS_YEAR = v_YEAR AND PERIOD_NO = v_PERIOD) THEN
+        UPDATE CS_ROUND
+           SET BEGIN_DATE = PM_DATE(p_BEGIN_DATE), END_DATE = PM_DATE(p_END_DATE)
+             , BEGIN_DATE1 = PM_DATE(p_BEGIN_DATE1), END_DATE1 = PM_DATE(p_END_DATE1)
+             , MONTH1 = PM_INT(p_MONTH1), YEAR1 = PM_INT(p_YEAR1)
+             , BEGIN_DATE2 = PM_DATE(p_BEGIN_DATE2), END_DATE2 = PM_DATE(p_END_DATE2)
+             , MONTH2 = PM_INT(p_MONTH2), YEAR2 = PM_INT(p_YEAR2)
+             , USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE BONUS_YEAR = v_YEAR AND PERIOD_NO = v_PERIOD;
+    ELSE
+        INSERT INTO CS_ROUND (BONUS_YEAR, PERIOD_NO, BEGIN_DATE, END_DATE, BEGIN_DATE1, END_DATE1, MONTH1, YEAR1
+            , BEGIN_DATE2, END_DATE2, MONTH2, YEAR2, USER_ID, UPDATE_TIME)
+        VALUES (v_YEAR, v_PERIOD, PM_DATE(p_BEGIN_DATE), PM_DATE(p_END_DATE), PM_DATE(p_BEGIN_DATE1), PM_DATE(p_END_DATE1)
+            , PM_INT(p_MONTH1), PM_INT(p_YEAR1), PM_DATE(p_BEGIN_DATE2), PM_DATE(p_END_DATE2)
+            , PM_INT(p_MONTH2), PM_INT(p_YEAR2), p_USER_ID, NOW());
+    END IF;
+END$$
+
+-- PED10 save, one call per month: inserts or updates CS_WORK_DAY(YEAR, MONTH); QTY_DAY '' is stored NULL.
+CREATE OR REPLACE PROCEDURE PED10_PROC001(
+    p_YEAR varchar(255), p_MONTH varchar(255), p_QTY_DAY varchar(255), p_TOTAL_DAY varchar(255), p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_YEAR int;
+    DECLARE v_MONTH int;
+    CALL PM_REQUIRE(p_YEAR, 'YEAR');
+    CALL PM_REQUIRE(p_MONTH, 'MONTH');
+    SET v_YEAR = PM_INT(p_YEAR);
+    SET v_MONTH = PM_INT(p_MONTH);
+    IF EXISTS (SELECT 1 FROM CS_WORK_DAY WHERE YEAR = v_YEAR AND MONTH = v_MONTH) THEN
+        UPDATE CS_WORK_DAY
+           SET QTY_DAY = PM_INT(p_QTY_DAY), TOTAL_DAY = PM_INT(p_TOTAL_DAY), USER_ID = p_USER_ID, UPDATE_TIME = NOW()
+         WHERE YEAR = v_YEAR AND MONTH = v_MONTH;
+    ELSE
+        INSERT INTO CS_WORK_DAY (YEAR, MONTH, QTY_DAY, TOTAL_DAY, USER_ID, UPDATE_TIME)
+        VALUES (v_YEAR, v_MONTH, PM_INT(p_QTY_DAY), PM_INT(p_TOTAL_DAY), p_USER_ID, NOW());
+    END IF;
+END$$
+
+-- HOLIDAY save, one call per grid row after the caller deleted the year's rows: adds the holiday and
+-- sets CS_CALENDAR.HOLIDAY_FLAG for that year again (Sundays and the year's CS_HOLIDAY dates).
+CREATE OR REPLACE PROCEDURE HOLIDAY_PROC001(p_HOLIDAY_DATE varchar(255), p_REM varchar(255), p_USER_ID varchar(255))
+BEGIN
+    DECLARE v_DATE datetime;
+    CALL PM_REQUIRE(p_HOLIDAY_DATE, 'HOLIDAY_DATE');
+    SET v_DATE = PM_DATE(p_HOLIDAY_DATE);
+    INSERT INTO CS_HOLIDAY (HOLIDAY_DATE, REM, USER_ID, UPDATE_TIME)
+    VALUES (v_DATE, NULLIF(TRIM(p_REM), ''), p_USER_ID, NOW());
+    UPDATE CS_CALENDAR C
+       SET C.HOLIDAY_FLAG = CASE WHEN DAYOFWEEK(C.CDATE) = 1
+                                   OR EXISTS (SELECT 1 FROM CS_HOLIDAY H WHERE H.HOLIDAY_DATE = C.CDATE) THEN '*' END
+     WHERE C.CDATE >= MAKEDATE(YEAR(v_DATE), 1) AND C.CDATE < MAKEDATE(YEAR(v_DATE) + 1, 1);
+END$$
+
+DELIMITER ;

@@ -1,0 +1,296 @@
+-- Time-attendance procedures (TA01, BCR03_EDIT, TA05): CS_IMPORT_AUTHEN_LOG,
+-- CS_TIME_ATTENDANCE_EXEC, CS_DAILY_DAYOFF_PCODE, CS_DAILY_DAYOFF_EXPORT.
+-- MariaDB, loaded after schema.sql into BRIMELIA (sql_mode=MSSQL). Parameters are text with the
+-- callers' names (no '@'); dates 'yyyy-MM-dd'. Columns are always qualified with a table alias,
+-- because a parameter named like a column (BRANCH, PCODE, USER_ID) would otherwise be read
+-- instead of the column. No COMMIT/ROLLBACK: callers own transactions.
+--
+-- Working times: the schema holds no shift table, so the times are fixed here:
+--   day shift 'D' 08:00-17:00; night shift 'N' 20:00-05:00 (next day).
+-- An employee's day is the events from 06:00 of the process date to 06:00 of the next day.
+-- The shift is 'N' when the first event is at or after 14:00, else 'D'.
+-- Holiday: CS_CALENDAR.HOLIDAY_FLAG of the date, or a CS_HOLIDAY row (or Sunday when the
+-- calendar has no row for the date).
+
+USE BRIMELIA;
+
+DELIMITER $$
+
+-- TA01 import: one scanner event into AUTHEN_EVENT_LOG. A re-imported event (same branch, time
+-- and device user) is ignored. p_EVENT_TIME arrives as a datetime ('yyyy-MM-dd HH:mm:ss').
+DROP PROCEDURE IF EXISTS CS_IMPORT_AUTHEN_LOG$$
+CREATE PROCEDURE CS_IMPORT_AUTHEN_LOG(
+    IN p_BRANCH VARCHAR(255), IN p_EVENT_TIME VARCHAR(255), IN p_USER_ID VARCHAR(255),
+    IN p_USER_NAME VARCHAR(255), IN p_DEPARTMENT VARCHAR(255), IN p_TERMINAL_ID VARCHAR(255),
+    IN p_TERMINAL_NAME VARCHAR(255), IN p_AUTHEN_TYPE VARCHAR(255), IN p_RESULT VARCHAR(255),
+    IN p_FUNCTION_KEY VARCHAR(255), IN p_UPDATE_USER VARCHAR(255))
+BEGIN
+    DECLARE v_time DATETIME DEFAULT IFNULL(CAST(NULLIF(TRIM(p_EVENT_TIME), '') AS DATETIME),
+        STR_TO_DATE(TRIM(p_EVENT_TIME), '%m/%d/%Y %h:%i:%s %p'));
+    DECLARE v_branch VARCHAR(10) DEFAULT IFNULL(TRIM(p_BRANCH), '');
+    DECLARE v_user VARCHAR(20) DEFAULT TRIM(p_USER_ID);
+
+    IF v_time IS NULL OR NULLIF(v_user, '') IS NULL THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'CS_IMPORT_AUTHEN_LOG: EVENT_TIME and USER_ID are required';
+    END IF;
+
+    IF NOT EXISTS (SELECT 1 FROM AUTHEN_EVENT_LOG L
+                   WHERE L.BRANCH = v_branch AND L.EVENT_TIME = v_time AND L.USER_ID = v_user) THEN
+        INSERT INTO AUTHEN_EVENT_LOG (BRANCH, EVENT_TIME, USER_ID, USER_NAME, DEPARTMENT,
+            TERMINAL_ID, TERMINAL_NAME, AUTHEN_TYPE, RESULT, FUNCTION_KEY, UPDATE_USER, UPDATE_TIME)
+        VALUES (v_branch, v_time, v_user, p_USER_NAME, p_DEPARTMENT, p_TERMINAL_ID,
+            p_TERMINAL_NAME, p_AUTHEN_TYPE, p_RESULT, p_FUNCTION_KEY, p_UPDATE_USER, NOW());
+    END IF;
+END$$
+
+-- TA01 process / reprocess: rebuilds CS_ATTENDANCE of PROCESS_DATE and BRANCH from
+-- AUTHEN_EVENT_LOG, re-derives each row's CS_DAILY_DAYOFF (CS_DAILY_DAYOFF_PCODE), and returns
+-- one result set shaped like TA01's list query (TA01.4.vb BtnList).
+-- Employees: those of the branch (EMPLOYEE_BRANCH) not cancelled and not owners, plus any
+-- non-cancelled employee with events at the branch. An event belongs to the employee whose
+-- PCODE is the device USER_ID (else whose card NUMBER is).
+-- Per employee: the day's events in time order fill SCAN_TIME1-6 / SCAN_IO1-6 ('I','O'
+-- alternating), SCANS = number of events; NEXT_DAY_TIME = time of the last event when it falls
+-- on the next day. Workday: no event -> '3' absent, OFF_HOUR 8; first event after the shift
+-- start -> '5' late, OFF_HOUR 1; a single event -> '6' forgot to scan, OFF_HOUR 1; else ''.
+-- OT1_HOUR = time from the shift end to the last event (2+ events), in whole half hours.
+-- Holiday: status '' and OFF_HOUR 0; hours worked inside the shift (less 1 h break when over
+-- 5 h, at most 8) -> OT2_HOUR, after the shift end -> OT3_HOUR.
+DROP PROCEDURE IF EXISTS CS_TIME_ATTENDANCE_EXEC$$
+CREATE PROCEDURE CS_TIME_ATTENDANCE_EXEC(IN PROCESS_DATE VARCHAR(255), IN BRANCH VARCHAR(255), IN USER VARCHAR(255))
+BEGIN
+    DECLARE v_d DATETIME DEFAULT CAST(CAST(NULLIF(TRIM(PROCESS_DATE), '') AS DATE) AS DATETIME);
+    DECLARE v_branch VARCHAR(10) DEFAULT TRIM(BRANCH);
+    DECLARE v_user VARCHAR(255) DEFAULT USER;
+    DECLARE v_hol CHAR(1);
+    DECLARE v_pcode VARCHAR(20);
+    DECLARE v_done INT DEFAULT 0;
+    DECLARE cur CURSOR FOR
+        SELECT A.PCODE FROM CS_ATTENDANCE A WHERE A.BRANCH = v_branch AND A.SCAN_DATE = v_d;
+    DECLARE CONTINUE HANDLER FOR NOT FOUND SET v_done = 1;
+
+    IF v_d IS NULL OR NULLIF(v_branch, '') IS NULL THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'CS_TIME_ATTENDANCE_EXEC: PROCESS_DATE and BRANCH are required';
+    END IF;
+
+    SET v_hol = CASE
+        WHEN EXISTS (SELECT 1 FROM CS_CALENDAR C WHERE C.CDATE = v_d AND C.HOLIDAY_FLAG IS NOT NULL) THEN '*'
+        WHEN EXISTS (SELECT 1 FROM CS_HOLIDAY H WHERE H.HOLIDAY_DATE = v_d) THEN '*'
+        WHEN NOT EXISTS (SELECT 1 FROM CS_CALENDAR C WHERE C.CDATE = v_d) AND DAYOFWEEK(v_d) = 1 THEN '*'
+        END;
+
+    DROP TEMPORARY TABLE IF EXISTS TMP_TA_EMP;
+    DROP TEMPORARY TABLE IF EXISTS TMP_TA_EV;
+    DROP TEMPORARY TABLE IF EXISTS TMP_TA_SUM;
+    CREATE TEMPORARY TABLE TMP_TA_EMP (PCODE VARCHAR(20) NOT NULL PRIMARY KEY, PNAME VARCHAR(100));
+    CREATE TEMPORARY TABLE TMP_TA_EV (PCODE VARCHAR(20) NOT NULL, EVENT_TIME DATETIME NOT NULL, SEQ INT NOT NULL);
+    CREATE TEMPORARY TABLE TMP_TA_SUM (PCODE VARCHAR(20) NOT NULL PRIMARY KEY, SCANS INT,
+        T1 DATETIME, T2 DATETIME, T3 DATETIME, T4 DATETIME, T5 DATETIME, T6 DATETIME,
+        FIRST_T DATETIME, LAST_T DATETIME, SHIFT VARCHAR(10), WS DATETIME, WE DATETIME,
+        STATUS_CODE VARCHAR(2), OFF_HOUR DECIMAL(6,2),
+        OT1 DECIMAL(6,2) DEFAULT 0, OT2 DECIMAL(6,2) DEFAULT 0, OT3 DECIMAL(6,2) DEFAULT 0);
+
+    -- the day's events (06:00 .. next day 06:00) of the branch, one per employee and second
+    INSERT INTO TMP_TA_EV (PCODE, EVENT_TIME, SEQ)
+    SELECT X.PCODE, X.EVENT_TIME, ROW_NUMBER() OVER (PARTITION BY X.PCODE ORDER BY X.EVENT_TIME)
+    FROM (
+        SELECT DISTINCT E.PCODE, L.EVENT_TIME
+        FROM AUTHEN_EVENT_LOG L
+        JOIN CS_EMPLOYEE E
+          ON E.PCODE = TRIM(L.USER_ID)
+          OR (E.NUMBER = TRIM(L.USER_ID)
+              AND NOT EXISTS (SELECT 1 FROM CS_EMPLOYEE E2 WHERE E2.PCODE = TRIM(L.USER_ID)))
+        WHERE L.BRANCH = v_branch
+          AND L.EVENT_TIME >= v_d + INTERVAL 6 HOUR
+          AND L.EVENT_TIME < v_d + INTERVAL 30 HOUR
+          AND E.CANCEL_FLAG IS NULL
+    ) X;
+
+    INSERT INTO TMP_TA_EMP (PCODE, PNAME)
+    SELECT E.PCODE, E.PNAME FROM CS_EMPLOYEE E
+    WHERE E.CANCEL_FLAG IS NULL
+      AND ((E.EMPLOYEE_BRANCH = v_branch AND E.OWN_FLAG IS NULL)
+           OR E.PCODE IN (SELECT V.PCODE FROM TMP_TA_EV V));
+
+    INSERT INTO TMP_TA_SUM (PCODE, SCANS, T1, T2, T3, T4, T5, T6, FIRST_T, LAST_T)
+    SELECT V.PCODE, COUNT(*),
+        MAX(CASE WHEN V.SEQ = 1 THEN V.EVENT_TIME END), MAX(CASE WHEN V.SEQ = 2 THEN V.EVENT_TIME END),
+        MAX(CASE WHEN V.SEQ = 3 THEN V.EVENT_TIME END), MAX(CASE WHEN V.SEQ = 4 THEN V.EVENT_TIME END),
+        MAX(CASE WHEN V.SEQ = 5 THEN V.EVENT_TIME END), MAX(CASE WHEN V.SEQ = 6 THEN V.EVENT_TIME END),
+        MIN(V.EVENT_TIME), MAX(V.EVENT_TIME)
+    FROM TMP_TA_EV V
+    GROUP BY V.PCODE;
+
+    UPDATE TMP_TA_SUM S SET S.SHIFT = CASE WHEN S.FIRST_T >= v_d + INTERVAL 14 HOUR THEN 'N' ELSE 'D' END;
+    UPDATE TMP_TA_SUM S SET
+        S.WS = v_d + INTERVAL (CASE WHEN S.SHIFT = 'N' THEN 20 ELSE 8 END) HOUR,
+        S.WE = v_d + INTERVAL (CASE WHEN S.SHIFT = 'N' THEN 29 ELSE 17 END) HOUR;
+    UPDATE TMP_TA_SUM S SET
+        S.STATUS_CODE = CASE WHEN v_hol IS NOT NULL THEN ''
+                             WHEN S.FIRST_T > S.WS THEN '5'
+                             WHEN S.SCANS = 1 THEN '6'
+                             ELSE '' END,
+        S.OFF_HOUR = CASE WHEN v_hol IS NOT NULL THEN 0
+                          WHEN S.FIRST_T > S.WS OR S.SCANS = 1 THEN 1
+                          ELSE 0 END;
+    -- OT after the shift end (workday: x1.5 -> OT1; holiday: x3 -> OT3)
+    UPDATE TMP_TA_SUM S SET
+        S.OT1 = CASE WHEN v_hol IS NULL AND S.SCANS > 1 AND S.LAST_T > S.WE
+                     THEN FLOOR(TIMESTAMPDIFF(MINUTE, S.WE, S.LAST_T) / 30) / 2 ELSE 0 END,
+        S.OT3 = CASE WHEN v_hol IS NOT NULL AND S.SCANS > 1 AND S.LAST_T > S.WE
+                     THEN FLOOR(TIMESTAMPDIFF(MINUTE, S.WE, S.LAST_T) / 30) / 2 ELSE 0 END;
+    -- holiday work inside the shift (x2 -> OT2)
+    UPDATE TMP_TA_SUM S SET
+        S.OT2 = LEAST(8, GREATEST(0, FLOOR(
+            (TIMESTAMPDIFF(MINUTE, GREATEST(S.FIRST_T, S.WS), LEAST(S.LAST_T, S.WE))
+             - CASE WHEN TIMESTAMPDIFF(MINUTE, GREATEST(S.FIRST_T, S.WS), LEAST(S.LAST_T, S.WE)) > 300
+                    THEN 60 ELSE 0 END) / 30) / 2))
+    WHERE v_hol IS NOT NULL AND S.SCANS > 1;
+
+    DELETE FROM CS_ATTENDANCE WHERE CS_ATTENDANCE.BRANCH = v_branch AND CS_ATTENDANCE.SCAN_DATE = v_d;
+
+    INSERT INTO CS_ATTENDANCE (BRANCH, PCODE, PNAME, SCAN_DATE,
+        SCAN_TIME1, SCAN_IO1, SCAN_TIME2, SCAN_IO2, SCAN_TIME3, SCAN_IO3,
+        SCAN_TIME4, SCAN_IO4, SCAN_TIME5, SCAN_IO5, SCAN_TIME6, SCAN_IO6,
+        NEXT_DAY_TIME, SCANS, SHIFT, OT1_HOUR, OT2_HOUR, OT3_HOUR, OT_PLUS, OFF_HOUR,
+        STATUS_CODE, HOLIDAY_FLAG, REMARK, USER_ID, UPDATE_TIME)
+    SELECT v_branch, M.PCODE, M.PNAME, v_d,
+        S.T1, CASE WHEN S.T1 IS NOT NULL THEN 'I' END,
+        S.T2, CASE WHEN S.T2 IS NOT NULL THEN 'O' END,
+        S.T3, CASE WHEN S.T3 IS NOT NULL THEN 'I' END,
+        S.T4, CASE WHEN S.T4 IS NOT NULL THEN 'O' END,
+        S.T5, CASE WHEN S.T5 IS NOT NULL THEN 'I' END,
+        S.T6, CASE WHEN S.T6 IS NOT NULL THEN 'O' END,
+        CASE WHEN S.LAST_T >= v_d + INTERVAL 1 DAY THEN DATE_FORMAT(S.LAST_T, '%H:%i:%s') END,
+        IFNULL(S.SCANS, 0), IFNULL(S.SHIFT, 'D'),
+        IFNULL(S.OT1, 0), IFNULL(S.OT2, 0), IFNULL(S.OT3, 0), 0,
+        CASE WHEN S.PCODE IS NOT NULL THEN S.OFF_HOUR WHEN v_hol IS NOT NULL THEN 0 ELSE 8 END,
+        CASE WHEN S.PCODE IS NOT NULL THEN S.STATUS_CODE WHEN v_hol IS NOT NULL THEN '' ELSE '3' END,
+        v_hol, NULL, v_user, NOW()
+    FROM TMP_TA_EMP M
+    LEFT JOIN TMP_TA_SUM S ON S.PCODE = M.PCODE;
+
+    DROP TEMPORARY TABLE IF EXISTS TMP_TA_EMP;
+    DROP TEMPORARY TABLE IF EXISTS TMP_TA_EV;
+    DROP TEMPORARY TABLE IF EXISTS TMP_TA_SUM;
+
+    -- the daily leave/OT rows follow the new attendance rows
+    OPEN cur;
+    read_loop: LOOP
+        FETCH cur INTO v_pcode;
+        IF v_done = 1 THEN
+            LEAVE read_loop;
+        END IF;
+        CALL CS_DAILY_DAYOFF_PCODE(v_branch, DATE_FORMAT(v_d, '%Y-%m-%d'), v_pcode, v_user);
+    END LOOP;
+    CLOSE cur;
+
+    SELECT A.BRANCH, A.PCODE, A.PNAME, DATE_FORMAT(A.SCAN_DATE, '%d/%m/%Y') SCAN_DATE,
+        DATE_FORMAT(A.SCAN_TIME1, '%H:%i:%s') SCAN_TIME1, A.SCAN_IO1,
+        DATE_FORMAT(A.SCAN_TIME2, '%H:%i:%s') SCAN_TIME2, A.SCAN_IO2,
+        DATE_FORMAT(A.SCAN_TIME3, '%H:%i:%s') SCAN_TIME3, A.SCAN_IO3,
+        DATE_FORMAT(A.SCAN_TIME4, '%H:%i:%s') SCAN_TIME4, A.SCAN_IO4,
+        DATE_FORMAT(A.SCAN_TIME5, '%H:%i:%s') SCAN_TIME5, A.SCAN_IO5,
+        DATE_FORMAT(A.SCAN_TIME6, '%H:%i:%s') SCAN_TIME6, A.SCAN_IO6, A.NEXT_DAY_TIME,
+        A.SCANS, A.SHIFT, A.OT1_HOUR, A.OT2_HOUR, A.OT3_HOUR, A.OT_PLUS, A.OFF_HOUR, A.STATUS_CODE,
+        A.HOLIDAY_FLAG, A.REMARK, A.USER_ID, A.UPDATE_TIME,
+        A.OT1_HOUR + A.OT2_HOUR + A.OT3_HOUR OT
+    FROM CS_ATTENDANCE A LEFT JOIN CS_EMPLOYEE E ON A.PCODE = E.PCODE
+    WHERE (A.BRANCH = v_branch OR E.EMPLOYEE_BRANCH = v_branch)
+      AND A.SCAN_DATE = v_d
+    ORDER BY A.PCODE;
+END$$
+
+-- BCR03_EDIT / TA01 row save: re-derives the CS_DAILY_DAYOFF row of PCODE and PROCESS_DATE
+-- from its CS_ATTENDANCE row (the one of BRANCH, else of any branch). STATUS_CODE 1-11 ->
+-- VACATION_TYPE1 with OFF_HOUR -> VACATION_HOUR1 (8 for day-off codes, 1 for 5/6 when OFF_HOUR
+-- is empty); OT1/2/3_HOUR -> OT1/2/3 (x1.5, x2, x3), OT_PLUS; HOLIDAY_FLAG; SECOND_FLAG '*'
+-- for the night shift; REMARK -> REM; NUMBER/GCODE/levels from CS_EMPLOYEE. The row is
+-- deleted when there is neither a leave status nor OT. No attendance row: nothing changes.
+DROP PROCEDURE IF EXISTS CS_DAILY_DAYOFF_PCODE$$
+CREATE PROCEDURE CS_DAILY_DAYOFF_PCODE(IN BRANCH VARCHAR(255), IN PROCESS_DATE VARCHAR(255),
+    IN PCODE VARCHAR(255), IN USER_ID VARCHAR(255))
+proc: BEGIN
+    DECLARE v_d DATETIME DEFAULT CAST(CAST(NULLIF(TRIM(PROCESS_DATE), '') AS DATE) AS DATETIME);
+    DECLARE v_branch VARCHAR(10) DEFAULT TRIM(BRANCH);
+    DECLARE v_pcode VARCHAR(20) DEFAULT TRIM(PCODE);
+    DECLARE v_user VARCHAR(255) DEFAULT USER_ID;
+    DECLARE v_status VARCHAR(2);
+    DECLARE v_off DECIMAL(6,2);
+    DECLARE v_ot1 DECIMAL(6,2);
+    DECLARE v_ot2 DECIMAL(6,2);
+    DECLARE v_ot3 DECIMAL(6,2);
+    DECLARE v_plus DECIMAL(6,2);
+    DECLARE v_hol CHAR(1);
+    DECLARE v_shift VARCHAR(10);
+    DECLARE v_remark VARCHAR(255);
+    DECLARE v_type VARCHAR(2);
+    DECLARE v_hour DECIMAL(6,2);
+
+    IF v_d IS NULL OR NULLIF(v_pcode, '') IS NULL THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'CS_DAILY_DAYOFF_PCODE: PROCESS_DATE and PCODE are required';
+    END IF;
+
+    IF NOT EXISTS (SELECT 1 FROM CS_ATTENDANCE A WHERE A.PCODE = v_pcode AND A.SCAN_DATE = v_d) THEN
+        LEAVE proc;
+    END IF;
+
+    SELECT TRIM(A.STATUS_CODE), A.OFF_HOUR, IFNULL(A.OT1_HOUR, 0), IFNULL(A.OT2_HOUR, 0),
+           IFNULL(A.OT3_HOUR, 0), IFNULL(A.OT_PLUS, 0), A.HOLIDAY_FLAG, A.SHIFT, A.REMARK
+      INTO v_status, v_off, v_ot1, v_ot2, v_ot3, v_plus, v_hol, v_shift, v_remark
+    FROM CS_ATTENDANCE A
+    WHERE A.PCODE = v_pcode AND A.SCAN_DATE = v_d
+    ORDER BY CASE WHEN A.BRANCH = v_branch THEN 0 ELSE 1 END
+    LIMIT 1;
+
+    IF v_status IN ('1','2','3','4','5','6','7','8','9','10','11') THEN
+        SET v_type = v_status;
+        SET v_hour = CASE WHEN IFNULL(v_off, 0) <> 0 THEN v_off
+                          WHEN v_status IN ('5','6') THEN 1 ELSE 8 END;
+    END IF;
+
+    DELETE FROM CS_DAILY_DAYOFF WHERE CS_DAILY_DAYOFF.PCODE = v_pcode AND CS_DAILY_DAYOFF.VACATION_DATE = v_d;
+
+    IF v_type IS NULL AND v_ot1 + v_ot2 + v_ot3 + v_plus = 0 THEN
+        LEAVE proc;
+    END IF;
+
+    INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_MONTH, VACATION_YEAR, NUMBER, GCODE,
+        VACATION_TYPE1, VACATION_HOUR1, VACATION_TYPE2, VACATION_HOUR2, VACATION_TYPE3, VACATION_HOUR3,
+        OT0, OT1, OT2, OT3, OT_SEC, MARK_TYPE, HOLIDAY_FLAG, SECOND_FLAG, OT_PLUS,
+        SUB_GCODE, SEC_GCODE, DEP_GCODE, REM, USER_ID, UPDATE_TIME)
+    SELECT v_pcode, v_d, MONTH(v_d), YEAR(v_d), E.NUMBER, E.GCODE,
+        v_type, v_hour, NULL, NULL, NULL, NULL,
+        0, v_ot1, v_ot2, v_ot3, NULL, NULL, v_hol,
+        CASE WHEN v_shift = 'N' THEN '*' END, v_plus,
+        LEFT(E.GCODE, 3), LEFT(E.GCODE, 2), LEFT(E.GCODE, 1), v_remark, v_user, NOW()
+    FROM (SELECT 1 ONE) Z LEFT JOIN CS_EMPLOYEE E ON E.PCODE = v_pcode;
+END$$
+
+-- TA05 export: the CS_DAILY_DAYOFF rows of BDATE..EDATE of the employees of BRANCH
+-- (CS_EMPLOYEE.EMPLOYEE_BRANCH; every row when BRANCH is empty), the 27 columns of TA05's grid,
+-- VACATION_DATE as datetime.
+DROP PROCEDURE IF EXISTS CS_DAILY_DAYOFF_EXPORT$$
+CREATE PROCEDURE CS_DAILY_DAYOFF_EXPORT(IN BDATE VARCHAR(255), IN EDATE VARCHAR(255), IN BRANCH VARCHAR(255))
+BEGIN
+    DECLARE v_b DATETIME DEFAULT CAST(CAST(NULLIF(TRIM(BDATE), '') AS DATE) AS DATETIME);
+    DECLARE v_e DATETIME DEFAULT CAST(CAST(NULLIF(TRIM(EDATE), '') AS DATE) AS DATETIME);
+    DECLARE v_branch VARCHAR(10) DEFAULT NULLIF(TRIM(BRANCH), '');
+
+    IF v_b IS NULL OR v_e IS NULL THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'CS_DAILY_DAYOFF_EXPORT: BDATE and EDATE are required';
+    END IF;
+
+    SELECT D.PCODE, D.VACATION_DATE, D.VACATION_MONTH, D.VACATION_YEAR, D.NUMBER, D.GCODE,
+        D.VACATION_TYPE1, D.VACATION_HOUR1, D.VACATION_TYPE2, D.VACATION_HOUR2,
+        D.VACATION_TYPE3, D.VACATION_HOUR3, D.OT0, D.OT1, D.OT2, D.OT3, D.OT_SEC, D.MARK_TYPE,
+        D.HOLIDAY_FLAG, D.SECOND_FLAG, D.OT_PLUS, D.SUB_GCODE, D.SEC_GCODE, D.DEP_GCODE, D.REM,
+        D.USER_ID, D.UPDATE_TIME
+    FROM CS_DAILY_DAYOFF D
+    LEFT JOIN CS_EMPLOYEE E ON E.PCODE = D.PCODE
+    WHERE D.VACATION_DATE >= v_b AND D.VACATION_DATE < v_e + INTERVAL 1 DAY
+      AND (v_branch IS NULL OR E.EMPLOYEE_BRANCH = v_branch)
+    ORDER BY D.PCODE, D.VACATION_DATE;
+END$$
+
+DELIMITER ;

@@ -1,0 +1,22 @@
+#!/usr/bin/env bash
+# The test command: builds everything, starts MariaDB, the SQL Server stand-in and the FTP server in a
+# fresh run folder, runs the tests with xunit's console runner under Mono and Xvfb, and stops the services.
+set -eu
+top=$(cd "$(dirname "$0")/.." && pwd)
+cd "$top"
+bash scripts/build.sh
+export BRIMELIA_RUN=$(mktemp -d /tmp/brimelia-test.XXXX)
+trap 'bash "$top/scripts/services.sh" stop; rm -rf "$BRIMELIA_RUN"' EXIT
+bash scripts/services.sh start
+runner=$(ls -d ~/.nuget/packages/xunit.runner.console/*/tools/net48 | tail -n 1)
+set +e
+MONO_IOMAP=all xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/net48/BrimeLia.Tests.dll \
+  -noappdomain -parallel none -xml "$BRIMELIA_RUN/results.xml" "$@"
+rc=$?
+set -e
+python3 - "$BRIMELIA_RUN/results.xml" <<'PY' || true
+import sys, xml.etree.ElementTree as ET
+a = ET.parse(sys.argv[1]).getroot().find('assembly')
+print(f"{int(a.get('passed'))} passed, {int(a.get('failed'))} failed, {int(a.get('skipped'))} skipped")
+PY
+exit $rc

@@ -1,0 +1,18 @@
+''' <summary>
+''' Typed wrapper for the PER29 report. It names the layout only; no section or parameter
+''' properties, because no code reads them.
+''' </summary>
+Public Class PER29_Report
+   Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+   ''' <summary>
+   ''' Must match the embedded resource name. The setter discards any value.
+   ''' </summary>
+   Public Overrides Property ResourceName() As String
+      Get
+         Return "PER29_Report.rpt"
+      End Get
+      Set(ByVal value As String)
+         ' do nothing
+      End Set
+   End Property
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds no logic; its designer part sets only the window title.
+''' </summary>
+Public Class PRP06
+
+End Class

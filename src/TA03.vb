@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds no logic; its designer part sets only the window title.
+''' </summary>
+Public Class TA03
+
+End Class

@@ -1,0 +1,151 @@
+' Stands in for Microsoft SQL Server: rewrites the T-SQL forms of the program's inline SQL into MariaDB SQL
+' (run with sql_mode MSSQL, which already takes [bracketed] names; column names that MariaDB reserves, such as
+' DAY_HOUR, get brackets). Parameters keep their @names and are bound
+' by name; text inside string literals is left alone.
+Public Module TSql
+
+    Private Const Opt As RegexOptions = RegexOptions.IgnoreCase Or RegexOptions.Singleline
+
+    Public Function Translate(sql As String) As String
+        Dim literals As New List(Of String)
+        sql = Regex.Replace(sql, "'(?:[^']|'')*'", Function(m)
+                                                       literals.Add(m.Value)
+                                                       Return ChrW(1) & (literals.Count - 1) & ChrW(2)
+                                                   End Function)
+        sql = Regex.Replace(sql, "\bSET\s+(FMTONLY|NO_BROWSETABLE)\s+(ON|OFF)\s*;?", " ", Opt)
+        sql = Regex.Replace(sql, "\bgetdate\s*\(\s*\)", "NOW()", Opt)
+        sql = Regex.Replace(sql, "\bdelete\s+(?!from\b)([\w\[\].]+)\s+where\b", "delete from $1 where", Opt)
+        sql = Regex.Replace(sql, "(?<![\w\[`])(DAY_HOUR|DAY_MINUTE|DAY_SECOND|HOUR_MINUTE|HOUR_SECOND|MINUTE_SECOND)\b(?![\]`])", "[$1]", Opt)
+        sql = Converts(sql)
+        sql = OuterJoin(sql)
+        sql = ExecCall(sql)
+        Return Regex.Replace(sql, ChrW(1) & "(\d+)" & ChrW(2), Function(m) literals(CInt(m.Groups(1).Value)))
+    End Function
+
+    ' String parameter values in en-US DateTime text ('3/21/2024 12:00:00 AM') become 'yyyy-MM-dd HH:mm:ss'.
+    Public Function FixValue(v As Object) As Object
+        Dim s = TryCast(v, String), d As DateTime
+        If s IsNot Nothing AndAlso s.Length <= 22 AndAlso
+           DateTime.TryParseExact(s.Trim(), "M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
+            Return d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
+        End If
+        Return v
+    End Function
+
+    ' CONVERT(type, x[, style]) with a T-SQL type first; x may hold nested parentheses and CONVERTs.
+    Private Function Converts(sql As String) As String
+        Dim re As New Regex("\bconvert\s*\(", Opt)
+        Dim m = re.Match(sql)
+        While m.Success
+            Dim i = m.Index + m.Length, depth = 1, argStart = i
+            Dim args As New List(Of String)
+            While i < sql.Length AndAlso depth > 0
+                Select Case sql(i)
+                    Case "("c
+                        depth += 1
+                    Case ")"c
+                        depth -= 1
+                        If depth = 0 Then args.Add(sql.Substring(argStart, i - argStart))
+                    Case ","c
+                        If depth = 1 Then args.Add(sql.Substring(argStart, i - argStart)) : argStart = i + 1
+                End Select
+                i += 1
+            End While
+            Dim rep = If(depth = 0, ConvertTo(args), Nothing)
+            If rep Is Nothing Then
+                m = re.Match(sql, m.Index + m.Length)
+            Else
+                sql = sql.Substring(0, m.Index) & rep & sql.Substring(i)
+                m = re.Match(sql, m.Index + rep.Length)
+            End If
+        End While
+        Return sql
+    End Function
+
+    Private Function ConvertTo(args As List(Of String)) As String
+        If args.Count < 2 Then Return Nothing
+        Dim t = Regex.Match(args(0).Trim(), "^(n?varchar|n?char|datetime|smalldatetime|date|int|bigint|smallint|tinyint|bit|decimal|numeric|money|float|real)\s*(?:\(\s*(\w+)\s*(?:,\s*(\d+)\s*)?\))?$", Opt)
+        If Not t.Success Then Return Nothing
+        Dim x = Converts(args(1).Trim()), style = If(args.Count > 2, args(2).Trim(), "")
+        Dim type = t.Groups(1).Value.ToLowerInvariant(), n = t.Groups(2).Value
+        Select Case type
+            Case "varchar", "nvarchar", "char", "nchar"
+                Dim fmt As String = Nothing
+                Select Case style
+                    Case "103" : fmt = "%d/%m/%Y"
+                    Case "114", "108" : fmt = "%H:%i:%s"
+                    Case "20", "120" : fmt = "%Y-%m-%d %H:%i:%s"
+                    Case "23" : fmt = "%Y-%m-%d"
+                    Case "112" : fmt = "%Y%m%d"
+                End Select
+                Dim e = If(fmt Is Nothing, "CAST(" & x & " AS CHAR)", "DATE_FORMAT(" & x & ",'" & fmt & "')")
+                Return If(n = "" OrElse n.ToLowerInvariant() = "max", e, "LEFT(" & e & "," & n & ")")
+            Case "datetime", "smalldatetime" : Return "CAST(" & x & " AS DATETIME)"
+            Case "date" : Return "CAST(" & x & " AS DATE)"
+            Case "decimal", "numeric", "money"
+                Dim p = If(n = "", If(type = "money", "19", "18"), n), s = If(t.Groups(3).Value = "", If(type = "money", "4", "0"), t.Groups(3).Value)
+                Return "CAST(" & x & " AS DECIMAL(" & p & "," & s & "))"
+            Case "float", "real" : Return "CAST(" & x & " AS DOUBLE)"
+            Case Else : Return "CAST(" & x & " AS SIGNED)"
+        End Select
+    End Function
+
+    ' from A X, B Y where X.c *= Y.c and ... -> from A X LEFT JOIN B Y ON X.c = Y.c AND <conditions on Y only> where <the rest>
+    Private Function OuterJoin(sql As String) As String
+        Dim m = Regex.Match(sql, "\bfrom\s+([\w\[\].]+)\s+(\w+)\s*,\s*([\w\[\].]+)\s+(\w+)\s+where\s+(.*)$", Opt)
+        If Not m.Success OrElse Not m.Groups(5).Value.Contains("*=") Then Return sql
+        Dim where = m.Groups(5).Value, tail = ""
+        Dim tm = Regex.Match(where, "\b(order|group)\s+by\b.*$", Opt)
+        If tm.Success Then
+            tail = " " & tm.Value
+            where = where.Substring(0, tm.Index)
+        End If
+        Dim conds = SplitAnd(where)
+        Dim j = conds.FindIndex(Function(c) c.Contains("*="))
+        Dim jm = Regex.Match(conds(j), "^(\w+)\.(\w+)\s*\*=\s*(\w+)\.(\w+)$")
+        If Not jm.Success Then Return sql
+        Dim outerAlias = jm.Groups(1).Value, innerAlias = jm.Groups(3).Value
+        Dim first = m.Groups(2).Value.Equals(outerAlias, StringComparison.OrdinalIgnoreCase)
+        Dim outerTable = If(first, m.Groups(1).Value & " " & m.Groups(2).Value, m.Groups(3).Value & " " & m.Groups(4).Value)
+        Dim innerTable = If(first, m.Groups(3).Value & " " & m.Groups(4).Value, m.Groups(1).Value & " " & m.Groups(2).Value)
+        If Not (first OrElse m.Groups(4).Value.Equals(outerAlias, StringComparison.OrdinalIgnoreCase)) Then Return sql
+        Dim onConds As New List(Of String) From {conds(j).Replace("*=", "=")}
+        Dim rest As New List(Of String)
+        For k = 0 To conds.Count - 1
+            If k = j Then Continue For
+            Dim refs = Regex.Matches(conds(k), "\b([A-Za-z_]\w*)\s*\.").Cast(Of Match)().Select(Function(r) r.Groups(1).Value).ToList()
+            If refs.Count > 0 AndAlso refs.All(Function(r) r.Equals(innerAlias, StringComparison.OrdinalIgnoreCase)) Then
+                onConds.Add(conds(k))
+            Else
+                rest.Add(conds(k))
+            End If
+        Next
+        Return sql.Substring(0, m.Index) & "from " & outerTable & " LEFT JOIN " & innerTable & " ON " & String.Join(" AND ", onConds) &
+               If(rest.Count > 0, " where " & String.Join(" and ", rest), "") & tail
+    End Function
+
+    ' The conditions joined by top-level AND.
+    Private Function SplitAnd(s As String) As List(Of String)
+        Dim parts As New List(Of String), last = 0
+        For Each a As Match In Regex.Matches(s, "\band\b", Opt)
+            Dim before = s.Substring(0, a.Index)
+            If before.Count(Function(c) c = "("c) = before.Count(Function(c) c = ")"c) Then
+                parts.Add(s.Substring(last, a.Index - last).Trim())
+                last = a.Index + a.Length
+            End If
+        Next
+        parts.Add(s.Substring(last).Trim())
+        Return parts
+    End Function
+
+    ' exec SERVER.DB.DBO.PROC @a, @b, @c (linked server, positional) -> CALL DB.PROC(@a, @b, @c)
+    Private Function ExecCall(sql As String) As String
+        Dim m = Regex.Match(sql, "^\s*exec(?:ute)?\s+([\w\[\].]+)\s*(.*?)\s*;?\s*$", Opt)
+        If Not m.Success Then Return sql
+        Dim parts = m.Groups(1).Value.Replace("[", "").Replace("]", "").Split("."c)
+        Dim name = parts(parts.Length - 1)
+        If parts.Length >= 3 Then name = parts(parts.Length - 3) & "." & name
+        Return "CALL " & name & "(" & m.Groups(2).Value & ")"
+    End Function
+
+End Module

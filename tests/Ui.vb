@@ -1,0 +1,94 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms on one UI thread for the tests, and answers the message boxes and
+''' dialogs they show, keeping the text of each message box so a test can read what the program said.
+''' </summary>
+Public Module Ui
+    Private host As Control
+    Private ReadOnly ready As New ManualResetEvent(False)
+    Private ReadOnly handlers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+
+    ''' <summary>Texts of the message boxes shown, in order.</summary>
+    Public ReadOnly Said As New List(Of String)
+    ''' <summary>The answer to the next message box; Nothing answers Yes or OK.</summary>
+    Public Answer As DialogResult? = Nothing
+
+    Private Sub Start()
+        If host IsNot Nothing Then Return
+        Dim t As New Thread(
+            Sub()
+                host = New Control()
+                host.CreateControl()
+                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                AddHandler timer.Tick, AddressOf Answer_Tick
+                timer.Start()
+                ready.Set()
+                Application.Run()
+            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    Private Sub Answer_Tick(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim fields = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                Said.Add(CStr(fields.First(Function(x) x.Name = "msgbox_text").GetValue(f)))
+                Dim buttons = fields.FirstOrDefault(Function(x) x.FieldType Is GetType(MessageBoxButtons))
+                Dim yesNo = buttons IsNot Nothing AndAlso
+                    CType(buttons.GetValue(f), MessageBoxButtons) >= MessageBoxButtons.YesNoCancel
+                f.DialogResult = If(Answer, If(yesNo, DialogResult.Yes, DialogResult.OK))
+                Answer = Nothing
+                Return
+            End If
+            Dim i = handlers.FindIndex(Function(h) h.Key.IsInstanceOfType(f))
+            If i >= 0 Then
+                Dim handler = handlers(i).Value
+                handlers.RemoveAt(i)
+                handler(f)
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and waits for it; message boxes are answered meanwhile.</summary>
+    Public Sub Run(action As Action)
+        Start()
+        Dim failure As Exception = Nothing
+        host.Invoke(New MethodInvoker(
+            Sub()
+                Try
+                    action()
+                Catch ex As Exception
+                    failure = ex
+                End Try
+            End Sub))
+        If failure IsNot Nothing Then Throw New TargetInvocationException(failure.Message, failure)
+    End Sub
+
+    Public Function Run(Of T)(f As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = f())
+        Return result
+    End Function
+
+    ''' <summary>The next form of type T that shows (a modal dialog too) is handed to the action.</summary>
+    Public Sub WhenShown(Of T As Form)(action As Action(Of T))
+        Run(Sub() handlers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(CType(f, T)))))
+    End Sub
+
+    ''' <summary>The open form of type T that was shown last, or Nothing.</summary>
+    Public Function Find(Of T As Form)() As T
+        Return Run(Function() Application.OpenForms.OfType(Of T)().LastOrDefault())
+    End Function
+
+    ''' <summary>The last message box text, cleared for the next step.</summary>
+    Public Function LastSaid() As String
+        Return Run(Function() If(Said.Count = 0, Nothing, Said(Said.Count - 1)))
+    End Function
+End Module
