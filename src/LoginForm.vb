@@ -9,6 +9,13 @@ Imports System.Data.SqlClient
 Public Class LoginForm
 
     Private Sub LoginForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The editor's settings have no password character, so the text box inside the password
+        ' editor masks what is typed.
+        For Each c As Control In Me.TbxPassword.Controls
+            If TypeOf c Is TextBox Then
+                CType(c, TextBox).UseSystemPasswordChar = True
+            End If
+        Next
         Me.TbxPassword.Text = ""
         Me.TbxUserName.Focus()
     End Sub
@@ -26,6 +33,10 @@ Public Class LoginForm
         Return csb.ConnectionString
     End Function
 
+    ''' <summary>
+    ''' OK (also Enter): an empty user name or a login the server refuses shows a message and keeps
+    ''' the dialog open; a connection that opens fills Configuration and returns OK.
+    ''' </summary>
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
         If Me.TbxUserName.Text.Trim = "" Then
             MsgBox("กรุณากรอกชื่อผู้ใช้ ก่อนเข้าสู่ระบบ")
@@ -65,25 +76,10 @@ Public Class LoginForm
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
+    ''' <summary>
+    ''' Cancel (also Escape and closing the window) returns Cancel; MainMenu then ends the program.
+    ''' </summary>
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
-    End Sub
-
-    ''' <summary>
-    ''' Enter in the password box logs in; Enter in the user name box moves to the password.
-    ''' </summary>
-    Private Sub LoginForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            e.Handled = True
-            e.SuppressKeyPress = True
-            If Me.TbxUserName.ContainsFocus Then
-                Me.TbxPassword.Focus()
-            Else
-                BtnOK_Click(Me.BtnOK, EventArgs.Empty)
-            End If
-        ElseIf e.KeyCode = Keys.Escape Then
-            e.Handled = True
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
-        End If
     End Sub
 End Class

@@ -50,7 +50,8 @@ Public Module Ui
             If i >= 0 Then
                 Dim handler = handlers(i).Value
                 handlers.RemoveAt(i)
-                handler(f)
+                ' The action runs after this tick, so it may show message boxes of its own.
+                f.BeginInvoke(New MethodInvoker(Sub() handler(f)))
                 Return
             End If
         Next
