@@ -8,13 +8,13 @@ INSERT INTO CS_BRANCH (BRANCH_CODE, BRANCH_NAME_ENG, WH_BRANCH, USE_FLAG, USER_I
     ('1', 'BRANCH 1', '1', NULL, 'SYSTEM', NOW()),
     ('2', 'BRANCH 2', '2', NULL, 'SYSTEM', NOW());
 
--- One row per day, 2000-01-01 .. 2035-12-31. Sundays are the weekly holiday (HOLIDAY_FLAG '*');
+-- One row per day, 2000-01-01 .. 2099-12-31. Sundays are the weekly holiday (HOLIDAY_FLAG '*');
 -- HOLIDAY_PROC001 adds the public holidays of CS_HOLIDAY when they are saved.
-SET SESSION max_recursive_iterations = 20000;
+SET SESSION max_recursive_iterations = 40000;
 INSERT INTO CS_CALENDAR (CDATE, HOLIDAY_FLAG)
 WITH RECURSIVE D (CDATE) AS (
     SELECT CAST('2000-01-01' AS datetime)
     UNION ALL
-    SELECT CDATE + INTERVAL 1 DAY FROM D WHERE CDATE < '2035-12-31'
+    SELECT CDATE + INTERVAL 1 DAY FROM D WHERE CDATE < '2099-12-31'
 )
 SELECT CDATE, CASE WHEN DAYOFWEEK(CDATE) = 1 THEN '*' END FROM D;

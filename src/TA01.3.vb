@@ -89,9 +89,10 @@ Partial Public Class TA01
                 BTbxExcelFile.Text = OpenFileDialog1.FileName
 
                 LoadCSV(BTbxExcelFile.Text.Trim, DataTable1)
+                ' On a failed read LoadCSV leaves DataTable1 as it was (it already has these columns).
+                If DataTable1.Columns.Contains("UPDATE_USER") Then Exit Sub
 
-                ' The columns are added after the file is read. On a failed read LoadCSV leaves
-                ' DataTable1 as it was, so these adds run against that earlier table.
+                ' The columns are added after the file is read.
                 DataTable1.Columns.Add("BRANCH")
                 DataTable1.Columns.Add("UPDATE_USER")
                 DataTable1.Columns.Add("UPDATE_TIME", Type.GetType("System.DateTime"))

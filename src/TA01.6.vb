@@ -12,6 +12,7 @@ Partial Public Class TA01
             If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 BTbxExcelFile2.Text = OpenFileDialog1.FileName
                 LoadCSV2(BTbxExcelFile2.Text.Trim, DataTable1)
+                If DataTable1.Columns.Contains("UPDATE_USER") Then Exit Sub ' the read failed
                 DataTable1.Columns.Add("BRANCH")
                 DataTable1.Columns.Add("UPDATE_USER")
                 DataTable1.Columns.Add("UPDATE_TIME", System.Type.GetType("System.DateTime"))

@@ -248,6 +248,7 @@ Partial Class TA01
         Me.CboBranch.Name = "CboBranch"
         Me.CboBranch.Size = New System.Drawing.Size(60, 20)
         Me.CboBranch.TabIndex = 0
+        Me.CboBranch.Properties.Items.AddRange(New Object() {"0", "1", "2"})
         '
         'TbxDATE
         '

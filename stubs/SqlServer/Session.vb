@@ -184,7 +184,7 @@ Public Class Session
         If procName = "#10" OrElse procName.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
             sql = TSql.Translate(CStr(pars(0).Value))
             For Each p In pars.Skip(2)
-                args.Add(New MySqlParameter("@" & p.Key.TrimStart("@"c), TSql.FixValue(p.Value)))
+                args.Add(New MySqlParameter("@" & p.Key.TrimStart("@"c), TSql.FixValue(p.Value, AddressOf IsDateColumn, p.Key.TrimStart("@"c))))
             Next
         Else
             Try
@@ -203,6 +203,15 @@ Public Class Session
             tds.Done(&HFE, 2, &HE0, 0)
         End If
     End Sub
+
+    ' Whether a column of that name in the current database is a date/datetime (the program names its parameters
+    ' after the columns they set).
+    Private Function IsDateColumn(name As String) As Boolean
+        Using cmd As New MySqlCommand("SELECT COUNT(*) FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND COLUMN_NAME = @n AND DATA_TYPE IN ('datetime', 'date', 'timestamp')", db)
+            cmd.Parameters.AddWithValue("@n", name)
+            Return Convert.ToInt64(cmd.ExecuteScalar()) > 0
+        End Using
+    End Function
 
     ' CALL db.proc(...) with the RPC parameters matched by name to the procedure's own parameters; missing ones are NULL.
     Private Function ProcedureCall(procName As String, pars As List(Of KeyValuePair(Of String, Object)), args As List(Of MySqlParameter)) As String

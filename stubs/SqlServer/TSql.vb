@@ -22,12 +22,17 @@ Public Module TSql
         Return Regex.Replace(sql, ChrW(1) & "(\d+)" & ChrW(2), Function(m) literals(CInt(m.Groups(1).Value)))
     End Function
 
-    ' String parameter values in en-US DateTime text ('3/21/2024 12:00:00 AM') become 'yyyy-MM-dd HH:mm:ss'.
-    Public Function FixValue(v As Object) As Object
+    ' String parameter values in en-US DateTime text ('3/21/2024 12:00:00 AM') become 'yyyy-MM-dd HH:mm:ss'. A bare
+    ' time ('08:00:00') for a date column (isDateColumn(name)) becomes '1900-01-01 08:00:00', as SQL Server converts it.
+    Public Function FixValue(v As Object, Optional isDateColumn As Func(Of String, Boolean) = Nothing, Optional name As String = Nothing) As Object
         Dim s = TryCast(v, String), d As DateTime
         If s IsNot Nothing AndAlso s.Length <= 22 AndAlso
            DateTime.TryParseExact(s.Trim(), "M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
             Return d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
+        End If
+        If s IsNot Nothing AndAlso isDateColumn IsNot Nothing AndAlso Regex.IsMatch(s.Trim(), "^\d{1,2}:\d{2}(:\d{2}(\.\d{1,3})?)?$") AndAlso
+           isDateColumn(name) Then
+            Return "1900-01-01 " & s.Trim()
         End If
         Return v
     End Function
