@@ -43,6 +43,18 @@ Namespace DevExpress.XtraEditors
                 Return _appearance
             End Get
         End Property
+
+        ''' <summary>
+        ''' Mono's Button draws no text whose line is taller than its text area (Thai text in a 23-pixel
+        ''' button), so such text is drawn here, unclipped.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If TextRenderer.MeasureText(e.Graphics, Text, Font).Height > ClientSize.Height - 8 Then
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                    TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoClipping)
+            End If
+        End Sub
     End Class
 
     ''' <summary>A WinForms Panel with a border.</summary>
