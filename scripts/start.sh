@@ -7,6 +7,6 @@ top=$(cd "$(dirname "$0")/.." && pwd)
 cd "$top"
 dotnet build -nologo -v q stubs/SqlServer/SqlServer.vbproj
 dotnet build -nologo -v q src/BrimeLia.vbproj
-pgrep -f "SqlServer.exe 14330" >/dev/null || bash scripts/services.sh start
+(echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null || bash scripts/services.sh start
 cd src/bin/Debug/net48
 MONO_IOMAP=all exec mono BrimeLia.exe

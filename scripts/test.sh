@@ -17,6 +17,6 @@ set -e
 python3 - "$BRIMELIA_RUN/results.xml" <<'PY' || true
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find('assembly')
-print(f"{int(a.get('passed'))} passed, {int(a.get('failed'))} failed, {int(a.get('skipped'))} skipped")
+print(f"{int(a.get('passed') or 0)} passed, {int(a.get('failed') or 0)} failed, {int(a.get('skipped') or 0)} skipped")
 PY
 exit $rc
