@@ -69,10 +69,10 @@ Partial Public Class TA05
     End Sub
 
     ''' <summary>
-    ''' Any edit to the end date is replaced by the date derived from the month and year, so that
-    ''' field always follows them.
+    ''' A change of the year, or any edit to the end date, gives the dates derived from the month and
+    ''' year again, so the period always follows them.
     ''' </summary>
-    Private Sub TbxExEDATE_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxExEDATE.EditValueChanged
+    Private Sub TbxExEDATE_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxExEDATE.EditValueChanged, TbxExYear.EditValueChanged
         GenProcessDate(Val(TbxExMonth.Text), Val(TbxExYear.Text), TbxExBDATE, TbxExEDATE)
     End Sub
 

@@ -22,11 +22,12 @@ Public Module TSql
         Return Regex.Replace(sql, ChrW(1) & "(\d+)" & ChrW(2), Function(m) literals(CInt(m.Groups(1).Value)))
     End Function
 
-    ' String parameter values in en-US DateTime text ('3/21/2024 12:00:00 AM') become 'yyyy-MM-dd HH:mm:ss'.
+    ' String parameter values in en-US or invariant DateTime text ('3/21/2024 12:00:00 AM', '03/21/2024 00:00:00')
+    ' become 'yyyy-MM-dd HH:mm:ss'.
     Public Function FixValue(v As Object) As Object
         Dim s = TryCast(v, String), d As DateTime
         If s IsNot Nothing AndAlso s.Length <= 22 AndAlso
-           DateTime.TryParseExact(s.Trim(), "M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
+           DateTime.TryParseExact(s.Trim(), {"M/d/yyyy h:mm:ss tt", "M/d/yyyy H:mm:ss"}, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then
             Return d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
         End If
         Return v
