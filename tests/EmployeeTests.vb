@@ -39,8 +39,7 @@ Public Class EmployeeTests
         f.TbxPNAME.Text = "สมชาย " & pcode
         f.TbxBIRTHDAY.Text = "05/03/1990"
         f.TbxSALARY.Text = "15,000.00"
-        f.LueGCODE.ItemIndex = CType(f.LueGCODE.Properties.DataSource, DataTable).Rows.IndexOf(
-            CType(f.LueGCODE.Properties.DataSource, DataTable).Select("GCODE = '" & gcode & "'")(0))
+        f.LueGCODE.EditValue = gcode
         Raise(f.LueGCODE, "OnLeave", EventArgs.Empty)
         f.LueED_CODE.EditValue = edCode
         Raise(f.LueED_CODE, "OnLeave", EventArgs.Empty)
