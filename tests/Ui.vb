@@ -7,6 +7,7 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Private host As Control
+    Private culture As Globalization.CultureInfo
     Private ReadOnly ready As New ManualResetEvent(False)
     Private ReadOnly handlers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
 
@@ -63,8 +64,13 @@ Public Module Ui
         Dim failure As Exception = Nothing
         host.Invoke(New MethodInvoker(
             Sub()
+                ' Invoke runs each action with the caller's culture and restores it afterwards, so
+                ' the culture the program sets (MainMenu.Load: en-US) is carried from one action
+                ' to the next, as it stays on the program's own UI thread.
+                If culture IsNot Nothing Then Thread.CurrentThread.CurrentCulture = culture
                 Try
                     action()
+                    culture = Thread.CurrentThread.CurrentCulture
                 Catch ex As Exception
                     failure = ex
                 End Try
