@@ -277,7 +277,7 @@ Public Class PED08
     Private Sub LueED_CODE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LueED_CODE.Leave
         ' The name is copied from the chosen lookup row, so the ED_NAME that gets saved matches
         ' the code.
-        TbxED_NAME.Text = LueED_CODE.Properties.GetDataSourceValue("ED_NAME", LueED_CODE.ItemIndex).ToString
+        TbxED_NAME.Text = Convert.ToString(LueED_CODE.Properties.GetDataSourceValue("ED_NAME", LueED_CODE.ItemIndex))
     End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
