@@ -10,12 +10,6 @@ Public Class LeaveTests
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"
     Private Const NotFound As String = "ไม่พบรายการที่กำหนด"
 
-    Public Sub New()
-        ' Ui.Run's Invoke carries this thread's culture to the UI thread, so this thread takes the
-        ' culture MainMenu sets for the program (en-US), or the UI thread would run under another.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-    End Sub
-
     ''' <summary>Runs MainMenu's LinkClicked handler of the (hidden) item, and returns the form it opened.</summary>
     Private Shared Function OpenHidden(Of T As Form)(item As Func(Of MainMenu, NavBarItem)) As T
         Dim m = App.Menu()
