@@ -132,7 +132,7 @@ END$$
 -- 8 hospital -> NW_OTHER2 (other sick leave); NW_OTHER1 stays 0. NW_TOTAL is PED07's sum
 -- (NW_HOUR1-4, 9, 10, NW_OTHER1-2). OT0..OT3, OT_PLUS -> HOUR_OT0..3, OT_PLUS.
 -- PERIOD is CS_ROUND.PERIOD_NO of the round holding BDATE; MONTH/YEAR are those of EDATE.
--- Rows are made for every employee not cancelled, and for anyone with daily rows in the period.
+-- Rows are made for the employees with daily rows in the period (no daily row: nothing to sum).
 DROP PROCEDURE IF EXISTS PEP05_EXEC$$
 CREATE PROCEDURE PEP05_EXEC(IN BDATE VARCHAR(255), IN EDATE VARCHAR(255), IN USER_ID VARCHAR(255))
 BEGIN
@@ -165,7 +165,7 @@ BEGIN
         O.MARK_TYPE, IFNULL(O.OT_PLUS, 0), v_user, NOW(),
         LEFT(E.GCODE, 1), LEFT(E.GCODE, 2), LEFT(E.GCODE, 3)
     FROM CS_EMPLOYEE E
-    LEFT JOIN (
+    JOIN (
         SELECT X.PCODE,
             SUM(CASE WHEN X.T = '1' THEN X.H ELSE 0 END) H1,
             SUM(CASE WHEN X.T = '2' THEN X.H ELSE 0 END) H2,
@@ -190,21 +190,22 @@ BEGIN
         ) X
         GROUP BY X.PCODE
     ) L ON L.PCODE = E.PCODE
-    LEFT JOIN (
+    JOIN (
         SELECT D.PCODE, SUM(IFNULL(D.OT0, 0)) OT0, SUM(IFNULL(D.OT1, 0)) OT1,
             SUM(IFNULL(D.OT2, 0)) OT2, SUM(IFNULL(D.OT3, 0)) OT3,
             SUM(IFNULL(D.OT_PLUS, 0)) OT_PLUS, MAX(D.MARK_TYPE) MARK_TYPE
         FROM CS_DAILY_DAYOFF D
         WHERE D.VACATION_DATE >= v_b AND D.VACATION_DATE < v_e + INTERVAL 1 DAY
         GROUP BY D.PCODE
-    ) O ON O.PCODE = E.PCODE
-    WHERE E.CANCEL_FLAG IS NULL OR O.PCODE IS NOT NULL;
+    ) O ON O.PCODE = E.PCODE;
 END$$
 
 -- PEP06: bonus-year leave summary. Sums the CS_ROUND_DAYOFF rows lying within BDATE..EDATE per
 -- employee into CS_YEARLY_DAYOFF (PCODE, YEAR), replacing that year's rows. YEAR is the
 -- CS_ROUND.BONUS_YEAR of the round holding BDATE (or EDATE); without one, the year of EDATE.
--- NW_TOTAL follows PED04's caption: personal, sick, absent, suspended, ordination, maternity.
+-- The period rows' other personal / other sick hours (NW_OTHER1/2) count as personal / sick leave,
+-- so NW_TOTAL (PED04's caption: personal, sick, absent, suspended, ordination, maternity) is the sum
+-- of the period totals.
 DROP PROCEDURE IF EXISTS PEP06_EXEC$$
 CREATE PROCEDURE PEP06_EXEC(IN BDATE VARCHAR(255), IN EDATE VARCHAR(255), IN USER_ID VARCHAR(255))
 BEGIN
@@ -231,7 +232,8 @@ BEGIN
         S.H1 + S.H2 + S.H3 + S.H4 + S.H9 + S.H10, v_user, NOW()
     FROM (
         SELECT R.PCODE,
-            SUM(IFNULL(R.NW_HOUR1, 0)) H1, SUM(IFNULL(R.NW_HOUR2, 0)) H2,
+            SUM(IFNULL(R.NW_HOUR1, 0) + IFNULL(R.NW_OTHER1, 0)) H1,
+            SUM(IFNULL(R.NW_HOUR2, 0) + IFNULL(R.NW_OTHER2, 0)) H2,
             SUM(IFNULL(R.NW_HOUR3, 0)) H3, SUM(IFNULL(R.NW_HOUR4, 0)) H4,
             SUM(IFNULL(R.NW_HOUR5, 0)) H5, SUM(IFNULL(R.NW_HOUR6, 0)) H6,
             SUM(IFNULL(R.NW_HOUR7, 0)) H7, SUM(IFNULL(R.NW_HOUR8, 0)) H8,
@@ -242,10 +244,11 @@ BEGIN
     ) S;
 END$$
 
--- PEP09: diligence allowance (เบี้ยขยัน) for the period BDATE..EDATE. Every employee not
--- cancelled gets MB_FLAG = '*' when the period has no leave, absence, late or forgot-to-scan
--- (status codes 1-11) in CS_DAILY_DAYOFF and no such hours in the period's CS_ROUND_DAYOFF rows
--- (PED07 edits); otherwise MB_FLAG = NULL. PEP11 shows and overrides MB_FLAG afterwards.
+-- PEP09: diligence allowance (เบี้ยขยัน) for the period BDATE..EDATE, from the result of the period
+-- processing (PEP05, corrected in PED07), as the screen's note requires. Every employee not
+-- cancelled gets MB_FLAG = '*' unless a CS_ROUND_DAYOFF row within the period has any leave, absence,
+-- suspension, late or forgot-to-scan (NW_HOUR1-10, NW_OTHER1-2); then MB_FLAG = NULL. OT does not
+-- count. PEP11 shows and overrides MB_FLAG afterwards.
 DROP PROCEDURE IF EXISTS PEP09_EXEC$$
 CREATE PROCEDURE PEP09_EXEC(IN BDATE VARCHAR(255), IN EDATE VARCHAR(255), IN USER_ID VARCHAR(255))
 BEGIN
@@ -259,13 +262,6 @@ BEGIN
 
     UPDATE CS_EMPLOYEE E SET
         E.MB_FLAG = CASE WHEN EXISTS (
-                SELECT 1 FROM CS_DAILY_DAYOFF D
-                WHERE D.PCODE = E.PCODE
-                  AND D.VACATION_DATE >= v_b AND D.VACATION_DATE < v_e + INTERVAL 1 DAY
-                  AND (TRIM(D.VACATION_TYPE1) IN ('1','2','3','4','5','6','7','8','9','10','11')
-                    OR TRIM(D.VACATION_TYPE2) IN ('1','2','3','4','5','6','7','8','9','10','11')
-                    OR TRIM(D.VACATION_TYPE3) IN ('1','2','3','4','5','6','7','8','9','10','11')))
-            OR EXISTS (
                 SELECT 1 FROM CS_ROUND_DAYOFF R
                 WHERE R.PCODE = E.PCODE
                   AND R.BEGIN_DATE >= v_b AND R.END_DATE < v_e + INTERVAL 1 DAY
