@@ -64,17 +64,13 @@ Public Class ProcessingTests
         Return Run(Function() String.Join(" | ", Said.Skip(before)))
     End Function
 
-    Private Shared Function RunPeriod(item As Func(Of MainMenu, NavBarItem), b As String, e As String) As Form
+    ''' <summary>Runs PEP05/06/09 for the period, confirmed; the button is then disabled.</summary>
+    Private Shared Sub RunPeriod(item As Func(Of MainMenu, NavBarItem), b As String, e As String)
         Dim f = OpenHidden(Of Form)(item)
         Assert.Equal("ต้องการดำเนินการใช่หรือไม่? | " & Done, RunScreen(f, "TbxBEGIN_DATE", b, "TbxEND_DATE", e))
         Assert.False(Run(Function() Ctl(f, "BtnSave").Enabled))
         Run(Sub() f.Close())
-        Return f
-    End Function
-
-    Private Shared Function Num(sql As String, ParamArray values() As Object) As Decimal
-        Return Convert.ToDecimal(Scalar(sql, values))
-    End Function
+    End Sub
 
     <Fact>
     Public Sub PEP02_NewYearStartsFromEmployee_HeaderHoursItemsSaved_ReadBack()
