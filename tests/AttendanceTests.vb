@@ -92,18 +92,6 @@ Public Class AttendanceTests
         Return Run(Function() table.Select("PCODE = '" & pcode & "'").Single())
     End Function
 
-    ''' <summary>Types text into a cell of the grid as a user does (a lookup cell takes the shown name).</summary>
-    Private Shared Sub EditCell(grid As DevExpress.XtraGrid.GridControl, row As Integer, field As String, text As String)
-        Run(Sub()
-                Dim dgv = AllControls(grid).OfType(Of DataGridView)().First()
-                Dim col = dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = field)
-                dgv.CurrentCell = dgv.Rows(row).Cells(col.Index)
-                dgv.BeginEdit(True)
-                dgv.EditingControl.Text = text
-                dgv.EndEdit()
-            End Sub)
-    End Sub
-
     Private Shared Sub Attendance(pcode As String, day As String, Optional scanDate As String = Nothing)
         App.Scalar("INSERT INTO CS_ATTENDANCE (BRANCH, PCODE, PNAME, SCAN_DATE, SCAN_TIME1, SCAN_IO1, SCAN_TIME2, SCAN_IO2, SCANS, SHIFT, OT1_HOUR, OT2_HOUR, OT3_HOUR, OT_PLUS, OFF_HOUR, STATUS_CODE) " &
                    "VALUES (@p0, @p1, @p2, @p3, @p4, 'I', @p5, 'O', 2, 'D', 0, 0, 0, 0, 0, '')",

@@ -9,33 +9,16 @@ Imports BrimeLia
 Public Class EmployeeTests
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"
 
-    ''' <summary>Types the code in the search box and presses Enter, as a user looks a code up.</summary>
-    Private Shared Sub Lookup(box As TextBoxSearchPFRF, code As String)
-        box.Text = code
-        Raise(box.TbxKey, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-    End Sub
-
-    ''' <summary>Calls a control's protected On... method (Leave, KeyDown), as the user's action would.</summary>
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
-    End Sub
-
-    ''' <summary>App.Scalar after the login (which sets the connection string).</summary>
-    Private Shared Function Sql(text As String, ParamArray values() As Object) As Object
-        App.Menu()
-        Return App.Scalar(text, values)
-    End Function
-
     ''' <summary>A department, an education and a machine for the employee screens (before PED01 opens).</summary>
     Private Shared Sub Lookups(gcode As String, edCode As String, mcCode As String)
-        Sql("INSERT INTO CS_DEPARTMENT (GCODE, GNAME, GPOSITION) VALUES (@p0, @p1, @p2)", gcode, "แผนก " & gcode, "พนักงาน")
-        Sql("INSERT INTO CS_EDUCATION (ED_CODE, ED_NAME, BRANCH) VALUES (@p0, @p1, @p2)", edCode, "ปวช.", "ช่างกล")
-        Sql("INSERT INTO CS_MACHINE_CODE (MC_CODE, MC_NAME) VALUES (@p0, @p1)", mcCode, "เครื่อง " & mcCode)
+        Scalar("INSERT INTO CS_DEPARTMENT (GCODE, GNAME, GPOSITION) VALUES (@p0, @p1, @p2)", gcode, "แผนก " & gcode, "พนักงาน")
+        Scalar("INSERT INTO CS_EDUCATION (ED_CODE, ED_NAME, BRANCH) VALUES (@p0, @p1, @p2)", edCode, "ปวช.", "ช่างกล")
+        Scalar("INSERT INTO CS_MACHINE_CODE (MC_CODE, MC_NAME) VALUES (@p0, @p1)", mcCode, "เครื่อง " & mcCode)
     End Sub
 
     ''' <summary>On PED01: a new employee with name, department, education and machine chosen from the lookups; saves.</summary>
     Private Shared Sub AddEmployee(f As PED01, pcode As String, gcode As String, edCode As String, mcCode As String)
-        Lookup(f.TbxPCODE, pcode)
+        EnterCode(f.TbxPCODE, pcode)
         f.TbxPNAME.Text = "สมชาย " & pcode
         f.TbxBIRTHDAY.Text = "05/03/1990"
         f.TbxSALARY.Text = "15,000.00"
@@ -51,7 +34,7 @@ Public Class EmployeeTests
     Public Sub PED00_AddsLooksUpAndChangesDepartment()
         Dim f = App.Open(Of PED00)(Function(m) m.NavPR_PED00)
         Run(Sub()
-                Lookup(f.TbxGCODE, "5D1")
+                EnterCode(f.TbxGCODE, "5D1")
                 Assert.Equal("ADD", f.BtnSave.Text)
                 f.TbxGNAME.Text = "ฝ่ายผลิต"
                 f.TbxGPOSITION.Text = "หัวหน้า"
@@ -60,27 +43,27 @@ Public Class EmployeeTests
                 Assert.Equal("UPDATE", f.BtnSave.Text)
 
                 f.BtnClear.PerformClick()
-                Lookup(f.TbxGCODE, "5D1")
+                EnterCode(f.TbxGCODE, "5D1")
                 Assert.Equal("ฝ่ายผลิต", f.TbxGNAME.Text)
                 f.TbxGNAME_ENG.Text = "Production"
                 f.BtnSave.PerformClick()
                 f.Close()
             End Sub)
-        Assert.Equal("Production", Sql("SELECT GNAME_ENG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D1"))
-        Assert.Equal(1L, Convert.ToInt64(Sql("SELECT COUNT(*) FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D1")))
+        Assert.Equal("Production", Scalar("SELECT GNAME_ENG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D1"))
+        Assert.Equal(1L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D1")))
     End Sub
 
     <Fact>
     Public Sub PED00_DeleteMarksCancelledAndOffersReUse_ReUseRestores_NoKeepsIt()
-        Sql("INSERT INTO CS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, @p1)", "5D2", "คลังสินค้า")
+        Scalar("INSERT INTO CS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, @p1)", "5D2", "คลังสินค้า")
         Dim f = App.Open(Of PED00)(Function(m) m.NavPR_PED00)
         Run(Sub()
-                Lookup(f.TbxGCODE, "5D2")
+                EnterCode(f.TbxGCODE, "5D2")
                 Assert.Equal("DELETE", f.BtnDelete.Text)
                 Ui.Answer = DialogResult.No
                 f.BtnDelete.PerformClick()
             End Sub)
-        Assert.True(IsDBNull(Sql("SELECT CANCEL_FLAG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D2")))
+        Assert.True(IsDBNull(Scalar("SELECT CANCEL_FLAG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D2")))
         Run(Sub()
                 f.BtnDelete.PerformClick()
                 Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", LastSaid())
@@ -88,7 +71,7 @@ Public Class EmployeeTests
                 Assert.True(f.CbxCancel.Checked)
                 Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), f.TbxCancelDate.Text)
             End Sub)
-        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D2"))
+        Assert.Equal("*", Scalar("SELECT CANCEL_FLAG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D2"))
         Run(Sub()
                 f.BtnDelete.PerformClick()
                 Assert.Equal("เรียกข้อมูลกลับเรียบร้อยแล้ว", LastSaid())
@@ -96,7 +79,7 @@ Public Class EmployeeTests
                 Assert.False(f.CbxCancel.Checked)
                 f.Close()
             End Sub)
-        Assert.True(IsDBNull(Sql("SELECT CANCEL_FLAG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D2")))
+        Assert.True(IsDBNull(Scalar("SELECT CANCEL_FLAG FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D2")))
     End Sub
 
     <Fact>
@@ -114,7 +97,7 @@ Public Class EmployeeTests
                 Assert.Equal(Saved, LastSaid())
 
                 f.BtnClear.PerformClick()
-                Lookup(f.TbxPCODE, "5P1")
+                EnterCode(f.TbxPCODE, "5P1")
                 Assert.Equal("สมชาย 5P1", f.TbxPNAME.Text)
                 Assert.Equal("05/03/1990", f.TbxBIRTHDAY.Text)
                 Assert.Equal("5E1", f.LueGCODE.Text)
@@ -128,8 +111,8 @@ Public Class EmployeeTests
                 Assert.Equal(Color.Red.ToArgb(), CType(f.ImageBox1.Image, Bitmap).GetPixel(2, 3).ToArgb())
                 f.Close()
             End Sub)
-        Assert.Equal(15000D, Convert.ToDecimal(Sql("SELECT SALARY FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P1")))
-        Assert.Equal("5", Sql("SELECT DEP_GCODE FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P1"))
+        Assert.Equal(15000D, Convert.ToDecimal(Scalar("SELECT SALARY FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P1")))
+        Assert.Equal("5", Scalar("SELECT DEP_GCODE FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P1"))
     End Sub
 
     <Fact>
@@ -144,22 +127,22 @@ Public Class EmployeeTests
                 f.BtnCreateFundNo.PerformClick()
                 Assert.Equal("นำเข้ากองทุนเรียบร้อยแล้ว", LastSaid())
 
-                Lookup(f.TbxPCODE, "5P2")
+                EnterCode(f.TbxPCODE, "5P2")
                 Assert.False(f.BtnCreateFundNo.Visible)
                 Assert.True(f.ChkFUND_FLAG.Checked)
                 Assert.Equal("01/02/2024", f.TbxFUND_DATE.Text)
                 Assert.NotEqual("", f.TbxFundNo.Text)
                 f.Close()
             End Sub)
-        Assert.Equal(Sql("SELECT FUND_NO FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P2"), Run(Function() f.TbxFundNo.Text))
+        Assert.Equal(Scalar("SELECT FUND_NO FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P2"), Run(Function() f.TbxFundNo.Text))
     End Sub
 
     <Fact>
     Public Sub PED21_SavesSpouseAndChildren_ReadsThemBack()
-        Sql("INSERT INTO CS_EMPLOYEE (PCODE, PNAME) VALUES (@p0, @p1)", "5P3", "สมศรี")
+        Scalar("INSERT INTO CS_EMPLOYEE (PCODE, PNAME) VALUES (@p0, @p1)", "5P3", "สมศรี")
         Dim f = App.Open(Of PED21)(Function(m) m.NavPR_PED21)
         Run(Sub()
-                Lookup(f.TbxPCODE, "5P3")
+                EnterCode(f.TbxPCODE, "5P3")
                 Assert.Equal("ADD", f.BtnSave.Text)
                 f.ChkMARRY_FLAG1.Checked = True
                 f.TbxMARRY_NAME.Text = "สมหญิง"
@@ -171,7 +154,7 @@ Public Class EmployeeTests
                 Assert.Equal(Saved, LastSaid())
 
                 f.BtnClear.PerformClick()
-                Lookup(f.TbxPCODE, "5P3")
+                EnterCode(f.TbxPCODE, "5P3")
                 Assert.Equal("UPDATE", f.BtnSave.Text)
                 Assert.True(f.ChkMARRY_FLAG1.Checked)
                 Assert.False(f.ChkMARRY_FLAG2.Checked)
@@ -202,7 +185,7 @@ Public Class EmployeeTests
                 Invoke(menu, {menu.NavPR_PED22, Nothing}))
         Dim h = Find(Of PED22)()
         Run(Sub()
-                Lookup(h.TbxPCODE, "5P4")
+                EnterCode(h.TbxPCODE, "5P4")
                 Dim rows = h.DataTable1.Rows.Cast(Of DataRow)().ToList()
                 Assert.Equal(2, rows.Count)
                 Assert.Equal({"A", "U"}, rows.Select(Function(r) r("TRANS_TYPE").ToString()).OrderBy(Function(t) t).ToArray())
@@ -210,7 +193,7 @@ Public Class EmployeeTests
                 Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), rows(0)("TRANS_DATE"))
                 Assert.Equal(App.User, h.TbxUpdateUser.Text)
 
-                Lookup(h.TbxPCODE, "5P-NONE")
+                EnterCode(h.TbxPCODE, "5P-NONE")
                 Assert.Equal("ไม่พบรายการที่เรียกดู", LastSaid())
                 Assert.Equal(0, h.DataTable1.Rows.Count)
                 h.Close()
@@ -221,7 +204,7 @@ Public Class EmployeeTests
     Public Sub SaveChoosesAddOrUpdate_FromIsDataExist()
         Dim f = App.Open(Of PED00)(Function(m) m.NavPR_PED00)
         Run(Sub()
-                Lookup(f.TbxGCODE, "5D5")
+                EnterCode(f.TbxGCODE, "5D5")
                 Assert.False(f.TbxGCODE.IsDataExist)
                 f.TbxGNAME.Text = "บัญชี"
                 f.BtnSave.PerformClick()
@@ -230,19 +213,19 @@ Public Class EmployeeTests
                 f.BtnSave.PerformClick()
                 f.Close()
             End Sub)
-        Assert.Equal("การเงิน", Sql("SELECT GNAME FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D5"))
+        Assert.Equal("การเงิน", Scalar("SELECT GNAME FROM CS_DEPARTMENT WHERE GCODE = @p0", "5D5"))
         ' PED21's box looks in CS_EMPLOYEE, so an employee without a status row is saved with "U".
-        Sql("INSERT INTO CS_EMPLOYEE (PCODE, PNAME) VALUES (@p0, @p1)", "5P5", "มานี")
+        Scalar("INSERT INTO CS_EMPLOYEE (PCODE, PNAME) VALUES (@p0, @p1)", "5P5", "มานี")
         Dim s = App.Open(Of PED21)(Function(m) m.NavPR_PED21)
         Run(Sub()
-                Lookup(s.TbxPCODE, "5P5")
+                EnterCode(s.TbxPCODE, "5P5")
                 Assert.True(s.TbxPCODE.IsDataExist)
                 s.TbxMARRY_NAME.Text = "มานะ"
                 s.BtnSave.PerformClick()
                 Assert.Equal(Saved, LastSaid())
                 s.Close()
             End Sub)
-        Assert.Equal("มานะ", Sql("SELECT MARRY_NAME FROM CS_EMPLOYEE_STATUS WHERE PCODE = @p0", "5P5"))
+        Assert.Equal("มานะ", Scalar("SELECT MARRY_NAME FROM CS_EMPLOYEE_STATUS WHERE PCODE = @p0", "5P5"))
     End Sub
 
     <Fact>
@@ -259,7 +242,7 @@ Public Class EmployeeTests
         Run(Sub()
                 f.BtnSave.PerformClick()
                 Assert.Equal("กรุณากรอกรหัสพนักงาน ก่อนสั่งบันทึก", LastSaid())
-                Lookup(f.TbxPCODE, "5P6")
+                EnterCode(f.TbxPCODE, "5P6")
                 f.BtnSave.PerformClick()
                 Assert.Equal("กรุณากรอก ชื่อ-สกุล ก่อนสั่งบันทึก", LastSaid())
                 f.TbxPNAME.Text = "ทดสอบ"
@@ -276,8 +259,8 @@ Public Class EmployeeTests
                 Assert.Equal("กรุณากรอกรหัสพนักงาน ก่อนสั่งบันทึก", LastSaid())
                 s.Close()
             End Sub)
-        Assert.Equal(0L, Convert.ToInt64(Sql("SELECT COUNT(*) FROM CS_DEPARTMENT WHERE GNAME = @p0", "ไม่มีรหัส")))
-        Assert.True(IsDBNull(Sql("SELECT FUND_DATE FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P6")))
+        Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM CS_DEPARTMENT WHERE GNAME = @p0", "ไม่มีรหัส")))
+        Assert.True(IsDBNull(Scalar("SELECT FUND_DATE FROM CS_EMPLOYEE WHERE PCODE = @p0", "5P6")))
     End Sub
 
     <Fact>

@@ -8,14 +8,6 @@ Imports EnterpriseDT.Net.Ftp
 Public Class ExchangeTests
     Private Const Folder As String = "/httpdocs/CS_XML/PAYROLL"
 
-    ''' <summary>TA05's menu item is hidden, so no link raises it: runs MainMenu's own link handler.</summary>
-    Private Shared Function OpenTA05() As TA05
-        Dim m = App.Menu()
-        Run(Sub() GetType(MainMenu).GetMethod("NavTA05_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
-                Invoke(m, {m.NavTA05, Nothing}))
-        Return Find(Of TA05)()
-    End Function
-
     ''' <summary>An employee of the branch with one daily leave row per date (OT1 = hours).</summary>
     Private Shared Sub Leave(pcode As String, branch As String, hours As Decimal, ParamArray dates() As String)
         App.Menu()
@@ -72,7 +64,7 @@ Public Class ExchangeTests
     Public Sub Export_ListsOwnBranchPeriod_AndUploadsTheFile()
         Leave("X10E1", "0", 2, "2061-03-21", "2061-04-20", "2061-04-21")
         Leave("X10E2", "1", 2, "2061-03-25")
-        Dim f = OpenTA05()
+        Dim f = OpenHidden(Of TA05)(Function(m) m.NavTA05)
         Dim name = Export(f, "3", "2061")
         Assert.Equal({"X10E1 2061-03-21", "X10E1 2061-04-20"}, Run(Function() f.DataTable1.Rows.Cast(Of DataRow)().
             Select(Function(r) CStr(r("PCODE")) & " " & CDate(r("VACATION_DATE")).ToString("yyyy-MM-dd")).ToArray()))
@@ -88,7 +80,7 @@ Public Class ExchangeTests
     <Fact>
     Public Sub Import_FindsAnotherBranchFile_AndSyncReplacesItsDays()
         Leave("X10I1", "0", 3, "2062-05-21", "2062-05-22", "2062-06-20")
-        Dim f = OpenTA05()
+        Dim f = OpenHidden(Of TA05)(Function(m) m.NavTA05)
         Dim name = Export(f, "5", "2062")
         ' The own branch's file goes up again as branch 1's, and the local rows change meanwhile.
         Dim local = IO.Path.GetTempFileName()
@@ -119,7 +111,7 @@ Public Class ExchangeTests
             Scalar("insert into CS_PAYROLL_EVDANO.PR_DAILY_DAYOFF (BRANCH, PCODE, VACATION_DATE, VACATION_MONTH, VACATION_YEAR, OT1) " &
                    "values (@p0, @p1, @p2, 7, 2063, @p3)", row)
         Next
-        Dim f = OpenTA05()
+        Dim f = OpenHidden(Of TA05)(Function(m) m.NavTA05)
         Run(Sub()
                 f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3
                 f.CboGetBranch.Text = "1"
@@ -145,7 +137,7 @@ Public Class ExchangeTests
 
     <Fact>
     Public Sub PayPeriod_Runs21stTo20th_OnEachTab_AcrossTheYearEnd()
-        Dim f = OpenTA05()
+        Dim f = OpenHidden(Of TA05)(Function(m) m.NavTA05)
         Dim periods = Run(Function()
                               f.TbxExMonth.Text = "12" : f.TbxExYear.Text = "2064"
                               f.TbxImMonth.Text = "12" : f.TbxImYear.Text = "2064"
@@ -165,7 +157,7 @@ Public Class ExchangeTests
                 c.UploadFile(local, "CS_DAILY_DAYOFF_2066-02-21_0.XML")
                 c.UploadFile(local, "CS_DAILY_DAYOFF_2066-02-21_1.XML")
             End Sub)
-        Dim f = OpenTA05()
+        Dim f = OpenHidden(Of TA05)(Function(m) m.NavTA05)
         Dim check = Function(branch As String) As String
                         Run(Sub()
                                 f.CboBranch.Text = branch
@@ -214,7 +206,7 @@ Public Class ExchangeTests
         Dim name = "CS_DAILY_DAYOFF_2067-08-21_2.XML", local = IO.Path.GetTempFileName()
         t.WriteXml(local, XmlWriteMode.WriteSchema)
         Ftp(Sub(c) c.UploadFile(local, name))
-        Dim f = OpenTA05()
+        Dim f = OpenHidden(Of TA05)(Function(m) m.NavTA05)
         Said.Clear()
         Import(f, "2", "8", "2067")
         Assert.Equal(2, Said.Count)

@@ -10,33 +10,10 @@ Public Class LeaveTests
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"
     Private Const NotFound As String = "ไม่พบรายการที่กำหนด"
 
-    ''' <summary>Runs MainMenu's LinkClicked handler of the (hidden) item, and returns the form it opened.</summary>
-    Private Shared Function OpenHidden(Of T As Form)(item As Func(Of MainMenu, NavBarItem)) As T
-        Dim m = App.Menu()
-        Run(Sub()
-                Dim target = item(m)
-                Dim link = App.AllControls(m).OfType(Of LinkLabel)().Select(Function(l) TryCast(l.Tag, NavBarItemLink)).
-                    First(Function(l) l IsNot Nothing AndAlso l.Item Is target)
-                GetType(MainMenu).GetMethod(target.Name & "_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
-                    Invoke(m, {target, New NavBarLinkEventArgs(link)})
-            End Sub)
-        Return Find(Of T)()
-    End Function
-
-    ''' <summary>Types the code in a search box and presses Enter (UI thread).</summary>
-    Private Shared Sub EnterCode(box As TextBoxSearchPFRF, code As String)
-        box.Text = code
-        CallProtected(box.PopUpTextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-    End Sub
-
     ''' <summary>Types the text in the box and leaves it (UI thread).</summary>
     Private Shared Sub TypeAndLeave(box As Control, text As String)
         box.Text = text
-        CallProtected(box, "OnLeave", EventArgs.Empty)
-    End Sub
-
-    Private Shared Sub CallProtected(c As Control, name As String, e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        Raise(box, "OnLeave", EventArgs.Empty)
     End Sub
 
     Private Shared Function Said(action As Action) As String
@@ -45,16 +22,10 @@ Public Class LeaveTests
         Return Run(Function() String.Join(" | ", Ui.Said.Skip(n)))
     End Function
 
-    ''' <summary>Runs a statement through the program's connection (after the login that sets it up).</summary>
-    Private Shared Sub Sql(text As String, ParamArray values() As Object)
-        App.Menu()
-        App.Scalar(text, values)
-    End Sub
-
     <Fact>
     Public Sub PED04_LatestYear_OtherYearOnLeave_HoursAndTotalSavedAndReadBack()
-        Sql("DELETE FROM CS_YEARLY_DAYOFF WHERE PCODE = @p0", "L6A01")
-        Sql("INSERT INTO CS_YEARLY_DAYOFF (PCODE, YEAR, NW_HOUR1, NW_TOTAL) VALUES (@p0, 2022, 8, 8), (@p0, 2023, 16, 16)", "L6A01")
+        Scalar("DELETE FROM CS_YEARLY_DAYOFF WHERE PCODE = @p0", "L6A01")
+        Scalar("INSERT INTO CS_YEARLY_DAYOFF (PCODE, YEAR, NW_HOUR1, NW_TOTAL) VALUES (@p0, 2022, 8, 8), (@p0, 2023, 16, 16)", "L6A01")
         Dim f = OpenHidden(Of PED04)(Function(m) m.NavPR_PED04)
         Try
             Assert.Equal("", Said(Sub() EnterCode(f.TbxPCODE, "L6A01")))
@@ -81,8 +52,8 @@ Public Class LeaveTests
 
     <Fact>
     Public Sub PED06_LatestDay_OtherDayOnLeave_UnknownDaySaysNotFound()
-        Sql("DELETE FROM CS_DAILY_DAYOFF WHERE PCODE = @p0", "L6B01")
-        Sql("INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_MONTH, VACATION_YEAR, VACATION_TYPE1, VACATION_HOUR1, OT1, MARK_TYPE, REM) " &
+        Scalar("DELETE FROM CS_DAILY_DAYOFF WHERE PCODE = @p0", "L6B01")
+        Scalar("INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_MONTH, VACATION_YEAR, VACATION_TYPE1, VACATION_HOUR1, OT1, MARK_TYPE, REM) " &
             "VALUES (@p0, '2024-03-04', 3, 2024, '2', 8, NULL, NULL, 'sick'), (@p0, '2024-03-05', 3, 2024, NULL, NULL, 2.5, '1', 'ot')", "L6B01")
         Dim f = OpenHidden(Of PED06)(Function(m) m.NavPR_PED06)
         Try
@@ -100,8 +71,8 @@ Public Class LeaveTests
 
     <Fact>
     Public Sub PED07_LatestPeriod_OtherPeriod_HoursEditedTotalFollows_Saved()
-        Sql("DELETE FROM CS_ROUND_DAYOFF WHERE PCODE = @p0", "L6C01")
-        Sql("INSERT INTO CS_ROUND_DAYOFF (PCODE, BEGIN_DATE, END_DATE, PERIOD, NW_HOUR1, NW_HOUR5, NW_TOTAL) " &
+        Scalar("DELETE FROM CS_ROUND_DAYOFF WHERE PCODE = @p0", "L6C01")
+        Scalar("INSERT INTO CS_ROUND_DAYOFF (PCODE, BEGIN_DATE, END_DATE, PERIOD, NW_HOUR1, NW_HOUR5, NW_TOTAL) " &
             "VALUES (@p0, '2024-01-01', '2024-01-31', 1, 8, 1, 8), (@p0, '2024-02-01', '2024-02-29', 2, 4, 2, 4)", "L6C01")
         Dim f = OpenHidden(Of PED07)(Function(m) m.NavPR_PED07)
         Try
@@ -137,10 +108,10 @@ Public Class LeaveTests
 
     <Fact>
     Public Sub PED08_LatestChange_OtherChange_EducationFromLookup_SavedAndReadBack()
-        Sql("DELETE FROM CS_SALARY WHERE PCODE = @p0", "L6D01")
-        Sql("DELETE FROM CS_EDUCATION WHERE ED_CODE = @p0", "L6E1")
-        Sql("INSERT INTO CS_EDUCATION (ED_CODE, ED_NAME) VALUES (@p0, @p1)", "L6E1", "ปริญญาตรี L6")
-        Sql("INSERT INTO CS_SALARY (PCODE, YEAR, POS_DATE, GCODE, NEW_SALARY) " &
+        Scalar("DELETE FROM CS_SALARY WHERE PCODE = @p0", "L6D01")
+        Scalar("DELETE FROM CS_EDUCATION WHERE ED_CODE = @p0", "L6E1")
+        Scalar("INSERT INTO CS_EDUCATION (ED_CODE, ED_NAME) VALUES (@p0, @p1)", "L6E1", "ปริญญาตรี L6")
+        Scalar("INSERT INTO CS_SALARY (PCODE, YEAR, POS_DATE, GCODE, NEW_SALARY) " &
             "VALUES (@p0, 2023, '2023-04-01', 'L6G1', 12000), (@p0, 2024, '2024-04-01', 'L6G2', 13000)", "L6D01")
         Dim f = OpenHidden(Of PED08)(Function(m) m.NavPR_PED08)
         Try
@@ -178,10 +149,10 @@ Public Class LeaveTests
 
     ''' <summary>Opens PED12_EDIT on the employee's days from 04/03/2024 to 05/03/2024 (three days are on file).</summary>
     Private Shared Function OpenDays(pcode As String) As PED12_EDIT
-        Sql("DELETE FROM CS_DAILY_DAYOFF WHERE PCODE = @p0", pcode)
-        Sql("DELETE FROM CS_EMPLOYEE WHERE PCODE = @p0", pcode)
-        Sql("INSERT INTO CS_EMPLOYEE (PCODE, PNAME) VALUES (@p0, @p1)", pcode, "พนักงาน " & pcode)
-        Sql("INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_TYPE1, VACATION_HOUR1, OT1) " &
+        Scalar("DELETE FROM CS_DAILY_DAYOFF WHERE PCODE = @p0", pcode)
+        Scalar("DELETE FROM CS_EMPLOYEE WHERE PCODE = @p0", pcode)
+        Scalar("INSERT INTO CS_EMPLOYEE (PCODE, PNAME) VALUES (@p0, @p1)", pcode, "พนักงาน " & pcode)
+        Scalar("INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_TYPE1, VACATION_HOUR1, OT1) " &
             "VALUES (@p0, '2024-03-04', '1', 4, NULL), (@p0, '2024-03-05', NULL, NULL, 2), (@p0, '2024-03-06', '2', 8, NULL)", pcode)
         Dim f = OpenHidden(Of PED12_EDIT)(Function(m) m.NavPR_PED12_EDIT)
         Assert.Equal("", Said(Sub()
@@ -191,16 +162,6 @@ Public Class LeaveTests
                               End Sub))
         Return f
     End Function
-
-    ''' <summary>Types a value in a cell of the screen's grid, as a user does, and commits it.</summary>
-    Private Shared Sub EditCell(f As PED12_EDIT, row As Integer, column As String, text As String)
-        Dim grid = App.AllControls(f.GridControl1).OfType(Of DataGridView)().First()
-        Dim col = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column)
-        grid.CurrentCell = grid.Rows(row).Cells(col.Index)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = text
-        grid.EndEdit()
-    End Sub
 
     Private Shared Function DayValue(pcode As String, column As String, day As String) As Object
         Return App.Scalar("SELECT " & column & " FROM CS_DAILY_DAYOFF WHERE PCODE = @p0 AND VACATION_DATE = @p1", pcode, day)
@@ -213,9 +174,9 @@ Public Class LeaveTests
             Assert.Equal({"04/03/2024", "05/03/2024"}, Run(Function() f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("VACATION_DATE").ToString).ToArray()))
             Assert.True(Run(Function() f.BtnSave.Enabled))
             Dim msg = Said(Sub()
-                               EditCell(f, 0, "VACATION_HOUR1", "6")
-                               EditCell(f, 1, "OT1", "3.5")
-                               EditCell(f, 1, "VACATION_TYPE1", "ลาป่วย")
+                               EditCell(f.GridControl1, 0, "VACATION_HOUR1", "6")
+                               EditCell(f.GridControl1, 1, "OT1", "3.5")
+                               EditCell(f.GridControl1, 1, "VACATION_TYPE1", "ลาป่วย")
                                f.BtnSave.PerformClick()
                            End Sub)
             Assert.Equal(Saved, msg)
@@ -234,8 +195,8 @@ Public Class LeaveTests
 
     <Fact>
     Public Sub PED19_LatestWorkDate_OtherDateOnLeave_UnknownDateSaysNotFound()
-        Sql("DELETE FROM CS_WORK_TIME WHERE GCODE = @p0", "L6W1")
-        Sql("INSERT INTO CS_WORK_TIME (GCODE, WORK_DATE, LINE_NO, HEAD_MAN, DAY_HOUR, HOLIDAY_FLAG, YEAR, MONTH) " &
+        Scalar("DELETE FROM CS_WORK_TIME WHERE GCODE = @p0", "L6W1")
+        Scalar("INSERT INTO CS_WORK_TIME (GCODE, WORK_DATE, LINE_NO, HEAD_MAN, DAY_HOUR, HOLIDAY_FLAG, YEAR, MONTH) " &
             "VALUES (@p0, '2024-03-04', 'A1', 10, 80, NULL, 2024, 3), (@p0, '2024-03-09', 'A2', 3, 24, '*', 2024, 3)", "L6W1")
         Dim f = OpenHidden(Of PED19)(Function(m) m.NavPR_PED19)
         Try
@@ -257,8 +218,8 @@ Public Class LeaveTests
         Dim f = OpenDays("L6F02")
         Try
             Dim msg = Said(Sub()
-                               EditCell(f, 0, "VACATION_HOUR1", "7")
-                               EditCell(f, 1, "VACATION_DATE", "31/02/2024")
+                               EditCell(f.GridControl1, 0, "VACATION_HOUR1", "7")
+                               EditCell(f.GridControl1, 1, "VACATION_DATE", "31/02/2024")
                                f.BtnSave.PerformClick()
                            End Sub)
             Assert.Contains("31/02/2024", msg)
@@ -266,7 +227,7 @@ Public Class LeaveTests
             Assert.Equal(DBNull.Value, DayValue("L6F02", "USER_ID", "2024-03-04"))
             ' The same connection then saves normally: nothing of the failed batch is left over.
             msg = Said(Sub()
-                           EditCell(f, 0, "VACATION_HOUR1", "5")
+                           EditCell(f.GridControl1, 0, "VACATION_HOUR1", "5")
                            f.BtnSave.PerformClick()
                        End Sub)
             Assert.Equal(Saved, msg)
@@ -278,8 +239,8 @@ Public Class LeaveTests
 
     <Fact>
     Public Sub PED04_SaveOfANewYearForAKnownEmployee_AddsTheYear_AndLatestYearFollows()
-        Sql("DELETE FROM CS_YEARLY_DAYOFF WHERE PCODE = @p0", "L6A02")
-        Sql("INSERT INTO CS_YEARLY_DAYOFF (PCODE, YEAR, NW_HOUR1, NW_TOTAL) VALUES (@p0, 2023, 8, 8)", "L6A02")
+        Scalar("DELETE FROM CS_YEARLY_DAYOFF WHERE PCODE = @p0", "L6A02")
+        Scalar("INSERT INTO CS_YEARLY_DAYOFF (PCODE, YEAR, NW_HOUR1, NW_TOTAL) VALUES (@p0, 2023, 8, 8)", "L6A02")
         Dim f = OpenHidden(Of PED04)(Function(m) m.NavPR_PED04)
         Try
             ' The employee has a row, so the screen sends 'U' for a year that has none.

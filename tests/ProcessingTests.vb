@@ -10,27 +10,6 @@ Public Class ProcessingTests
     Private Const Done As String = "ดำเนินการเรียบร้อยแล้ว"
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"
 
-    ''' <summary>The PEP group is hidden (no link to click): the screen opens through MainMenu's own link handler.</summary>
-    Private Shared Function OpenHidden(Of T As Form)(item As Func(Of MainMenu, NavBarItem)) As T
-        Dim m = App.Menu()
-        Run(Sub()
-                Dim nav = item(m)
-                GetType(MainMenu).GetMethod(nav.Name & "_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
-                    Invoke(m, {nav, Nothing})
-            End Sub)
-        Return Find(Of T)()
-    End Function
-
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
-    End Sub
-
-    ''' <summary>Enter in the code box, as a user confirms a typed code.</summary>
-    Private Shared Sub EnterCode(box As TextBoxSearchPFRF, code As String)
-        box.Text = code
-        Raise(box.PopUpTextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-    End Sub
-
     Private Shared Function Ctl(f As Form, name As String) As Control
         Return AllControls(f).First(Function(c) c.Name = name)
     End Function
