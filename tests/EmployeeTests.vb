@@ -1,6 +1,4 @@
-Imports System.Drawing
 Imports System.Reflection
-Imports BrimeLia
 
 ''' <summary>
 ''' Issue 5: departments (PED00), employees (PED01), spouse and children (PED21) and employee history

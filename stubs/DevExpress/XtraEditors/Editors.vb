@@ -2,7 +2,6 @@
 ' Each editor is a Control hosting a WinForms control (TextBox, CheckBox, radio buttons, PictureBox, ProgressBar);
 ' EditValue/Text/EditValueChanged, masks, ReadOnly and EnterMoveNextControl work as the program expects.
 
-Imports System.Collections.Generic
 Imports System.ComponentModel
 Imports System.IO
 Imports DevExpress.XtraEditors.Controls

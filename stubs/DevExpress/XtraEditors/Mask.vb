@@ -1,7 +1,6 @@
 ' Stand-in for DevExpress WinForms (XtraEditors: DevExpress.XtraEditors.Mask), which can't be had here.
 ' A mask only limits what the user can type into a WinForms TextBox; it never changes the text (no separators, no placeholders).
 
-Imports System.Collections.Generic
 Imports System.Text.RegularExpressions
 
 Namespace DevExpress.XtraEditors.Mask

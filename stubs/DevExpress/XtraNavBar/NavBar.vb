@@ -2,7 +2,6 @@
 ' A NavBarControl is a scrolling WinForms panel: for each group a header Label, then one LinkLabel per item link.
 ' A click on an enabled, visible item's LinkLabel raises the item's LinkClicked.
 
-Imports System.Collections.Generic
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports DevExpress.Utils
