@@ -64,26 +64,6 @@ Public Class AttendanceTests
             End Sub)
     End Sub
 
-    ''' <summary>Call on the UI thread: the message box with this text, when it shows, is answered with result
-    ''' (before Ui's timer, which answers the boxes before it).</summary>
-    Private Shared Sub AnswerBox(text As String, result As DialogResult)
-        Dim timer As New Timer With {.Interval = 5}
-        Dim look As EventHandler = Nothing
-        look = Sub()
-                   For Each b In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm").ToList()
-                       Dim field = b.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                       If CStr(field.GetValue(b)) <> text Then Continue For
-                       timer.Dispose()
-                       RemoveHandler Application.Idle, look
-                       Said.Add(text)
-                       b.DialogResult = result
-                   Next
-               End Sub
-        AddHandler timer.Tick, look
-        AddHandler Application.Idle, look
-        timer.Start()
-    End Sub
-
     Private Shared Sub ChooseLog(f As TA01, edit As ButtonEdit, file As String)
         WithFileDialog(file, Sub() AllControls(edit).OfType(Of Button)().First().PerformClick())
     End Sub
@@ -242,7 +222,7 @@ Public Class AttendanceTests
         Dim xls = Path.Combine(Folder, "t9.xls")
         File.Delete(xls)
         WithFileDialog(xls, Sub()
-                                AnswerBox("ต้องการเปิดเอกสารเดี๋ยวนี้หรือไม่?", DialogResult.No)
+                                Ui.Answer = DialogResult.No
                                 f.BtnExport.PerformClick()
                             End Sub)
         Assert.Equal({"Export Completed.", "ต้องการเปิดเอกสารเดี๋ยวนี้หรือไม่?"}, Said.Skip(Said.Count - 2))

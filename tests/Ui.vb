@@ -13,7 +13,7 @@ Public Module Ui
 
     ''' <summary>Texts of the message boxes shown, in order.</summary>
     Public ReadOnly Said As New List(Of String)
-    ''' <summary>The answer to the next message box; Nothing answers Yes or OK.</summary>
+    ''' <summary>The answer to the next message box that offers a choice; Nothing answers Yes or OK.</summary>
     Public Answer As DialogResult? = Nothing
 
     Private Sub Start()
@@ -40,11 +40,13 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim fields = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
                 Said.Add(CStr(fields.First(Function(x) x.Name = "msgbox_text").GetValue(f)))
-                Dim buttons = fields.FirstOrDefault(Function(x) x.FieldType Is GetType(MessageBoxButtons))
-                Dim yesNo = buttons IsNot Nothing AndAlso
-                    CType(buttons.GetValue(f), MessageBoxButtons) >= MessageBoxButtons.YesNoCancel
-                f.DialogResult = If(Answer, If(yesNo, DialogResult.Yes, DialogResult.OK))
-                Answer = Nothing
+                Dim buttons = CType(fields.First(Function(x) x.FieldType Is GetType(MessageBoxButtons)).GetValue(f), MessageBoxButtons)
+                If buttons = MessageBoxButtons.OK Then
+                    f.DialogResult = DialogResult.OK
+                Else
+                    f.DialogResult = If(Answer, If(buttons >= MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK))
+                    Answer = Nothing
+                End If
                 Return
             End If
             Dim i = handlers.FindIndex(Function(h) h.Key.IsInstanceOfType(f))
