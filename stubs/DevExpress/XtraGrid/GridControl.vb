@@ -75,6 +75,14 @@ Namespace DevExpress.XtraGrid
             AddHandler _grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler _grid.Leave, Sub(s, e) CommitEdit()
             AddHandler _grid.Validating, Sub(s, e) CommitEdit()
+            AddHandler _grid.ControlRemoved, AddressOf GridControlRemoved
+        End Sub
+
+        ''' <summary>Mono gives the focus to the form's next control when the focused cell editor is removed at the end of
+        ''' a cell edit (raising Enter and Leave on that control); the grid takes the focus back first.</summary>
+        Private Sub GridControlRemoved(sender As Object, e As ControlEventArgs)
+            Dim form As Form = FindForm()
+            If form IsNot Nothing AndAlso form.ActiveControl Is e.Control AndAlso _grid.CanFocus Then _grid.Focus()
         End Sub
 
 #Region "Designer members"
