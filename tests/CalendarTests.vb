@@ -25,17 +25,6 @@ Public Class CalendarTests
             End Sub)
     End Sub
 
-    ''' <summary>Types the text into the cell of the row and field, then commits the edit.</summary>
-    Private Shared Sub Type(g As DataGridView, row As Integer, field As String, text As String)
-        Run(Sub()
-                Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = field)
-                g.CurrentCell = g.Rows(row).Cells(col.Index)
-                g.BeginEdit(True)
-                g.EditingControl.Text = text
-                g.EndEdit()
-            End Sub)
-    End Sub
-
     Private Shared Function Shown(g As DataGridView, row As Integer, field As String) As String
         Return Run(Function()
                        Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = field)
@@ -59,11 +48,11 @@ Public Class CalendarTests
             Dim g = Cells(f.GridControl1)
             Assert.Equal(12, Run(Function() g.Rows.Count))
             Assert.Equal("12", Shown(g, 11, "PERIOD_NO"))
-            Type(g, 0, "BEGIN_DATE", "26/12/2090")
-            Type(g, 0, "END_DATE", "25/01/2091")
-            Type(g, 0, "BEGIN_DATE1", "26/12/2090")
-            Type(g, 1, "BEGIN_DATE", "26/01/2091")
-            Type(g, 1, "END_DATE2", "25/02/2091")
+            EditCell(f.GridControl1, 0, "BEGIN_DATE", "26/12/2090")
+            EditCell(f.GridControl1, 0, "END_DATE", "25/01/2091")
+            EditCell(f.GridControl1, 0, "BEGIN_DATE1", "26/12/2090")
+            EditCell(f.GridControl1, 1, "BEGIN_DATE", "26/01/2091")
+            EditCell(f.GridControl1, 1, "END_DATE2", "25/02/2091")
             ' Months and years of the two sets are not grid columns; they go with the row.
             Run(Sub()
                     f.BandedGridView1.SetRowCellValue(0, "MONTH1", "12")
@@ -96,7 +85,7 @@ Public Class CalendarTests
             Dim g = Cells(f.GridControl1)
             Assert.Equal(12, Run(Function() g.Rows.Count))
             For i = 0 To 11
-                Type(g, i, "QTY_DAY", If(i = 1, "20", "22"))
+                EditCell(f.GridControl1, i, "QTY_DAY", If(i = 1, "20", "22"))
             Next
             Assert.Contains(": 262", Run(Function() AllControls(f.GridControl1).First(Function(c) c.Name = "FooterPanel").Text))
             Click(f.BtnSave)
@@ -122,11 +111,11 @@ Public Class CalendarTests
             Dim g = Cells(f.GridControl1)
             Assert.Equal(0, Run(Function() g.Rows.Count))
             Navigator(f.GridControl1, "Append")
-            Type(g, 0, "HOLIDAY_DATE", "01/01/2095")
-            Type(g, 0, "REM", "New year")
+            EditCell(f.GridControl1, 0, "HOLIDAY_DATE", "01/01/2095")
+            EditCell(f.GridControl1, 0, "REM", "New year")
             Navigator(f.GridControl1, "Append")
-            Type(g, 1, "HOLIDAY_DATE", "13/04/2095")
-            Type(g, 1, "REM", "Songkran")
+            EditCell(f.GridControl1, 1, "HOLIDAY_DATE", "13/04/2095")
+            EditCell(f.GridControl1, 1, "REM", "Songkran")
             Click(f.BtnSave)
             Assert.Equal(Saved, LastSaid())
             Assert.Equal(2L, CLng(Scalar("select count(*) from CS_HOLIDAY where YEAR(HOLIDAY_DATE) = 2095")))
@@ -137,7 +126,7 @@ Public Class CalendarTests
             Assert.Equal(2, Run(Function() g.Rows.Count))
             Dim songkran = If(Shown(g, 0, "REM") = "Songkran", 0, 1)
             Assert.Equal("13/04/2095", Shown(g, songkran, "HOLIDAY_DATE"))
-            Type(g, songkran, "REM", "Songkran day")
+            EditCell(f.GridControl1, songkran, "REM", "Songkran day")
             Click(f.BtnSave)
             Assert.Equal(Saved, LastSaid())
             Assert.Equal("Songkran day", Scalar("select REM from CS_HOLIDAY where HOLIDAY_DATE = '2095-04-13'"))
@@ -176,7 +165,7 @@ Public Class CalendarTests
             Dim g = Cells(f.GridControl1)
             For Each d In {"01/05/2097", "05/05/2097", "10/05/2097"}
                 Navigator(f.GridControl1, "Append")
-                Type(g, Run(Function() g.Rows.Count) - 1, "HOLIDAY_DATE", d)
+                EditCell(f.GridControl1, Run(Function() g.Rows.Count) - 1, "HOLIDAY_DATE", d)
             Next
             ' An appended row removed before the save, then a stored one removed after it.
             Run(Sub() g.CurrentCell = g.Rows(2).Cells(0))
@@ -204,14 +193,14 @@ Public Class CalendarTests
             ShowYear(f.TbxYEAR, f.GridControl1, "2098")
             Dim g = Cells(f.GridControl1)
             Navigator(f.GridControl1, "Append")
-            Type(g, 0, "HOLIDAY_DATE", "01/06/2098")
+            EditCell(f.GridControl1, 0, "HOLIDAY_DATE", "01/06/2098")
             Click(f.BtnSave)
             Assert.Equal(Saved, LastSaid())
             ' The same date twice: the second insert fails after the year's rows were deleted.
             Navigator(f.GridControl1, "Append")
-            Type(g, 1, "HOLIDAY_DATE", "02/06/2098")
+            EditCell(f.GridControl1, 1, "HOLIDAY_DATE", "02/06/2098")
             Navigator(f.GridControl1, "Append")
-            Type(g, 2, "HOLIDAY_DATE", "02/06/2098")
+            EditCell(f.GridControl1, 2, "HOLIDAY_DATE", "02/06/2098")
             Click(f.BtnSave)
             Assert.NotEqual(Saved, LastSaid())
             Assert.Equal("2098-06-01", Scalar("select convert(varchar(10), HOLIDAY_DATE, 120) from CS_HOLIDAY where YEAR(HOLIDAY_DATE) = 2098"))
@@ -225,11 +214,11 @@ Public Class CalendarTests
         Try
             ShowYear(p.TbxYEAR, p.GridControl1, "2099")
             Dim g = Cells(p.GridControl1)
-            Type(g, 0, "BEGIN_DATE", "01/01/2099")
+            EditCell(p.GridControl1, 0, "BEGIN_DATE", "01/01/2099")
             Click(p.BtnSave)
             Assert.Equal(Saved, LastSaid())
-            Type(g, 0, "BEGIN_DATE", "02/01/2099")
-            Type(g, 4, "BEGIN_DATE", "31/02/2099")
+            EditCell(p.GridControl1, 0, "BEGIN_DATE", "02/01/2099")
+            EditCell(p.GridControl1, 4, "BEGIN_DATE", "31/02/2099")
             Click(p.BtnSave)
             Assert.NotEqual(Saved, LastSaid())
             Assert.Equal("2099-01-01", Scalar("select convert(varchar(10), BEGIN_DATE, 120) from CS_ROUND where BONUS_YEAR = 2099 and PERIOD_NO = 1"))
