@@ -459,8 +459,7 @@ BEGIN
     END IF;
 END$$
 
--- HOLIDAY save, one call per grid row after the caller deleted the year's rows: adds the holiday and
--- sets CS_CALENDAR.HOLIDAY_FLAG for that year again (Sundays and the year's CS_HOLIDAY dates).
+-- HOLIDAY save, one call per grid row after the caller deleted the year's rows: adds the holiday.
 CREATE OR REPLACE PROCEDURE HOLIDAY_PROC001(p_HOLIDAY_DATE varchar(255), p_REM varchar(255), p_USER_ID varchar(255))
 BEGIN
     DECLARE v_DATE datetime;
@@ -468,10 +467,14 @@ BEGIN
     SET v_DATE = PM_DATE(p_HOLIDAY_DATE);
     INSERT INTO CS_HOLIDAY (HOLIDAY_DATE, REM, USER_ID, UPDATE_TIME)
     VALUES (v_DATE, NULLIF(TRIM(p_REM), ''), p_USER_ID, NOW());
-    UPDATE CS_CALENDAR C
-       SET C.HOLIDAY_FLAG = CASE WHEN DAYOFWEEK(C.CDATE) = 1
-                                   OR EXISTS (SELECT 1 FROM CS_HOLIDAY H WHERE H.HOLIDAY_DATE = C.CDATE) THEN '*' END
-     WHERE C.CDATE >= MAKEDATE(YEAR(v_DATE), 1) AND C.CDATE < MAKEDATE(YEAR(v_DATE) + 1, 1);
 END$$
+
+-- CS_CALENDAR.HOLIDAY_FLAG follows CS_HOLIDAY: a holiday's day is flagged, and a removed holiday's
+-- day goes back to the weekly rule of db/data.sql (Sundays).
+CREATE OR REPLACE TRIGGER CS_HOLIDAY_ADDED AFTER INSERT ON CS_HOLIDAY FOR EACH ROW
+    UPDATE CS_CALENDAR SET HOLIDAY_FLAG = '*' WHERE CDATE = NEW.HOLIDAY_DATE$$
+
+CREATE OR REPLACE TRIGGER CS_HOLIDAY_REMOVED AFTER DELETE ON CS_HOLIDAY FOR EACH ROW
+    UPDATE CS_CALENDAR SET HOLIDAY_FLAG = CASE WHEN DAYOFWEEK(CDATE) = 1 THEN '*' END WHERE CDATE = OLD.HOLIDAY_DATE$$
 
 DELIMITER ;

@@ -6,9 +6,11 @@ top=$(cd "$(dirname "$0")/.." && pwd)
 cd "$top"
 bash scripts/build.sh
 export BRIMELIA_RUN=$(mktemp -d /tmp/brimelia-test.XXXX)
-trap 'bash "$top/scripts/services.sh" stop; rm -rf "$BRIMELIA_RUN"' EXIT
+# On a failure the services' logs are shown before the run folder goes.
+trap 'bash "$top/scripts/services.sh" stop; [ "${rc:-1}" = 0 ] || tail -n 20 "$BRIMELIA_RUN"/*.log; rm -rf "$BRIMELIA_RUN"' EXIT
 bash scripts/services.sh start
-runner=$(ls -d ~/.nuget/packages/xunit.runner.console/*/tools/net48 | tail -n 1)
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
+runner="$packages/xunit.runner.console/2.9.3/tools/net48"
 set +e
 MONO_IOMAP=all xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/net48/BrimeLia.Tests.dll \
   -noappdomain -parallel none -xml "$BRIMELIA_RUN/results.xml" "$@"

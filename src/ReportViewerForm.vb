@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class ReportViewerForm
 
-    Private ReadOnly _reportCode As String
     Private ReadOnly _report As CrystalDecisions.CrystalReports.Engine.ReportClass
     Private ReadOnly _parameters As Hashtable
 
@@ -15,20 +14,10 @@ Public Class ReportViewerForm
     Public Sub New(ByVal reportCode As String, ByVal report As CrystalDecisions.CrystalReports.Engine.ReportClass, ByVal parameters As Hashtable, ByVal title As String)
         InitializeComponent()
 
-        _reportCode = reportCode
         _report = report
         _parameters = If(parameters, New Hashtable)
         Me.Text = title
     End Sub
-
-    ''' <summary>
-    ''' The report code given to the constructor.
-    ''' </summary>
-    Public ReadOnly Property ReportCode() As String
-        Get
-            Return _reportCode
-        End Get
-    End Property
 
     Private Sub ReportViewerForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -129,12 +129,12 @@ Public Class TextBoxSearchPFRF
     End Sub
 
     ''' <summary>
-    ''' Reads the table's rows: display fields, ordered by the key. A filter text matches any
+    ''' Reads the table's rows (each once): display fields, ordered by the key. A filter text matches any
     ''' display field with LIKE and is passed as @FIND.
     ''' </summary>
     Private Function LoadRows(ByVal filter As String) As DataTable
         Dim cmd As SqlCommand = Me.sqlconn.CreateCommand
-        Dim sql As String = "SELECT " & Me.displayFields & " FROM " & Me.tableName
+        Dim sql As String = "SELECT DISTINCT " & Me.displayFields & " FROM " & Me.tableName
         If filter.Trim <> "" Then
             Dim conds As New List(Of String)
             For Each f As String In Me.displayFields.Split(","c)

@@ -265,7 +265,7 @@ Public Class AttendanceTests
         EditCell(f.GridControl1, 2, "SHIFT", "D")
         Assert.Equal({"2", "8"}, Run(Function() {f.TbxTotalOT1.Text, f.TbxTotalST2.Text}))
         Run(Sub() f.BtnSave.PerformClick())
-        Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว" & vbCrLf & "โดยมีการแก้ไข 1 แถว" & vbCrLf & "เพิ่มข้อมูล 1 แถว", Said(Said.Count - 1))
+        Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว" & vbCrLf & "โดยมีการแก้ไข 1 แถว" & vbCrLf & "เพิ่มข้อมูล 1 แถว", LastSaid())
         Assert.Equal("2.00|08:00:00|19:00:00", Db("SELECT CONCAT(OT1_HOUR, '|', DATE_FORMAT(SCAN_TIME1, '%H:%i:%s'), '|', DATE_FORMAT(SCAN_TIME2, '%H:%i:%s')) FROM CS_ATTENDANCE WHERE PCODE = 'T9E01' AND SCAN_DATE = '2075-08-05'"))
         Assert.Equal("2|8.00", Db("SELECT CONCAT(STATUS_CODE, '|', OFF_HOUR) FROM CS_ATTENDANCE WHERE BRANCH = '9' AND PCODE = 'T9E01' AND SCAN_DATE = '2075-08-06'"))
         Assert.Equal("|2.00", Db("SELECT CONCAT(IFNULL(VACATION_TYPE1, ''), '|', OT1) FROM CS_DAILY_DAYOFF WHERE PCODE = 'T9E01' AND VACATION_DATE = '2075-08-05'"))

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Issue 5: departments (PED00), employees (PED01), spouse and children (PED21) and employee history
 ''' (PED22), opened from the menu. Codes start with "5" (this issue) and are unique per test.
@@ -178,10 +176,7 @@ Public Class EmployeeTests
                 f.Close()
             End Sub)
         ' The designer hides PED22's menu item; its link handler still opens the screen.
-        Dim menu = App.Menu()
-        Run(Sub() GetType(MainMenu).GetMethod("NavPR_PED22_LinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
-                Invoke(menu, {menu.NavPR_PED22, Nothing}))
-        Dim h = Find(Of PED22)()
+        Dim h = OpenHidden(Of PED22)(Function(m) m.NavPR_PED22)
         Run(Sub()
                 EnterCode(h.TbxPCODE, "5P4")
                 Dim rows = h.DataTable1.Rows.Cast(Of DataRow)().ToList()

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports DevExpress.XtraNavBar
-
 ''' <summary>
 ''' Issue 6: leave, salary and work-time records (PED04, PED06, PED07, PED08, PED12_EDIT, PED19).
 ''' Their menu items are hidden by the designer, so a hidden link can't be clicked; the screens are
@@ -16,23 +13,17 @@ Public Class LeaveTests
         Raise(box, "OnLeave", EventArgs.Empty)
     End Sub
 
-    Private Shared Function Said(action As Action) As String
-        Dim n = Ui.Said.Count
-        Run(action)
-        Return Run(Function() String.Join(" | ", Ui.Said.Skip(n)))
-    End Function
-
     <Fact>
     Public Sub PED04_LatestYear_OtherYearOnLeave_HoursAndTotalSavedAndReadBack()
         Scalar("DELETE FROM CS_YEARLY_DAYOFF WHERE PCODE = @p0", "L6A01")
         Scalar("INSERT INTO CS_YEARLY_DAYOFF (PCODE, YEAR, NW_HOUR1, NW_TOTAL) VALUES (@p0, 2022, 8, 8), (@p0, 2023, 16, 16)", "L6A01")
         Dim f = OpenHidden(Of PED04)(Function(m) m.NavPR_PED04)
         Try
-            Assert.Equal("", Said(Sub() EnterCode(f.TbxPCODE, "L6A01")))
+            Assert.Equal("", SaidDuring(Sub() EnterCode(f.TbxPCODE, "L6A01")))
             Assert.Equal({"2023", "16.00", "16.00", "UPDATE"}, Run(Function() {f.TbxYEAR.Text, f.TbxNW_HOUR1.Text, f.TbxNW_TOTAL.Text, f.BtnSave.Text}))
             Run(Sub() TypeAndLeave(f.TbxYEAR, "2022"))
             Assert.Equal({"8.00", "8.00"}, Run(Function() {f.TbxNW_HOUR1.Text, f.TbxNW_TOTAL.Text}))
-            Dim msg = Said(Sub()
+            Dim msg = SaidDuring(Sub()
                                f.TbxNW_HOUR2.Text = "4"
                                f.TbxNW_TOTAL.Text = "12"
                                f.BtnSave.PerformClick()
@@ -42,9 +33,9 @@ Public Class LeaveTests
             Assert.Equal({"2022", "4.00", "12.00", App.User}, Run(Function() {f.TbxYEAR.Text, f.TbxNW_HOUR2.Text, f.TbxNW_TOTAL.Text, f.TbxUpdateUser.Text}))
             ' Refusals: no year, then no code.
             Run(Sub() f.TbxYEAR.Text = "")
-            Assert.Equal("กรุณากรอกปี ก่อนสั่งบันทึก", Said(Sub() f.BtnSave.PerformClick()))
+            Assert.Equal("กรุณากรอกปี ก่อนสั่งบันทึก", SaidDuring(Sub() f.BtnSave.PerformClick()))
             Run(Sub() f.BtnClear.PerformClick())
-            Assert.Equal("กรุณากรอกรหัสพนักงาน ก่อนสั่งบันทึก", Said(Sub() f.BtnSave.PerformClick()))
+            Assert.Equal("กรุณากรอกรหัสพนักงาน ก่อนสั่งบันทึก", SaidDuring(Sub() f.BtnSave.PerformClick()))
         Finally
             Run(Sub() f.Close())
         End Try
@@ -57,13 +48,13 @@ Public Class LeaveTests
             "VALUES (@p0, '2024-03-04', 3, 2024, '2', 8, NULL, NULL, 'sick'), (@p0, '2024-03-05', 3, 2024, NULL, NULL, 2.5, '1', 'ot')", "L6B01")
         Dim f = OpenHidden(Of PED06)(Function(m) m.NavPR_PED06)
         Try
-            Assert.Equal("", Said(Sub() EnterCode(f.TbxPCODE, "L6B01")))
+            Assert.Equal("", SaidDuring(Sub() EnterCode(f.TbxPCODE, "L6B01")))
             Assert.Equal({"05/03/2024", "2.50", "ot", "True"}, Run(Function() {f.TbxVACATION_DATE.Text, f.TbxOT1.Text, f.TbxREM.Text, f.ChkMARK_TYPE.Checked.ToString}))
             Run(Sub() TypeAndLeave(f.TbxVACATION_DATE, "04/03/2024"))
             Assert.Equal({"2", "8.00", "", "sick", "False"}, Run(Function() {f.TbxVACATION_TYPE1.Text, f.TbxVACATION_HOUR1.Text, f.TbxOT1.Text, f.TbxREM.Text, f.ChkMARK_TYPE.Checked.ToString}))
-            Assert.Equal(NotFound, Said(Sub() TypeAndLeave(f.TbxVACATION_DATE, "06/03/2024")))
+            Assert.Equal(NotFound, SaidDuring(Sub() TypeAndLeave(f.TbxVACATION_DATE, "06/03/2024")))
             Assert.Equal("", Run(Function() f.TbxREM.Text))
-            Assert.Equal(NotFound, Said(Sub() EnterCode(f.TbxPCODE, "L6B99")))
+            Assert.Equal(NotFound, SaidDuring(Sub() EnterCode(f.TbxPCODE, "L6B99")))
         Finally
             Run(Sub() f.Close())
         End Try
@@ -76,7 +67,7 @@ Public Class LeaveTests
             "VALUES (@p0, '2024-01-01', '2024-01-31', 1, 8, 1, 8), (@p0, '2024-02-01', '2024-02-29', 2, 4, 2, 4)", "L6C01")
         Dim f = OpenHidden(Of PED07)(Function(m) m.NavPR_PED07)
         Try
-            Assert.Equal("", Said(Sub() EnterCode(f.TbxPCODE, "L6C01")))
+            Assert.Equal("", SaidDuring(Sub() EnterCode(f.TbxPCODE, "L6C01")))
             Assert.Equal({"01/02/2024", "29/02/2024", "2", "4.00"}, Run(Function() {f.TbxBEGIN_DATE.Text, f.TbxEND_DATE.Text, f.TbxPERIOD.Text, f.TbxNW_HOUR1.Text}))
             Run(Sub()
                     f.TbxBEGIN_DATE.Text = "01/01/2024"
@@ -90,17 +81,17 @@ Public Class LeaveTests
                     f.TbxNW_HOUR5.Text = "3"
                 End Sub)
             Assert.Equal("13.5", Run(Function() f.TbxNW_TOTAL.Text))
-            Assert.Equal(Saved, Said(Sub() f.BtnSave.PerformClick()))
+            Assert.Equal(Saved, SaidDuring(Sub() f.BtnSave.PerformClick()))
             Assert.Equal(13.5D, CDec(App.Scalar("SELECT NW_TOTAL FROM CS_ROUND_DAYOFF WHERE PCODE = @p0 AND PERIOD = 1", "L6C01")))
             Assert.Equal(3D, CDec(App.Scalar("SELECT NW_HOUR5 FROM CS_ROUND_DAYOFF WHERE PCODE = @p0 AND PERIOD = 1", "L6C01")))
             Assert.Equal(4D, CDec(App.Scalar("SELECT NW_HOUR1 FROM CS_ROUND_DAYOFF WHERE PCODE = @p0 AND PERIOD = 2", "L6C01")))
             Assert.Equal({"01/01/2024", "13.50", App.User}, Run(Function() {f.TbxBEGIN_DATE.Text, f.TbxNW_TOTAL.Text, f.TbxUpdateUser.Text}))
             ' An unknown period is not found and can't be saved; an empty date is refused.
-            Assert.Equal(NotFound, Said(Sub() TypeAndLeave(f.TbxEND_DATE, "30/01/2024")))
+            Assert.Equal(NotFound, SaidDuring(Sub() TypeAndLeave(f.TbxEND_DATE, "30/01/2024")))
             Assert.False(Run(Function() f.BtnSave.Enabled))
             Run(Sub() TypeAndLeave(f.TbxEND_DATE, "31/01/2024"))
             Run(Sub() f.TbxBEGIN_DATE.Text = "")
-            Assert.Equal("กรุณากรอก วันที่เริ่ม ก่อนสั่งบันทึก", Said(Sub() f.BtnSave.PerformClick()))
+            Assert.Equal("กรุณากรอก วันที่เริ่ม ก่อนสั่งบันทึก", SaidDuring(Sub() f.BtnSave.PerformClick()))
         Finally
             Run(Sub() f.Close())
         End Try
@@ -115,7 +106,7 @@ Public Class LeaveTests
             "VALUES (@p0, 2023, '2023-04-01', 'L6G1', 12000), (@p0, 2024, '2024-04-01', 'L6G2', 13000)", "L6D01")
         Dim f = OpenHidden(Of PED08)(Function(m) m.NavPR_PED08)
         Try
-            Assert.Equal("", Said(Sub() EnterCode(f.TbxPCODE, "L6D01")))
+            Assert.Equal("", SaidDuring(Sub() EnterCode(f.TbxPCODE, "L6D01")))
             Assert.Equal({"2024", "01/04/2024", "L6G2", "13000.00"}, Run(Function() {f.TbxYEAR.Text, f.TbxPOS_DATE.Text, f.TbxGCODE.Text, f.TbxNEW_SALARY.Text}))
             Run(Sub()
                     f.TbxYEAR.Text = "2023"
@@ -124,7 +115,7 @@ Public Class LeaveTests
             Assert.Equal({"L6G1", "12000.00"}, Run(Function() {f.TbxGCODE.Text, f.TbxNEW_SALARY.Text}))
             Run(Sub() TypeAndLeave(f.LueED_CODE, "L6E1"))
             Assert.Equal("ปริญญาตรี L6", Run(Function() f.TbxED_NAME.Text))
-            Dim msg = Said(Sub()
+            Dim msg = SaidDuring(Sub()
                                f.TbxNEW_SALARY.Text = "12,500.00"
                                f.ChkFUND_FLAG.Checked = True
                                f.BtnSave.PerformClick()
@@ -138,10 +129,10 @@ Public Class LeaveTests
             ' Education taken off: leaving the emptied lookup empties the name, and both are saved empty.
             Run(Sub() TypeAndLeave(f.LueED_CODE, ""))
             Assert.Equal("", Run(Function() f.TbxED_NAME.Text))
-            Assert.Equal(Saved, Said(Sub() f.BtnSave.PerformClick()))
+            Assert.Equal(Saved, SaidDuring(Sub() f.BtnSave.PerformClick()))
             Assert.Equal(DBNull.Value, App.Scalar("SELECT ED_NAME FROM CS_SALARY WHERE PCODE = @p0 AND YEAR = 2023", "L6D01"))
             Run(Sub() f.TbxPOS_DATE.Text = "")
-            Assert.Equal("กรุณากรอกวันที่ ก่อนสั่งบันทึก", Said(Sub() f.BtnSave.PerformClick()))
+            Assert.Equal("กรุณากรอกวันที่ ก่อนสั่งบันทึก", SaidDuring(Sub() f.BtnSave.PerformClick()))
         Finally
             Run(Sub() f.Close())
         End Try
@@ -155,7 +146,7 @@ Public Class LeaveTests
         Scalar("INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_TYPE1, VACATION_HOUR1, OT1) " &
             "VALUES (@p0, '2024-03-04', '1', 4, NULL), (@p0, '2024-03-05', NULL, NULL, 2), (@p0, '2024-03-06', '2', 8, NULL)", pcode)
         Dim f = OpenHidden(Of PED12_EDIT)(Function(m) m.NavPR_PED12_EDIT)
-        Assert.Equal("", Said(Sub()
+        Assert.Equal("", SaidDuring(Sub()
                                   EnterCode(f.TbxPCODE, pcode)
                                   f.TbxBDATE.Text = "04/03/2024"
                                   TypeAndLeave(f.TbxEDATE, "05/03/2024")
@@ -173,7 +164,7 @@ Public Class LeaveTests
         Try
             Assert.Equal({"04/03/2024", "05/03/2024"}, Run(Function() f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("VACATION_DATE").ToString).ToArray()))
             Assert.True(Run(Function() f.BtnSave.Enabled))
-            Dim msg = Said(Sub()
+            Dim msg = SaidDuring(Sub()
                                EditCell(f.GridControl1, 0, "VACATION_HOUR1", "6")
                                EditCell(f.GridControl1, 1, "OT1", "3.5")
                                EditCell(f.GridControl1, 1, "VACATION_TYPE1", "ลาป่วย")
@@ -187,7 +178,7 @@ Public Class LeaveTests
             Assert.Equal(DBNull.Value, DayValue("L6F01", "USER_ID", "2024-03-06"))
             Assert.Equal(2, Run(Function() f.DataTable1.Rows.Count))
             Run(Sub() f.TbxEDATE.Text = "")
-            Assert.Equal("กรุณากรอก วันที่สิ้นสุด ก่อนสั่งบันทึก", Said(Sub() f.BtnSave.PerformClick()))
+            Assert.Equal("กรุณากรอก วันที่สิ้นสุด ก่อนสั่งบันทึก", SaidDuring(Sub() f.BtnSave.PerformClick()))
         Finally
             Run(Sub() f.Close())
         End Try
@@ -200,11 +191,11 @@ Public Class LeaveTests
             "VALUES (@p0, '2024-03-04', 'A1', 10, 80, NULL, 2024, 3), (@p0, '2024-03-09', 'A2', 3, 24, '*', 2024, 3)", "L6W1")
         Dim f = OpenHidden(Of PED19)(Function(m) m.NavPR_PED19)
         Try
-            Assert.Equal("", Said(Sub() EnterCode(f.TbxGCODE, "L6W1")))
+            Assert.Equal("", SaidDuring(Sub() EnterCode(f.TbxGCODE, "L6W1")))
             Assert.Equal({"09/03/2024", "A2", "3", "24.00", "True"}, Run(Function() {f.TbxWORK_DATE.Text, f.TbxLINE_NO.Text, f.TbxHEAD_MAN.Text, f.TbxDAY_HOUR.Text, f.ChkHOLIDAY_FLAG.Checked.ToString}))
             Run(Sub() TypeAndLeave(f.TbxWORK_DATE, "04/03/2024"))
             Assert.Equal({"A1", "10", "80.00", "False", "2024"}, Run(Function() {f.TbxLINE_NO.Text, f.TbxHEAD_MAN.Text, f.TbxDAY_HOUR.Text, f.ChkHOLIDAY_FLAG.Checked.ToString, f.TbxYEAR.Text}))
-            Assert.Equal(NotFound, Said(Sub() TypeAndLeave(f.TbxWORK_DATE, "05/03/2024")))
+            Assert.Equal(NotFound, SaidDuring(Sub() TypeAndLeave(f.TbxWORK_DATE, "05/03/2024")))
             Assert.Equal("", Run(Function() f.TbxLINE_NO.Text))
         Finally
             Run(Sub() f.Close())
@@ -217,7 +208,7 @@ Public Class LeaveTests
     Public Sub PED12_EDIT_RowThatFails_KeepsNoRowOfTheSave()
         Dim f = OpenDays("L6F02")
         Try
-            Dim msg = Said(Sub()
+            Dim msg = SaidDuring(Sub()
                                EditCell(f.GridControl1, 0, "VACATION_HOUR1", "7")
                                EditCell(f.GridControl1, 1, "VACATION_DATE", "31/02/2024")
                                f.BtnSave.PerformClick()
@@ -226,7 +217,7 @@ Public Class LeaveTests
             Assert.Equal(4D, CDec(DayValue("L6F02", "VACATION_HOUR1", "2024-03-04")))
             Assert.Equal(DBNull.Value, DayValue("L6F02", "USER_ID", "2024-03-04"))
             ' The same connection then saves normally: nothing of the failed batch is left over.
-            msg = Said(Sub()
+            msg = SaidDuring(Sub()
                            EditCell(f.GridControl1, 0, "VACATION_HOUR1", "5")
                            f.BtnSave.PerformClick()
                        End Sub)
@@ -247,7 +238,7 @@ Public Class LeaveTests
             Run(Sub() EnterCode(f.TbxPCODE, "L6A02"))
             Run(Sub() TypeAndLeave(f.TbxYEAR, "2024"))
             Assert.Equal({"ADD", ""}, Run(Function() {f.BtnSave.Text, f.TbxNW_HOUR1.Text}))
-            Dim msg = Said(Sub()
+            Dim msg = SaidDuring(Sub()
                                f.TbxNW_HOUR3.Text = "1,200.50"
                                f.TbxNW_TOTAL.Text = "1,200.50"
                                f.BtnSave.PerformClick()

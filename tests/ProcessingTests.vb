@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevExpress.XtraNavBar
 
 ''' <summary>
@@ -33,14 +32,12 @@ Public Class ProcessingTests
     ''' <summary>Fills a date screen's two boxes (PEP05/06/09: begin/end; PEP14/15: year/date), clicks it, returns what it said.</summary>
     Private Shared Function RunScreen(f As Form, box1 As String, value1 As String, box2 As String, value2 As String,
                                       Optional answer As DialogResult? = Nothing) As String
-        Dim before = Run(Function() Said.Count)
-        Run(Sub()
-                Ctl(f, box1).Text = value1
-                Ctl(f, box2).Text = value2
-                Ui.Answer = answer
-                CType(Ctl(f, "BtnSave"), Button).PerformClick()
-            End Sub)
-        Return Run(Function() String.Join(" | ", Said.Skip(before)))
+        Return SaidDuring(Sub()
+                              Ctl(f, box1).Text = value1
+                              Ctl(f, box2).Text = value2
+                              Ui.Answer = answer
+                              CType(Ctl(f, "BtnSave"), Button).PerformClick()
+                          End Sub)
     End Function
 
     ''' <summary>Runs PEP05/06/09 for the period, confirmed; the button is then disabled.</summary>

@@ -60,11 +60,7 @@ Public Class ReportTests
             Assert.Equal("", Run(Function() f.ReportViewerMini1.CrystalReportViewer1.Text))
 
             ' Typing the code and Enter loads the employee, as a user does; then the print button.
-            Run(Sub()
-                    f.TbxPCODE.Text = code
-                    GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).
-                        Invoke(f.TbxPCODE.PopUpTextBox, {New KeyEventArgs(Keys.Enter)})
-                End Sub)
+            Run(Sub() EnterCode(f.TbxPCODE, code))
             Assert.Equal("ทดสอบ รายงาน", Run(Function() f.TbxPNAME.Text))
             Run(Sub() f.btnViewReport.PerformClick())
             Assert.Equal("Report: PED01_Report.rpt" & vbCrLf & "Parameters:" & vbCrLf & "  PCODE = " & code & vbCrLf & Logon() & vbCrLf,

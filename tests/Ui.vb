@@ -96,8 +96,15 @@ Public Module Ui
         Return Run(Function() Application.OpenForms.OfType(Of T)().LastOrDefault())
     End Function
 
-    ''' <summary>The last message box text, cleared for the next step.</summary>
+    ''' <summary>The last message box text.</summary>
     Public Function LastSaid() As String
         Return Run(Function() If(Said.Count = 0, Nothing, Said(Said.Count - 1)))
+    End Function
+
+    ''' <summary>Runs the action and returns the texts of the message boxes it showed, joined with " | ".</summary>
+    Public Function SaidDuring(action As Action) As String
+        Dim before = Run(Function() Said.Count)
+        Run(action)
+        Return Run(Function() String.Join(" | ", Said.Skip(before)))
     End Function
 End Module
