@@ -18,7 +18,7 @@ Namespace CrystalDecisions.Windows.Forms
             Controls.Add(_box)
         End Sub
 
-        ''' <summary>The report shown: a ReportDocument, an ICachedReport (its CreateReport() is shown) or Nothing (clears).</summary>
+        ''' <summary>The report shown: a ReportDocument, or Nothing (clears).</summary>
         Public Property ReportSource As Object
             Get
                 Return _reportSource
@@ -41,8 +41,6 @@ Namespace CrystalDecisions.Windows.Forms
 
         Private Shared Function Describe(source As Object) As String
             If source Is Nothing Then Return ""
-            Dim cached = TryCast(source, CrystalDecisions.ReportSource.ICachedReport)
-            If cached IsNot Nothing Then source = cached.CreateReport()
             Dim report = TryCast(source, CrystalDecisions.CrystalReports.Engine.ReportDocument)
             If report Is Nothing Then Return "Report: " & source.ToString()
 

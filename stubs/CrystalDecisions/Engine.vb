@@ -24,13 +24,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         ''' <summary>Sets a parameter's value; setting the same name again (in any case) replaces the value in its place.</summary>
         Public Sub SetParameterValue(name As String, value As Object)
-            If String.IsNullOrEmpty(name) Then Throw New ArgumentException("A parameter name is required.", NameOf(name))
-            Dim index = _parameters.Keys.Cast(Of String)().ToList().FindIndex(Function(k) String.Equals(k, name, StringComparison.OrdinalIgnoreCase))
-            If index >= 0 Then
-                _parameters(index) = value
-            Else
-                _parameters.Add(name, value)
-            End If
+            _parameters(name) = value
         End Sub
 
         ''' <summary>The parameter values given, name to value, in the order first given (read-only view).</summary>
@@ -40,27 +34,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
+        ''' <summary>Keeps the server and database (the viewer shows them); the user and password are not used.</summary>
         Public Sub SetDatabaseLogon(user As String, password As String, server As String, database As String)
-            _logonUser = user
-            _logonPassword = password
             _logonServer = server
             _logonDatabase = database
         End Sub
 
-        Private _logonUser, _logonPassword, _logonServer, _logonDatabase As String
-
-        ''' <summary>The user name given to SetDatabaseLogon (Nothing before).</summary>
-        Public ReadOnly Property LogonUserName As String
-            Get
-                Return _logonUser
-            End Get
-        End Property
-
-        Public ReadOnly Property LogonPassword As String
-            Get
-                Return _logonPassword
-            End Get
-        End Property
+        Private _logonServer, _logonDatabase As String
 
         Public ReadOnly Property LogonServerName As String
             Get
@@ -117,12 +97,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Return _items(index)
             End Get
         End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _items.Count
-            End Get
-        End Property
     End Class
 
     ''' <summary>A parameter field of the layout; with no layout, it is an empty placeholder.</summary>
@@ -141,12 +115,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
                     _items.Add(New ParameterFieldDefinition())
                 End While
                 Return _items(index)
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _items.Count
             End Get
         End Property
     End Class

@@ -15,8 +15,9 @@ Namespace CrystalDecisions.ReportSource
         Private Sub New()
         End Sub
 
-        ''' <summary>How long a cached report is kept when nothing else is given.</summary>
-        Public Shared ReadOnly DEFAULT_TIMEOUT As TimeSpan = TimeSpan.FromHours(48)
+        ''' <summary>How long a cached report is kept when nothing else is given. The value is this stand-in's own
+        ''' choice: nothing caches reports here, so nothing reads it.</summary>
+        Public Shared ReadOnly DEFAULT_TIMEOUT As TimeSpan = TimeSpan.FromMinutes(20)
     End Class
 
 End Namespace

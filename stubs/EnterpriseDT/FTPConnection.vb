@@ -35,24 +35,19 @@ Namespace EnterpriseDT.Net.Ftp
             _connected = False
         End Sub
 
-        ''' <summary>The remote directory, absolute from the FTP root ("/a/b"); a name without a leading "/"
-        ''' is taken relative to the current one. Setting it checks that the directory exists.</summary>
-        Public Property ServerDirectory As String
-            Get
-                Return _directory
-            End Get
+        ''' <summary>The remote directory, absolute from the FTP root ("/a/b"). Setting it checks that the directory exists.</summary>
+        Public WriteOnly Property ServerDirectory As String
             Set(value As String)
                 CheckConnected()
-                Dim target = CombinePath(_directory, value)
-                ListNames(target)
-                _directory = target
+                ListNames(value)
+                _directory = value
             End Set
         End Property
 
         ''' <summary>Stores localPath as remoteFile in the current directory, replacing it if it exists.</summary>
         Public Sub UploadFile(localPath As String, remoteFile As String)
             CheckConnected()
-            Dim request = CreateRequest(CombinePath(_directory, remoteFile), System.Net.WebRequestMethods.Ftp.UploadFile)
+            Dim request = CreateRequest(_directory & "/" & remoteFile, System.Net.WebRequestMethods.Ftp.UploadFile)
             Dim data = IO.File.ReadAllBytes(localPath)
             request.ContentLength = data.Length
             Using stream = request.GetRequestStream()
@@ -64,7 +59,7 @@ Namespace EnterpriseDT.Net.Ftp
         ''' <summary>Copies remoteFile of the current directory to localPath, replacing it if it exists.</summary>
         Public Sub DownloadFile(localPath As String, remoteFile As String)
             CheckConnected()
-            Dim request = CreateRequest(CombinePath(_directory, remoteFile), System.Net.WebRequestMethods.Ftp.DownloadFile)
+            Dim request = CreateRequest(_directory & "/" & remoteFile, System.Net.WebRequestMethods.Ftp.DownloadFile)
             Using response = request.GetResponse(), stream = response.GetResponseStream(), file = IO.File.Create(localPath)
                 stream.CopyTo(file)
             End Using
@@ -97,20 +92,6 @@ Namespace EnterpriseDT.Net.Ftp
                 End While
             End Using
             Return names.ToArray()
-        End Function
-
-        ''' <summary>name taken from directory (or from the root if it starts with "/"), with "." and ".." resolved.</summary>
-        Private Shared Function CombinePath(directory As String, name As String) As String
-            If String.IsNullOrEmpty(name) Then Return directory
-            Dim parts As New List(Of String)()
-            For Each part In (If(name.StartsWith("/"), "", directory) & "/" & name).Split("/"c)
-                If part = ".." Then
-                    If parts.Count > 0 Then parts.RemoveAt(parts.Count - 1)
-                ElseIf part.Length > 0 AndAlso part <> "." Then
-                    parts.Add(part)
-                End If
-            Next
-            Return "/" & String.Join("/", parts)
         End Function
 
         ''' <summary>A request for an absolute path from the FTP root ("%2F" makes the path absolute, not

@@ -14,20 +14,14 @@ Namespace DevExpress.Utils
 
     Public Enum FormatType
         None
-        Numeric
-        DateTime
-        Custom
     End Enum
 
     Public Enum DefaultBoolean
         [True]
-        [False]
-        [Default]
     End Enum
 
     ''' <summary>Display format of a value (grid columns): FormatString is a .NET format string.</summary>
     Public Class FormatInfo
-        Public Property FormatType As FormatType = FormatType.None
         Public Property FormatString As String = ""
     End Class
 

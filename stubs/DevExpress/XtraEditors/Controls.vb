@@ -8,65 +8,36 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum BorderStyles
         [Default]
         NoBorder
-        Simple
-        Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
     End Enum
 
     Public Enum ButtonPredefines
-        Glyph
         Ellipsis
         Combo
-        DropDown
-        Close
-        OK
-        Delete
     End Enum
 
     Public Enum SearchMode
-        OnlyInPopup
         AutoComplete
-        AutoFilter
     End Enum
 
     Public Enum StyleIndeterminate
-        Inactive
-        Grayed
-        Checked
         Unchecked
     End Enum
 
     Public Enum PictureSizeMode
         Clip
-        Stretch
         Zoom
-        Squeeze
     End Enum
 
     ''' <summary>A button of a ButtonEdit (or of a lookup/combo): the same instance is passed to ButtonClick.</summary>
     Public Class EditorButton
-        Public Sub New()
-            Me.New(ButtonPredefines.Ellipsis)
-        End Sub
-
         Public Sub New(kind As ButtonPredefines)
             Me.Kind = kind
         End Sub
 
         Public Property Kind As ButtonPredefines
-        Public Property Caption As String = ""
 
         Friend Function DisplayText() As String
-            If Caption <> "" Then Return Caption
-            Select Case Kind
-                Case ButtonPredefines.Combo, ButtonPredefines.DropDown : Return "▼"
-                Case ButtonPredefines.Close, ButtonPredefines.Delete : Return "x"
-                Case ButtonPredefines.OK : Return "OK"
-                Case Else : Return "..."
-            End Select
+            Return If(Kind = ButtonPredefines.Combo, "▼", "...")
         End Function
     End Class
 

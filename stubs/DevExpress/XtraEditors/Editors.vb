@@ -74,13 +74,6 @@ Namespace DevExpress.XtraEditors
             Controls.Add(ctl)
         End Sub
 
-        ''' <summary>The WinForms control doing the work (a TextBox, CheckBox, ...).</summary>
-        Protected ReadOnly Property InnerControl As Control
-            Get
-                Return _inner
-            End Get
-        End Property
-
         Protected Overridable Function FocusTarget() As Control
             Return _inner
         End Function
@@ -302,11 +295,8 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>Shows a drop-down list under the editor; pick gets the chosen line's index.</summary>
         Protected Sub ShowPopup(lines As IList(Of String), selected As Integer, width As Integer, pick As Action(Of Integer))
-            _popup = PopupList.Show(Me, lines, selected, width, pick)
+            PopupList.Show(Me, lines, selected, width, pick)
         End Sub
-
-        ' The ListBox of the last drop-down shown (a click on a line picks it).
-        Private _popup As ListBox
     End Class
 
     ''' <summary>A ButtonEdit whose button lists Properties.Items; the text stays free to type.</summary>
@@ -431,8 +421,6 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly _check As CheckBox
         Private _showing As Boolean
 
-        Public Event CheckedChanged As EventHandler
-
         Public Sub New()
             _check = New CheckBox With {.AutoSize = False}
             AttachInner(_check)
@@ -460,7 +448,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private Sub CheckChanged(sender As Object, e As EventArgs)
-            RaiseEvent CheckedChanged(Me, EventArgs.Empty)
             If _showing Then Return
             EditValueField = Properties.ValueOf(_check.Checked)
             OnEditValueChanged(EventArgs.Empty)
@@ -491,8 +478,6 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly _radios As New List(Of RadioButton)
         Private _index As Integer = -1
         Private _syncing As Boolean
-
-        Public Event SelectedIndexChanged As EventHandler
 
         Public Sub New()
             _panel = New Panel()
@@ -525,7 +510,6 @@ Namespace DevExpress.XtraEditors
             _index = i
             SyncRadios()
             EditValueField = If(i < 0, Nothing, Properties.Items(i).Value)
-            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             OnEditValueChanged(EventArgs.Empty)
         End Sub
 
@@ -541,7 +525,6 @@ Namespace DevExpress.XtraEditors
             If found <> _index Then
                 _index = found
                 SyncRadios()
-                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             End If
         End Sub
 
@@ -639,16 +622,12 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnPropertiesChanged()
             MyBase.OnPropertiesChanged()
             If _picture Is Nothing Then Return
-            Select Case Properties.SizeMode
-                Case PictureSizeMode.Stretch : _picture.SizeMode = PictureBoxSizeMode.StretchImage
-                Case PictureSizeMode.Zoom, PictureSizeMode.Squeeze : _picture.SizeMode = PictureBoxSizeMode.Zoom
-                Case Else : _picture.SizeMode = PictureBoxSizeMode.Normal
-            End Select
+            _picture.SizeMode = If(Properties.SizeMode = PictureSizeMode.Zoom, PictureBoxSizeMode.Zoom, PictureBoxSizeMode.Normal)
             _picture.BorderStyle = If(Properties.BorderStyle = BorderStyles.NoBorder, BorderStyle.None, BorderStyle.FixedSingle)
         End Sub
     End Class
 
-    ''' <summary>A WinForms ProgressBar; Position is kept within Properties.Minimum..Maximum (0..100).</summary>
+    ''' <summary>A WinForms ProgressBar; Position is kept within 0..100.</summary>
     Public Class ProgressBarControl
         Inherits BaseEdit
 
@@ -661,14 +640,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Function CreateProperties() As RepositoryItem
-            Return New RepositoryItemProgressBar()
+            Return New RepositoryItem()
         End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemProgressBar
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemProgressBar)
-            End Get
-        End Property
 
         Public Property Position As Integer
             Get
@@ -686,19 +659,11 @@ Namespace DevExpress.XtraEditors
         Private Function Clamp(v As Object) As Integer
             Dim n As Integer = 0
             If v IsNot Nothing AndAlso v IsNot DBNull.Value Then n = CInt(v)
-            Return Math.Max(Properties.Minimum, Math.Min(Properties.Maximum, n))
+            Return Math.Max(0, Math.Min(100, n))
         End Function
 
         Protected Overrides Sub ShowEditValue()
-            _bar.Value = Math.Max(_bar.Minimum, Math.Min(_bar.Maximum, Clamp(EditValueField)))
-        End Sub
-
-        Protected Overrides Sub OnPropertiesChanged()
-            MyBase.OnPropertiesChanged()
-            If _bar Is Nothing Then Return
-            _bar.Minimum = Math.Min(Properties.Minimum, Properties.Maximum)
-            _bar.Maximum = Properties.Maximum
-            ShowEditValue()
+            _bar.Value = Clamp(EditValueField)
         End Sub
     End Class
 
@@ -707,7 +672,7 @@ Namespace DevExpress.XtraEditors
         Private Sub New()
         End Sub
 
-        Public Shared Function Show(owner As Control, lines As IList(Of String), selected As Integer, width As Integer, pick As Action(Of Integer)) As ListBox
+        Public Shared Sub Show(owner As Control, lines As IList(Of String), selected As Integer, width As Integer, pick As Action(Of Integer))
             Dim list As New ListBox With {.IntegralHeight = False, .BorderStyle = BorderStyle.FixedSingle}
             For Each l As String In lines
                 list.Items.Add(l)
@@ -735,8 +700,7 @@ Namespace DevExpress.XtraEditors
                 End Sub
             drop.Show(owner, New Point(0, owner.Height))
             list.Focus()
-            Return list
-        End Function
+        End Sub
     End Class
 
 End Namespace

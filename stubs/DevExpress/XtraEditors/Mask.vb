@@ -7,13 +7,8 @@ Namespace DevExpress.XtraEditors.Mask
 
     Public Enum MaskType
         None
-        DateTime
-        DateTimeAdvancingCaret
         Numeric
         RegEx
-        Regular
-        Simple
-        Custom
     End Enum
 
     Public Class MaskProperties
@@ -49,7 +44,7 @@ Namespace DevExpress.XtraEditors.Mask
             Select Case _type
                 Case MaskType.Numeric
                     Return Regex.IsMatch(text, NumericPattern())
-                Case MaskType.RegEx, MaskType.Regular
+                Case MaskType.RegEx
                     If _mask = "" Then Return True
                     Return Engine().Viable(text)
                 Case Else
@@ -63,7 +58,7 @@ Namespace DevExpress.XtraEditors.Mask
         ''' </summary>
         Friend Sub FilterKeyPress(tb As TextBoxBase, e As KeyPressEventArgs)
             If e.Handled OrElse Char.IsControl(e.KeyChar) OrElse tb.ReadOnly Then Return
-            If _type <> MaskType.Numeric AndAlso _type <> MaskType.RegEx AndAlso _type <> MaskType.Regular Then Return
+            If _type <> MaskType.Numeric AndAlso _type <> MaskType.RegEx Then Return
             Dim text As String = tb.Text
             Dim start As Integer = Math.Min(tb.SelectionStart, text.Length)
             Dim len As Integer = Math.Min(tb.SelectionLength, text.Length - start)

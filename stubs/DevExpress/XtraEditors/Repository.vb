@@ -181,7 +181,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property NullText As String = ""
         Public Property PopupWidth As Integer = 0
-        Public Property SearchMode As SearchMode = SearchMode.OnlyInPopup
+        Public Property SearchMode As SearchMode
 
         ''' <summary>The cell of row rowIndex in column fieldName, or Nothing when there is no such row or column.</summary>
         Public Function GetDataSourceValue(fieldName As String, rowIndex As Integer) As Object
@@ -298,8 +298,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
-        Public Property NullStyle As StyleIndeterminate = StyleIndeterminate.Grayed
+        Public Property NullStyle As StyleIndeterminate
 
         ''' <summary>Whether a stored value means checked.</summary>
         Friend Function IsChecked(value As Object) As Boolean
@@ -348,33 +347,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public Property AllowFocused As Boolean = True
-    End Class
-
-    Public Class RepositoryItemProgressBar
-        Inherits RepositoryItem
-
-        Private _min As Integer = 0
-        Private _max As Integer = 100
-
-        Public Property Minimum As Integer
-            Get
-                Return _min
-            End Get
-            Set(value As Integer)
-                _min = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property Maximum As Integer
-            Get
-                Return _max
-            End Get
-            Set(value As Integer)
-                _max = value
-                OnChanged()
-            End Set
-        End Property
     End Class
 
     ''' <summary>The editors a grid holds (GridControl.RepositoryItems).</summary>

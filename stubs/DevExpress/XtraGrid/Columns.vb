@@ -22,7 +22,6 @@ Namespace DevExpress.XtraGrid.Columns
         Private ReadOnly _summaryItem As New GridSummaryItem
         Private ReadOnly _displayFormat As New FormatInfo
         Private ReadOnly _appearanceCell As New AppearanceObject
-        Private ReadOnly _appearanceHeader As New AppearanceObject
 
         ''' <summary>The view whose Columns hold this column.</summary>
         Friend View As ColumnView
@@ -124,12 +123,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        Public ReadOnly Property AppearanceHeader As AppearanceObject
-            Get
-                Return _appearanceHeader
-            End Get
-        End Property
-
         Friend Sub Changed()
             If View IsNot Nothing Then View.OnLayoutChanged()
         End Sub
@@ -161,7 +154,7 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowFocus As Boolean = True
     End Class
 
-    ''' <summary>The columns of a view. Item(name) finds a column by FieldName, then by Name; the same object every time.</summary>
+    ''' <summary>The columns of a view. Item(name) finds a column by FieldName; the same object every time.</summary>
     Public Class GridColumnCollection
         Implements IEnumerable(Of GridColumn)
 
@@ -184,7 +177,7 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        ''' <summary>The column whose FieldName (or else Name) is fieldName; Nothing when there is none.</summary>
+        ''' <summary>The column whose FieldName is fieldName; Nothing when there is none.</summary>
         Default Public ReadOnly Property Item(fieldName As String) As GridColumn
             Get
                 Return Find(fieldName)
@@ -192,17 +185,7 @@ Namespace DevExpress.XtraGrid.Columns
         End Property
 
         Friend Function Find(fieldName As String) As GridColumn
-            If fieldName Is Nothing Then Return Nothing
-            For Each c As GridColumn In _list
-                If c.FieldName = fieldName Then Return c
-            Next
-            For Each c As GridColumn In _list
-                If c.Name = fieldName Then Return c
-            Next
-            For Each c As GridColumn In _list
-                If String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase) Then Return c
-            Next
-            Return Nothing
+            Return _list.Find(Function(c) c.FieldName = fieldName)
         End Function
 
         Public Sub Add(column As GridColumn)

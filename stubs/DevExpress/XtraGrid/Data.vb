@@ -5,20 +5,13 @@ Namespace DevExpress.Data
 
     ''' <summary>Sort order of a column (designer value only; the stand-in does not sort by it).</summary>
     Public Enum ColumnSortOrder
-        None = 0
-        Ascending = 1
-        Descending = 2
+        None
     End Enum
 
     ''' <summary>Kind of footer summary of a grid column. Sum is shown under the grid.</summary>
     Public Enum SummaryItemType
-        Sum = 0
-        Min = 1
-        Max = 2
-        Count = 3
-        Average = 4
-        Custom = 5
-        None = 6
+        None
+        Sum
     End Enum
 
 End Namespace

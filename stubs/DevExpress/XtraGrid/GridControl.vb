@@ -247,9 +247,6 @@ Namespace DevExpress.XtraGrid
                 If _grid.IsCurrentCellInEditMode Then _grid.EndEdit(DataGridViewDataErrorContexts.LeaveControl)
                 Dim row As Integer = If(_grid.CurrentCell Is Nothing, -1, _grid.CurrentCell.RowIndex)
                 Dim colIndex As Integer = If(_grid.CurrentCell Is Nothing, 0, _grid.CurrentCell.ColumnIndex)
-                If view IsNot Nothing AndAlso view.Columns.Count = 0 AndAlso _table IsNot Nothing AndAlso _table.Columns.Count > 0 Then
-                    view.PopulateColumns(_table)
-                End If
                 Dim gv As GridView = TryCast(view, GridView)
                 Dim autoWidth As Boolean = gv Is Nothing OrElse gv.OptionsView.ColumnAutoWidth
                 _grid.DataSource = Nothing
@@ -349,21 +346,11 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        Friend Property FocusedColumn As GridColumn
+        Friend ReadOnly Property FocusedColumn As GridColumn
             Get
                 If _grid.CurrentCell Is Nothing Then Return Nothing
                 Return ColumnAt(_grid.CurrentCell.ColumnIndex)
             End Get
-            Set(value As GridColumn)
-                Dim row As Integer = FocusedRowHandle
-                If row < 0 OrElse row >= _grid.Rows.Count Then Return
-                For i As Integer = 0 To _grid.Columns.Count - 1
-                    If ColumnAt(i) Is value Then
-                        _grid.CurrentCell = _grid.Rows(row).Cells(i)
-                        Return
-                    End If
-                Next
-            End Set
         End Property
 
         Friend Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
@@ -386,7 +373,7 @@ Namespace DevExpress.XtraGrid
             EndRowEdit(drv)
             If rowHandle < _grid.Rows.Count Then _grid.InvalidateRow(rowHandle)
             Dim view As ColumnView = ShownView
-            If view IsNot Nothing Then view.RaiseCellValueChanged(New CellValueChangedEventArgs(rowHandle, view.Columns(fieldName), drv(fieldName)))
+            If view IsNot Nothing Then view.RaiseCellValueChanged(New CellValueChangedEventArgs(view.Columns(fieldName)))
             UpdateFooter()
         End Sub
 
@@ -414,9 +401,8 @@ Namespace DevExpress.XtraGrid
             Dim drv As DataRowView = RowView(e.RowIndex)
             If gc Is Nothing OrElse drv Is Nothing Then Return
             EndRowEdit(drv)
-            Dim value As Object = If(_table.Columns.Contains(gc.FieldName), drv(gc.FieldName), DBNull.Value)
             Dim view As ColumnView = ShownView
-            If view IsNot Nothing Then view.RaiseCellValueChanged(New CellValueChangedEventArgs(e.RowIndex, gc, value))
+            If view IsNot Nothing Then view.RaiseCellValueChanged(New CellValueChangedEventArgs(gc))
             UpdateFooter()
         End Sub
 
@@ -425,11 +411,10 @@ Namespace DevExpress.XtraGrid
             Dim row As Integer = FocusedRowHandle
             If row = _lastRow Then Return
             EndRowEdit(_lastRowView)
-            Dim previous As Integer = _lastRow
             _lastRow = row
             _lastRowView = RowView(row)
             Dim view As ColumnView = ShownView
-            If view IsNot Nothing Then view.RaiseFocusedRowChanged(New FocusedRowChangedEventArgs(previous, row))
+            If view IsNot Nothing Then view.RaiseFocusedRowChanged(New FocusedRowChangedEventArgs())
         End Sub
 
         Private Sub GridCellClick(sender As Object, e As DataGridViewCellEventArgs)
@@ -459,16 +444,19 @@ Namespace DevExpress.XtraGrid
 
         Private Sub GridCellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             Dim gc As GridColumn = ColumnAt(e.ColumnIndex)
-            If gc Is Nothing OrElse e.Value Is Nothing OrElse TypeOf e.Value Is DBNull Then Return
-            Dim fmt As String = gc.DisplayFormat.FormatString
-            If String.IsNullOrEmpty(fmt) OrElse Not TypeOf e.Value Is IFormattable Then Return
-            If fmt.Contains("{0") Then
-                e.Value = String.Format(CultureInfo.CurrentCulture, fmt, e.Value)
-            Else
-                e.Value = DirectCast(e.Value, IFormattable).ToString(fmt, CultureInfo.CurrentCulture)
-            End If
+            Dim text As String = If(gc Is Nothing, Nothing, Formatted(gc, e.Value))
+            If text Is Nothing Then Return
+            e.Value = text
             e.FormattingApplied = True
         End Sub
+
+        ''' <summary>A value as the column's DisplayFormat.FormatString shows it; Nothing when no format applies to it.</summary>
+        Private Shared Function Formatted(gc As GridColumn, v As Object) As String
+            Dim fmt As String = gc.DisplayFormat.FormatString
+            If String.IsNullOrEmpty(fmt) OrElse Not TypeOf v Is IFormattable Then Return Nothing
+            If fmt.Contains("{0") Then Return String.Format(CultureInfo.CurrentCulture, fmt, v)
+            Return DirectCast(v, IFormattable).ToString(fmt, CultureInfo.CurrentCulture)
+        End Function
 
         Private Sub GridEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
             Dim tb As TextBoxBase = TryCast(e.Control, TextBoxBase)
@@ -495,25 +483,7 @@ Namespace DevExpress.XtraGrid
             Select Case kind
                 Case "Append" : AppendRow()
                 Case "Remove" : RemoveFocusedRow()
-                Case "First" : MoveFocus(0)
-                Case "Last" : MoveFocus(_bs.Count - 1)
-                Case "Prev" : MoveFocus(FocusedRowHandle - 1)
-                Case "Next" : MoveFocus(FocusedRowHandle + 1)
-                Case "PrevPage" : MoveFocus(FocusedRowHandle - Math.Max(1, _grid.DisplayedRowCount(False)))
-                Case "NextPage" : MoveFocus(FocusedRowHandle + Math.Max(1, _grid.DisplayedRowCount(False)))
-                Case "Edit" : _grid.BeginEdit(True)
-                Case "EndEdit" : CommitEdit()
-                Case "CancelEdit"
-                    _grid.CancelEdit()
-                    Dim drv As DataRowView = RowView(FocusedRowHandle)
-                    If drv IsNot Nothing AndAlso (drv.IsEdit OrElse drv.IsNew) Then drv.CancelEdit()
             End Select
-        End Sub
-
-        Private Sub MoveFocus(row As Integer)
-            If _bs.Count = 0 Then Return
-            CommitEdit()
-            FocusedRowHandle = Math.Max(0, Math.Min(_bs.Count - 1, row))
         End Sub
 
         ''' <summary>Adds a new row to the bound table and focuses it. A row missing a required value is added to the table
@@ -616,7 +586,7 @@ Namespace DevExpress.XtraGrid
                            TypeOf v Is Single OrElse TypeOf v Is Double OrElse TypeOf v Is Decimal Then
                         cell.SetCellValue(Convert.ToDouble(v, CultureInfo.InvariantCulture))
                     Else
-                        cell.SetCellValue(CellText(gc, v))
+                        cell.SetCellValue(If(Formatted(gc, v), Convert.ToString(v, CultureInfo.CurrentCulture)))
                     End If
                 Next
             Next
@@ -624,15 +594,6 @@ Namespace DevExpress.XtraGrid
                 book.Write(fs)
             End Using
         End Sub
-
-        Private Shared Function CellText(gc As GridColumn, v As Object) As String
-            Dim fmt As String = gc.DisplayFormat.FormatString
-            If Not String.IsNullOrEmpty(fmt) AndAlso TypeOf v Is IFormattable Then
-                If fmt.Contains("{0") Then Return String.Format(CultureInfo.CurrentCulture, fmt, v)
-                Return DirectCast(v, IFormattable).ToString(fmt, CultureInfo.CurrentCulture)
-            End If
-            Return Convert.ToString(v, CultureInfo.CurrentCulture)
-        End Function
 
 #End Region
 
@@ -682,9 +643,7 @@ Namespace DevExpress.XtraGrid
 
     ''' <summary>Footer summary settings of a column.</summary>
     Public Class GridSummaryItem
-        Public Property SummaryType As Global.DevExpress.Data.SummaryItemType = Global.DevExpress.Data.SummaryItemType.None
-        Public Property FieldName As String = ""
-        Public Property DisplayFormat As String = ""
+        Public Property SummaryType As Global.DevExpress.Data.SummaryItemType
     End Class
 
     ''' <summary>The views of a grid (GridControl.ViewCollection).</summary>

@@ -4,7 +4,7 @@
 
 Namespace DevExpress.XtraEditors
 
-    ''' <summary>A bar of buttons that move through, add and delete the rows of the grid it belongs to.</summary>
+    ''' <summary>A bar of buttons under a grid; Append and Remove add and delete its rows, the others are only shown.</summary>
     Public Class ControlNavigator
         Inherits Control
 

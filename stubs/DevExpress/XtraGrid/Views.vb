@@ -119,16 +119,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Set
         End Property
 
-        Public Property FocusedColumn As GridColumn
+        Public ReadOnly Property FocusedColumn As GridColumn
             Get
                 Dim g As Global.DevExpress.XtraGrid.GridControl = ShownBy
                 If g Is Nothing Then Return Nothing
                 Return g.FocusedColumn
             End Get
-            Set(value As GridColumn)
-                Dim g As Global.DevExpress.XtraGrid.GridControl = ShownBy
-                If g IsNot Nothing Then g.FocusedColumn = value
-            End Set
         End Property
 
         ''' <summary>Index in the bound DataTable's Rows of the row shown at rowHandle (-1 when there is none).</summary>
@@ -138,15 +134,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return g.GetDataSourceRowIndex(rowHandle)
         End Function
 
-        ''' <summary>The value of a field in a row (DBNull for an empty cell), or Nothing when there is no such row.</summary>
-        Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
+        ''' <summary>The value of a field in the focused row (DBNull for an empty cell), or Nothing when no row is focused.</summary>
+        Public Function GetFocusedRowCellValue(fieldName As String) As Object
             Dim g As Global.DevExpress.XtraGrid.GridControl = ShownBy
             If g Is Nothing Then Return Nothing
-            Return g.GetRowCellValue(rowHandle, fieldName)
-        End Function
-
-        Public Function GetFocusedRowCellValue(fieldName As String) As Object
-            Return GetRowCellValue(FocusedRowHandle, fieldName)
+            Return g.GetRowCellValue(g.FocusedRowHandle, fieldName)
         End Function
 
         ''' <summary>Writes value (Nothing as DBNull) into the row's DataRow and raises CellValueChanged.</summary>
@@ -163,17 +155,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent FocusedRowChanged(Me, e)
         End Sub
 
-        ''' <summary>A view without columns gets one visible column per field of the table.</summary>
-        Friend Sub PopulateColumns(table As DataTable)
-            Dim i As Integer = 0
-            For Each dc As DataColumn In table.Columns
-                Dim c As New GridColumn With {.FieldName = dc.ColumnName, .Caption = dc.ColumnName, .Name = "col" & dc.ColumnName}
-                c.VisibleIndex = i
-                i += 1
-                Columns.Add(c)
-            Next
-        End Sub
-
         ''' <summary>Visible columns ordered by VisibleIndex (those without an index last, in the order they were added).</summary>
         Friend Overrides Function DisplayedColumns() As List(Of GridColumn)
             Return _columns.Where(Function(c) c.Visible).
@@ -184,28 +165,16 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class CellValueChangedEventArgs
         Inherits EventArgs
 
-        Public Sub New(rowHandle As Integer, column As GridColumn, value As Object)
-            Me.RowHandle = rowHandle
+        Public Sub New(column As GridColumn)
             Me.Column = column
-            Me.Value = value
         End Sub
 
-        Public ReadOnly Property RowHandle As Integer
         ''' <summary>The view's own GridColumn object (compare with view.Columns("X") using Is).</summary>
         Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property Value As Object
     End Class
 
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
-
-        Public Sub New(prevFocusedRowHandle As Integer, focusedRowHandle As Integer)
-            Me.PrevFocusedRowHandle = prevFocusedRowHandle
-            Me.FocusedRowHandle = focusedRowHandle
-        End Sub
-
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
-        Public ReadOnly Property FocusedRowHandle As Integer
     End Class
 
 End Namespace
@@ -367,20 +336,14 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
             Dim visible As List(Of GridColumn) = MyBase.DisplayedColumns()
             Dim result As New List(Of GridColumn)
             For Each band As GridBand In _bands
-                If Not band.Visible Then Continue For
                 For Each c As BandedGridColumn In band.Columns
                     If visible.Contains(c) AndAlso Not result.Contains(c) Then result.Add(c)
                 Next
             Next
             For Each c As GridColumn In visible
-                If Not result.Contains(c) AndAlso Not InHiddenBand(c) Then result.Add(c)
+                If Not result.Contains(c) Then result.Add(c)
             Next
             Return result
-        End Function
-
-        Private Function InHiddenBand(c As GridColumn) As Boolean
-            Dim bc As BandedGridColumn = TryCast(c, BandedGridColumn)
-            Return bc IsNot Nothing AndAlso bc.OwnerBand IsNot Nothing AndAlso Not bc.OwnerBand.Visible
         End Function
     End Class
 
@@ -391,9 +354,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
 
     Public Class BandedGridColumn
         Inherits GridColumn
-
-        ''' <summary>The band whose Columns hold this column.</summary>
-        Public Property OwnerBand As GridBand
     End Class
 
     Public Class BandedGridColumnCollection
@@ -409,7 +369,7 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
             End Get
         End Property
 
-        ''' <summary>The column whose FieldName (or else Name) is fieldName; Nothing when there is none.</summary>
+        ''' <summary>The column whose FieldName is fieldName; Nothing when there is none.</summary>
         Default Public Shadows ReadOnly Property Item(fieldName As String) As BandedGridColumn
             Get
                 Return TryCast(Find(fieldName), BandedGridColumn)
@@ -422,7 +382,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Inherits Component
 
         Private ReadOnly _columns As GridBandColumnCollection
-        Private _visible As Boolean = True
 
         Friend View As BandedGridView
 
@@ -433,16 +392,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Public Property Name As String = ""
         Public Property Caption As String = ""
         Public Property Width As Integer = 75
-
-        Public Property Visible As Boolean
-            Get
-                Return _visible
-            End Get
-            Set(value As Boolean)
-                _visible = value
-                If View IsNot Nothing Then View.OnLayoutChanged()
-            End Set
-        End Property
 
         Public ReadOnly Property Columns As GridBandColumnCollection
             Get
@@ -525,8 +474,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
 
         Public Sub Add(column As BandedGridColumn)
             If column Is Nothing OrElse _list.Contains(column) Then Return
-            If column.OwnerBand IsNot Nothing AndAlso column.OwnerBand IsNot _band Then column.OwnerBand.Columns._list.Remove(column)
-            column.OwnerBand = _band
             _list.Add(column)
             If _band.View IsNot Nothing Then _band.View.OnLayoutChanged()
         End Sub

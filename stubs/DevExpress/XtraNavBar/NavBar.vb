@@ -8,13 +8,8 @@ Imports DevExpress.Utils
 
 Namespace DevExpress.XtraNavBar
 
-    <Flags>
     Public Enum NavBarDragDrop
-        None = 0
-        [Default] = 1
-        AllowDrag = 2
-        AllowDrop = 4
-        AllowOutsideDrop = 8
+        [Default] = 0
     End Enum
 
     Public Class NavBarAppearances
@@ -27,18 +22,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Class NavBarLinkEventArgs
         Inherits EventArgs
-
-        Private ReadOnly _link As NavBarItemLink
-
-        Public Sub New(link As NavBarItemLink)
-            _link = link
-        End Sub
-
-        Public ReadOnly Property Link As NavBarItemLink
-            Get
-                Return _link
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub NavBarLinkEventHandler(sender As Object, e As NavBarLinkEventArgs)
@@ -54,10 +37,6 @@ Namespace DevExpress.XtraNavBar
         Friend ReadOnly Links As New List(Of NavBarItemLink)
 
         Public Event LinkClicked As NavBarLinkEventHandler
-
-        Public Sub New()
-            AddHandler _appearance.Changed, Sub(s, e) Refresh()
-        End Sub
 
         Public Property Name As String = ""
 
@@ -103,16 +82,15 @@ Namespace DevExpress.XtraNavBar
             Next
         End Sub
 
-        Friend Sub RaiseLinkClicked(link As NavBarItemLink)
+        Friend Sub RaiseLinkClicked()
             If Not _enabled OrElse Not _visible Then Return
-            RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs(link))
+            RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs())
         End Sub
     End Class
 
     ''' <summary>An item placed in a group; shown as a WinForms LinkLabel (Tag = this link).</summary>
     Public Class NavBarItemLink
         Private ReadOnly _item As NavBarItem
-        Friend Group As NavBarGroup
         Friend Label As LinkLabel
 
         Public Sub New(item As NavBarItem)
@@ -134,7 +112,7 @@ Namespace DevExpress.XtraNavBar
             ElseIf font IsNot Nothing Then
                 Label.Font = font
             End If
-            AddHandler Label.LinkClicked, Sub(s, e) If _item IsNot Nothing Then _item.RaiseLinkClicked(Me)
+            AddHandler Label.LinkClicked, Sub(s, e) If _item IsNot Nothing Then _item.RaiseLinkClicked()
             UpdateLabel()
             Return Label
         End Function
@@ -143,7 +121,7 @@ Namespace DevExpress.XtraNavBar
             If Label Is Nothing OrElse _item Is Nothing Then Return
             Label.Text = _item.Caption
             Label.Enabled = _item.Enabled
-            Label.Visible = _item.Visible AndAlso (Group Is Nothing OrElse Group.Expanded)
+            Label.Visible = _item.Visible
         End Sub
     End Class
 
@@ -155,24 +133,21 @@ Namespace DevExpress.XtraNavBar
         Public Sub AddRange(links As NavBarItemLink())
             For Each l As NavBarItemLink In links
                 MyBase.InsertItem(Count, l)
-                l.Group = Owner
             Next
             Owner.Changed()
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As NavBarItemLink)
             MyBase.InsertItem(index, item)
-            item.Group = Owner
             Owner.Changed()
         End Sub
     End Class
 
-    ''' <summary>A group: a caption and its item links in order. Clicking the caption folds it.</summary>
+    ''' <summary>A group: a caption and its item links in order.</summary>
     Public Class NavBarGroup
         Inherits Component
 
         Private _caption As String = ""
-        Private _expanded As Boolean = True
         Private ReadOnly _links As New NavLinkCollection
         Friend NavBar As NavBarControl
         Friend Header As Label
@@ -193,17 +168,7 @@ Namespace DevExpress.XtraNavBar
             End Set
         End Property
 
-        Public Property Expanded As Boolean
-            Get
-                Return _expanded
-            End Get
-            Set(value As Boolean)
-                _expanded = value
-                For Each l As NavBarItemLink In _links
-                    l.UpdateLabel()
-                Next
-            End Set
-        End Property
+        Public Property Expanded As Boolean = True
 
         Public ReadOnly Property ItemLinks As NavLinkCollection
             Get
@@ -288,7 +253,7 @@ Namespace DevExpress.XtraNavBar
         End Property
 
         Public Property ActiveGroup As NavBarGroup
-        Public Property DragDropFlags As NavBarDragDrop = NavBarDragDrop.Default
+        Public Property DragDropFlags As NavBarDragDrop
 
         ''' <summary>Builds the headers and link labels again from Groups and their ItemLinks.</summary>
         Friend Sub Rebuild()
@@ -308,11 +273,8 @@ Namespace DevExpress.XtraNavBar
                                            .ForeColor = SystemColors.ControlLightLight, .Tag = g}
                 g.Header.Font = If(_appearance.GroupHeader.Font, New Font(Font, FontStyle.Bold))
                 g.Header.Width = Math.Max(ClientSize.Width - 2, 50)
-                Dim grp As NavBarGroup = g
-                AddHandler g.Header.Click, Sub(s, e) grp.Expanded = Not grp.Expanded
                 _flow.Controls.Add(g.Header)
                 For Each l As NavBarItemLink In g.ItemLinks
-                    l.Group = g
                     _flow.Controls.Add(l.CreateLabel(_appearance.Item.Font))
                 Next
             Next

@@ -38,7 +38,7 @@ Namespace DevExpress.XtraTab
             End Get
         End Property
 
-        Public Property HeaderAutoFill As DefaultBoolean = DefaultBoolean.Default
+        Public Property HeaderAutoFill As DefaultBoolean
 
         Public Property SelectedTabPage As XtraTabPage
             Get
