@@ -215,8 +215,8 @@ Public Class Session
 
     ' CALL db.proc(...) with the RPC parameters matched by name to the procedure's own parameters; missing ones are NULL.
     Private Function ProcedureCall(procName As String, pars As List(Of KeyValuePair(Of String, Object)), args As List(Of MySqlParameter)) As String
-        Dim parts = procName.Replace("[", "").Replace("]", "").Split("."c)
-        Dim name = parts(parts.Length - 1), schema = If(parts.Length >= 3, parts(parts.Length - 3), db.Database)
+        Dim proc = TSql.ProcName(procName)
+        Dim name = proc.Name, schema = If(proc.Db, db.Database)
         Dim names As New List(Of String)
         Using cmd As New MySqlCommand("SELECT PARAMETER_NAME FROM information_schema.PARAMETERS WHERE SPECIFIC_SCHEMA = @s AND SPECIFIC_NAME = @n AND ROUTINE_TYPE = 'PROCEDURE' AND ORDINAL_POSITION > 0 ORDER BY ORDINAL_POSITION", db)
             cmd.Parameters.AddWithValue("@s", schema)
@@ -240,23 +240,12 @@ Public Class Session
         Return "CALL `" & schema & "`.`" & name & "`(" & String.Join(", ", marks) & ")"
     End Function
 
-    ' One RPC parameter value after its TYPE_INFO; DBNull for NULL.
+    ' One RPC parameter value after its TYPE_INFO; DBNull for NULL. Only the types Mono's SqlClient sends for the
+    ' program's parameters: intn, bitn, floatn, datetimen, numericn, nvarchar, varchar, varbinary and image.
     Private Shared Function ReadValue(r As TdsReader) As Object
         Dim type = r.U8()
         Select Case type
-            Case &H1F : Return DBNull.Value
-            Case &H30 : Return r.U8()
-            Case &H32 : Return r.U8() <> 0
-            Case &H34 : Return CShort(r.U16())
-            Case &H38 : Return r.I32()
-            Case &H7F : Return r.I64()
-            Case &H3E : Return BitConverter.ToDouble(r.Bytes(8), 0)
-            Case &H3B : Return BitConverter.ToSingle(r.Bytes(4), 0)
-            Case &H3D : Return ReadDateTime(r, 8)
-            Case &H3A : Return ReadDateTime(r, 4)
-            Case &H3C : Return ReadMoney(r, 8)
-            Case &H7A : Return ReadMoney(r, 4)
-            Case &H26, &H68, &H6D, &H6F, &H6E, &H24
+            Case &H26, &H68, &H6D, &H6F
                 r.U8()
                 Dim n = r.U8()
                 If n = 0 Then Return DBNull.Value
@@ -264,11 +253,11 @@ Public Class Session
                     Case &H26 : Return If(n = 1, CObj(r.U8()), If(n = 2, CObj(CShort(r.U16())), If(n = 4, CObj(r.I32()), CObj(r.I64()))))
                     Case &H68 : Return r.U8() <> 0
                     Case &H6D : Return If(n = 4, CObj(BitConverter.ToSingle(r.Bytes(4), 0)), CObj(BitConverter.ToDouble(r.Bytes(8), 0)))
-                    Case &H6F : Return ReadDateTime(r, n)
-                    Case &H6E : Return ReadMoney(r, n)
-                    Case Else : Return New Guid(r.Bytes(16)).ToString()
+                    Case Else
+                        Dim days = r.I32(), ticks = CLng(CUInt(r.I32() And &HFFFFFFFFL))
+                        Return Day0.AddDays(days).AddMilliseconds(Math.Round(ticks * 10 / 3.0))
                 End Select
-            Case &H6A, &H6C, &H37, &H3F
+            Case &H6C
                 r.U8()
                 r.U8()
                 Dim scale = r.U8(), n = r.U8()
@@ -277,10 +266,9 @@ Public Class Session
                 Dim mag(15) As Byte
                 Buffer.BlockCopy(r.Bytes(n - 1), 0, mag, 0, n - 1)
                 Return New Decimal(BitConverter.ToInt32(mag, 0), BitConverter.ToInt32(mag, 4), BitConverter.ToInt32(mag, 8), Not positive, scale)
-            Case &HE7, &HA7, &HEF, &HAF, &HA5, &HAD
+            Case &HE7, &HA7, &HA5
                 Dim maxLen = r.U16()
-                Dim text = type = &HE7 OrElse type = &HA7 OrElse type = &HEF OrElse type = &HAF
-                Dim coll = If(text, r.Bytes(5), Nothing)
+                Dim coll = If(type = &HA5, Nothing, r.Bytes(5))
                 Dim b As Byte()
                 If maxLen = &HFFFF Then
                     b = r.Plp()
@@ -289,30 +277,15 @@ Public Class Session
                     b = If(n = &HFFFF, Nothing, r.Bytes(n))
                 End If
                 If b Is Nothing Then Return DBNull.Value
-                If Not text Then Return b
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(b), CodePage(coll).GetString(b))
-            Case &H22, &H23, &H63
+                If type = &HA5 Then Return b
+                Return If(type = &HE7, Encoding.Unicode.GetString(b), CodePage(coll).GetString(b))
+            Case &H22
                 r.I32()
-                Dim coll = If(type = &H22, Nothing, r.Bytes(5))
                 Dim n = r.I32()
-                If n = -1 Then Return DBNull.Value
-                Dim b = r.Bytes(n)
-                Return If(type = &H22, CObj(b), If(type = &H63, Encoding.Unicode.GetString(b), CodePage(coll).GetString(b)))
+                Return If(n = -1, CObj(DBNull.Value), r.Bytes(n))
             Case Else
-                Throw New NotSupportedException("TDS type 0x" & type.ToString("X2") & " is not handled by the stand-in")
+                Throw New NotSupportedException("TDS type 0x" & type.ToString("X2") & " is not a parameter type the program sends; the stand-in does not read it")
         End Select
-    End Function
-
-    Private Shared Function ReadDateTime(r As TdsReader, n As Integer) As DateTime
-        If n = 4 Then Return Day0.AddDays(r.U16()).AddMinutes(r.U16())
-        Dim days = r.I32(), ticks = CLng(CUInt(r.I32() And &HFFFFFFFFL))
-        Return Day0.AddDays(days).AddMilliseconds(Math.Round(ticks * 10 / 3.0))
-    End Function
-
-    Private Shared Function ReadMoney(r As TdsReader, n As Integer) As Decimal
-        If n = 4 Then Return r.I32() / 10000D
-        Dim hi = CLng(r.I32()), lo = CLng(r.I32()) And &HFFFFFFFFL
-        Return ((hi << 32) Or lo) / 10000D
     End Function
 
     ' The code page of a collation (its LCID); Thai_CI_AS gives 874.
@@ -410,6 +383,7 @@ Public Class Session
                     tds.U8(0)
                 Else
                     Dim l = If(TypeOf v Is ULong, CLng(Math.Min(CULng(v), CULng(Long.MaxValue))), Convert.ToInt64(v))
+                    ' Always int: SQL Server's COUNT(*) is int (MariaDB gives BIGINT) and the program's integers fit.
                     tds.U8(4)
                     tds.I32(CInt(Math.Max(Math.Min(l, Integer.MaxValue), Integer.MinValue)))
                 End If

@@ -12,7 +12,6 @@ Public Module TSql
                                                        literals.Add(m.Value)
                                                        Return ChrW(1) & (literals.Count - 1) & ChrW(2)
                                                    End Function)
-        sql = Regex.Replace(sql, "\bSET\s+(FMTONLY|NO_BROWSETABLE)\s+(ON|OFF)\s*;?", " ", Opt)
         sql = Regex.Replace(sql, "\bgetdate\s*\(\s*\)", "NOW()", Opt)
         sql = Regex.Replace(sql, "\bdelete\s+(?!from\b)([\w\[\].]+)\s+where\b", "delete from $1 where", Opt)
         sql = Regex.Replace(sql, "(?<![\w\[`])(DAY_HOUR|DAY_MINUTE|DAY_SECOND|HOUR_MINUTE|HOUR_SECOND|MINUTE_SECOND)\b(?![\]`])", "[$1]", Opt)
@@ -68,32 +67,19 @@ Public Module TSql
         Return sql
     End Function
 
+    ' CONVERT(VARCHAR(n), x, 103 | 114 | 20) and CONVERT(DATETIME, x, 20), the forms the program's SQL uses (and 120, as 20,
+    ' which the tests use).
     Private Function ConvertTo(args As List(Of String)) As String
-        If args.Count < 2 Then Return Nothing
-        Dim t = Regex.Match(args(0).Trim(), "^(n?varchar|n?char|datetime|smalldatetime|date|int|bigint|smallint|tinyint|bit|decimal|numeric|money|float|real)\s*(?:\(\s*(\w+)\s*(?:,\s*(\d+)\s*)?\))?$", Opt)
+        If args.Count <> 3 Then Return Nothing
+        Dim t = Regex.Match(args(0).Trim(), "^(?:varchar\s*\(\s*(\d+)\s*\)|datetime)$", Opt)
         If Not t.Success Then Return Nothing
-        Dim x = Converts(args(1).Trim()), style = If(args.Count > 2, args(2).Trim(), "")
-        Dim type = t.Groups(1).Value.ToLowerInvariant(), n = t.Groups(2).Value
-        Select Case type
-            Case "varchar", "nvarchar", "char", "nchar"
-                Dim fmt As String = Nothing
-                Select Case style
-                    Case "103" : fmt = "%d/%m/%Y"
-                    Case "114", "108" : fmt = "%H:%i:%s"
-                    Case "20", "120" : fmt = "%Y-%m-%d %H:%i:%s"
-                    Case "23" : fmt = "%Y-%m-%d"
-                    Case "112" : fmt = "%Y%m%d"
-                End Select
-                Dim e = If(fmt Is Nothing, "CAST(" & x & " AS CHAR)", "DATE_FORMAT(" & x & ",'" & fmt & "')")
-                Return If(n = "" OrElse n.ToLowerInvariant() = "max", e, "LEFT(" & e & "," & n & ")")
-            Case "datetime", "smalldatetime" : Return "CAST(" & x & " AS DATETIME)"
-            Case "date" : Return "CAST(" & x & " AS DATE)"
-            Case "decimal", "numeric", "money"
-                Dim p = If(n = "", If(type = "money", "19", "18"), n), s = If(t.Groups(3).Value = "", If(type = "money", "4", "0"), t.Groups(3).Value)
-                Return "CAST(" & x & " AS DECIMAL(" & p & "," & s & "))"
-            Case "float", "real" : Return "CAST(" & x & " AS DOUBLE)"
-            Case Else : Return "CAST(" & x & " AS SIGNED)"
+        Dim x = Converts(args(1).Trim()), n = t.Groups(1).Value
+        Select Case args(2).Trim()
+            Case "103" : If n <> "" Then Return "LEFT(DATE_FORMAT(" & x & ",'%d/%m/%Y')," & n & ")"
+            Case "114" : If n <> "" Then Return "LEFT(DATE_FORMAT(" & x & ",'%H:%i:%s')," & n & ")"
+            Case "20", "120" : Return If(n = "", "CAST(" & x & " AS DATETIME)", "LEFT(DATE_FORMAT(" & x & ",'%Y-%m-%d %H:%i:%s')," & n & ")")
         End Select
+        Return Nothing
     End Function
 
     ' from A X, B Y where X.c *= Y.c and ... -> from A X LEFT JOIN B Y ON X.c = Y.c AND <conditions on Y only> where <the rest>
@@ -148,10 +134,14 @@ Public Module TSql
     Private Function ExecCall(sql As String) As String
         Dim m = Regex.Match(sql, "^\s*exec(?:ute)?\s+([\w\[\].]+)\s*(.*?)\s*;?\s*$", Opt)
         If Not m.Success Then Return sql
-        Dim parts = m.Groups(1).Value.Replace("[", "").Replace("]", "").Split("."c)
-        Dim name = parts(parts.Length - 1)
-        If parts.Length >= 3 Then name = parts(parts.Length - 3) & "." & name
-        Return "CALL " & name & "(" & m.Groups(2).Value & ")"
+        Dim p = ProcName(m.Groups(1).Value)
+        Return "CALL " & If(p.Db Is Nothing, "", p.Db & ".") & p.Name & "(" & m.Groups(2).Value & ")"
+    End Function
+
+    ' [SERVER.]DB.DBO.PROC or PROC, brackets removed: the database (Nothing when not named) and the procedure.
+    Public Function ProcName(text As String) As (Db As String, Name As String)
+        Dim parts = text.Replace("[", "").Replace("]", "").Split("."c)
+        Return (If(parts.Length >= 3, parts(parts.Length - 3), Nothing), parts(parts.Length - 1))
     End Function
 
 End Module
