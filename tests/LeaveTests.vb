@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Issue 6: leave, salary and work-time records (PED04, PED06, PED07, PED08, PED12_EDIT, PED19).
-''' Their menu items are hidden by the designer, so a hidden link can't be clicked; the screens are
-''' opened by calling the MainMenu's own LinkClicked handler of the item. Data codes start with "L6".
+''' PED12_EDIT's link is shown on the menu and is clicked; the other items are hidden by the designer,
+''' so their screens are opened by calling the MainMenu's own LinkClicked handler of the item. Data codes
+''' start with "L6".
 ''' </summary>
 Public Class LeaveTests
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"
@@ -145,7 +146,7 @@ Public Class LeaveTests
         Scalar("INSERT INTO CS_EMPLOYEE (PCODE, PNAME) VALUES (@p0, @p1)", pcode, "พนักงาน " & pcode)
         Scalar("INSERT INTO CS_DAILY_DAYOFF (PCODE, VACATION_DATE, VACATION_TYPE1, VACATION_HOUR1, OT1) " &
             "VALUES (@p0, '2024-03-04', '1', 4, NULL), (@p0, '2024-03-05', NULL, NULL, 2), (@p0, '2024-03-06', '2', 8, NULL)", pcode)
-        Dim f = OpenHidden(Of PED12_EDIT)(Function(m) m.NavPR_PED12_EDIT)
+        Dim f = Open(Of PED12_EDIT)(Function(m) m.NavPR_PED12_EDIT)
         Assert.Equal("", SaidDuring(Sub()
                                   EnterCode(f.TbxPCODE, pcode)
                                   f.TbxBDATE.Text = "04/03/2024"
@@ -177,6 +178,19 @@ Public Class LeaveTests
             Assert.Equal(App.User, DayValue("L6F01", "USER_ID", "2024-03-05"))
             Assert.Equal(DBNull.Value, DayValue("L6F01", "USER_ID", "2024-03-06"))
             Assert.Equal(2, Run(Function() f.DataTable1.Rows.Count))
+            ' A number cell typed and then emptied again is stored as NULL, and the days are listed again.
+            Assert.Equal(Saved, SaidDuring(Sub()
+                                               EditCell(f.GridControl1, 0, "OT_PLUS", "1.25")
+                                               f.BtnSave.PerformClick()
+                                           End Sub))
+            Assert.Equal(1.25D, CDec(DayValue("L6F01", "OT_PLUS", "2024-03-04")))
+            Assert.Equal(Saved, SaidDuring(Sub()
+                                               EditCell(f.GridControl1, 0, "OT_PLUS", "")
+                                               f.BtnSave.PerformClick()
+                                           End Sub))
+            Assert.Equal(DBNull.Value, DayValue("L6F01", "OT_PLUS", "2024-03-04"))
+            Assert.Equal({"04/03/2024|", "05/03/2024|"}, Run(Function() AllControls(f.GridControl1).OfType(Of DataGridView)().First().Rows.Cast(Of DataGridViewRow)().
+                Select(Function(r) r.Cells(0).FormattedValue.ToString & "|" & r.Cells("colOT_PLUS").FormattedValue.ToString).ToArray()))
             Run(Sub() f.TbxEDATE.Text = "")
             Assert.Equal("กรุณากรอก วันที่สิ้นสุด ก่อนสั่งบันทึก", SaidDuring(Sub() f.BtnSave.PerformClick()))
         Finally

@@ -282,7 +282,7 @@ Namespace DevExpress.XtraGrid
             ElseIf TypeOf gc.ColumnEdit Is RepositoryItemLookUpEdit Then
                 col = New DataGridViewColumn(New GridLookupCell)
             Else
-                col = New DataGridViewTextBoxColumn
+                col = New DataGridViewTextBoxColumn With {.CellTemplate = New GridTextCell}
             End If
             col.Tag = gc
             col.Name = If(gc.Name <> "", gc.Name, gc.FieldName)
@@ -655,6 +655,18 @@ Namespace DevExpress.XtraGrid
                 Add(v)
             Next
         End Sub
+    End Class
+
+    ''' <summary>A text cell: text the user empties is stored as DBNull, whatever the column's type (Mono's DataGridView
+    ''' does not turn empty text into the null value of a number column).</summary>
+    Friend Class GridTextCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle,
+                                                      formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            If TypeOf formattedValue Is String AndAlso CStr(formattedValue) = "" Then Return DBNull.Value
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
     End Class
 
     ''' <summary>A check-box cell for a RepositoryItemCheckEdit column: the DataRow holds ValueChecked or ValueUnchecked;
