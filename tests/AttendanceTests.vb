@@ -12,6 +12,7 @@ Public Class AttendanceTests
 
     Public Sub New()
         App.Menu()
+        Directory.CreateDirectory(Folder)
     End Sub
 
     Private Shared Sub Employee(pcode As String, Optional branchCode As String = Branch)
@@ -22,7 +23,6 @@ Public Class AttendanceTests
     ''' <summary>A log file of the clock: AuthenticationLOG (tab, seven header lines) or AuthenticationLOG2
     ''' (comma, one header line, quoted fields). Each event is "yyyy-MM-dd HH:mm:ss|user".</summary>
     Private Shared Function LogFile(name As String, tab As Boolean, ParamArray events() As String) As String
-        Directory.CreateDirectory(Folder)
         Dim lines As New List(Of String)
         If tab Then
             lines.Add("Authentication Log") : lines.Add("Device: T9") : lines.Add("From: -") : lines.Add("To: -")
