@@ -9,7 +9,7 @@ INSERT INTO CS_BRANCH (BRANCH_CODE, BRANCH_NAME_ENG, WH_BRANCH, USE_FLAG, USER_I
     ('2', 'BRANCH 2', '2', NULL, 'SYSTEM', NOW());
 
 -- One row per day, 2000-01-01 .. 2099-12-31. Sundays are the weekly holiday (HOLIDAY_FLAG '*');
--- HOLIDAY_PROC001 adds the public holidays of CS_HOLIDAY when they are saved.
+-- the triggers of db/proc_master.sql flag the public holidays of CS_HOLIDAY when they are saved.
 SET SESSION max_recursive_iterations = 40000;
 INSERT INTO CS_CALENDAR (CDATE, HOLIDAY_FLAG)
 WITH RECURSIVE D (CDATE) AS (

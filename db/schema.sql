@@ -1,4 +1,4 @@
--- BrimeLia database: the tables the program uses (shared/reference/database.md §1), in MariaDB's SQL.
+-- BrimeLia database: the tables the program uses, in MariaDB's SQL.
 -- Loaded first, with the mariadb CLI, by a server running sql_mode=MSSQL.
 -- Conventions: USER_ID/UPDATE_TIME audit columns; flags char(1) '*' or NULL (MARK_TYPE '1' or NULL);
 -- dates datetime; amounts decimal(12,2); hours decimal. Column names are spelled as the code spells them.
