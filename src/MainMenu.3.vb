@@ -83,15 +83,22 @@ Partial Public Class MainMenu
     End Sub
 
     ''' <summary>
-    ''' This handler serves both NavTA04 and NavTA04_1, but it disables only NavTA04. NavTA04_1
-    ''' stays clickable, and each click on it opens another TA04.
+    ''' This handler serves both NavTA04 and NavTA04_1 and disables both while a TA04 is open.
+    ''' Both are enabled again when that TA04 closes.
     ''' </summary>
     Private Sub NavTA04_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavTA04.LinkClicked, NavTA04_1.LinkClicked
         Dim frmMDI As New TA04()
 
         NavTA04.Enabled = False
+        NavTA04_1.Enabled = False
+        AddHandler frmMDI.FormClosed, AddressOf TA04_FormClosed
         frmMDI.Show()
 
+    End Sub
+
+    Private Sub TA04_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        NavTA04.Enabled = True
+        NavTA04_1.Enabled = True
     End Sub
 
     Private Sub NavTA05_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavTA05.LinkClicked
