@@ -2,6 +2,8 @@ Imports System.Data.SqlClient
 
 Public Class PED12_EDIT
 
+    Private saveSucceeded As Boolean
+
 #Region "Fucntion & sub"
 
     ''' <summary>
@@ -96,6 +98,8 @@ Public Class PED12_EDIT
 
         Dim dr As DataRow
 
+        saveSucceeded = False
+
         Try
 
             sqlconn.Open()
@@ -147,6 +151,7 @@ Public Class PED12_EDIT
             Next
 
             sqlTr.Commit()
+            saveSucceeded = True
 
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
@@ -261,7 +266,9 @@ Public Class PED12_EDIT
         If Me.ValidateSave Then
             Me.SaveData()
             ' Reload so the grid and the editor and time fields show what was just saved.
-            Me.LoadDetail()
+            If saveSucceeded Then
+                Me.LoadDetail()
+            End If
         End If
     End Sub
 

@@ -230,8 +230,11 @@ Public Class LeaveTests
             Assert.Contains("31/02/2024", msg)
             Assert.Equal(4D, CDec(DayValue("L6F02", "VACATION_HOUR1", "2024-03-04")))
             Assert.Equal(DBNull.Value, DayValue("L6F02", "USER_ID", "2024-03-04"))
+            ' The grid keeps what the user typed, so the date can be corrected.
+            Assert.Equal({"7", "31/02/2024"}, Run(Function() {f.DataTable1.Rows(0)("VACATION_HOUR1").ToString, f.DataTable1.Rows(1)("VACATION_DATE").ToString}))
             ' The same connection then saves normally: nothing of the failed batch is left over.
             msg = SaidDuring(Sub()
+                           EditCell(f.GridControl1, 1, "VACATION_DATE", "05/03/2024")
                            EditCell(f.GridControl1, 0, "VACATION_HOUR1", "5")
                            f.BtnSave.PerformClick()
                        End Sub)
