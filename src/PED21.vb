@@ -103,8 +103,11 @@ Public Class PED21
         Return True
     End Function
 
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
         Dim sAction As String
+        saveSucceeded = False
         ' The action code comes from TbxPCODE.IsDataExist, not from the ADD/UPDATE caption that
         ' LoadDetail sets on BtnSave.
         sAction = IIf(TbxPCODE.IsDataExist = True, "U", "A")
@@ -140,6 +143,7 @@ Public Class PED21
             sqlcmd.Parameters.AddWithValue("@p_INTERST_AMT", ParamText(TbxINTERST_AMT.Text))
             sqlcmd.Parameters.AddWithValue("@p_USER_ID", LoginUser)
             sqlcmd.ExecuteNonQuery()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -186,8 +190,8 @@ Public Class PED21
         If ValidateSave() Then
             SaveData()
             ' Reloads after saving so the update user, time and caption show the stored row. It
-            ' also runs after a failed save.
-            LoadDetail()
+            ' is skipped after a failed save so the typed values stay.
+            If saveSucceeded Then LoadDetail()
         End If
     End Sub
 End Class
