@@ -23,7 +23,7 @@ Public Class PED22
                                 "	, EM.USER_ID, convert(varchar(10),FUND_DATE,103) FUND_DATE, RELIGION, EMPLOYEE_BRANCH  " & _
                                 "from CS_EMPLOYEE2 EM  " & _
                                 "where PCODE = @PCODE  " & _
-                                "order by ODT, TRANS_TIME DESC"
+                                "order by ODT DESC, TRANS_TIME DESC"
             cmd.Parameters.AddWithValue("@PCODE", TbxPCODE.Text.Trim)
 
             Dim da As New SqlDataAdapter
@@ -32,7 +32,7 @@ Public Class PED22
             DataTable1.Clear()
             da.Fill(DataTable1)
 
-            ' Row 0 has the earliest ODT and, within that date, the latest TRANS_TIME.
+            ' Row 0 has the latest ODT and, within that date, the latest TRANS_TIME.
             If DataTable1.Rows.Count > 0 Then
                 TbxUpdateUser.Text = DataTable1.Rows(0)("USER_ID").ToString
             Else
