@@ -103,9 +103,11 @@ Public Class PEP11
             ' unchecked at load.
             sqlcomm.Parameters.AddWithValue("@MB_FLAG", IIf(ChkMB_FLAG.Checked = True, "*", DBNull.Value))
             sqlcomm.Parameters.AddWithValue("@USER_ID", LoginUser)
-            sqlcomm.ExecuteNonQuery()
-
-            MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
+            If sqlcomm.ExecuteNonQuery() = 0 Then
+                MsgBox("ไม่พบรหัสพนักงานนี้ ไม่สามารถบันทึกข้อมูลได้")
+            Else
+                MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -213,6 +213,12 @@ Public Class ProcessingTests
                 f.BtnSave.PerformClick()
             End Sub)
         Assert.Equal("กรุณากรอกรหัสพนักงาน ก่อนสั่งบันทึก", LastSaid())
+        ' A code with no employee row saves nothing, and the user is told so.
+        Run(Sub()
+                EnterCode(f.TbxPCODE, "P8E-NONE")
+                f.BtnSave.PerformClick()
+            End Sub)
+        Assert.Equal("ไม่พบรหัสพนักงานนี้ ไม่สามารถบันทึกข้อมูลได้", LastSaid())
         Run(Sub() f.Close())
     End Sub
 
