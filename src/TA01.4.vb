@@ -167,7 +167,7 @@ Partial Public Class TA01
 
 
     ''' <summary>
-    ''' Only the date is checked before saving. An empty branch is still sent as the key.
+    ''' Only the date is checked before saving. The branch key is taken from each saved row.
     ''' </summary>
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
 
@@ -223,6 +223,7 @@ Partial Public Class TA01
             ' Only edited rows are sent. Added or deleted grid rows are never written here.
             For Each row As DataRow In DataTable2.Rows
                 If row.RowState = DataRowState.Modified Then
+                    sqlCmd.Parameters("@BRANCH").Value = row("BRANCH")
                     sqlCmd.Parameters("@PCODE").Value = row("PCODE")
                     sqlCmd.Parameters("@OT1_HOUR").Value = row("OT1_HOUR")
                     sqlCmd.Parameters("@OT2_HOUR").Value = row("OT2_HOUR")
@@ -263,17 +264,20 @@ Partial Public Class TA01
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             ' The check editor is removed so HOLIDAY_FLAG exports as its stored value. It is put
-            ' back afterwards. If the export throws, the column stays without its editor.
+            ' back afterwards, even if the export throws.
             Me.AdvBandedGridView1.Columns("HOLIDAY_FLAG").ColumnEdit = Nothing
-
-            AdvBandedGridView1.ExportToXls(SaveFileDialog1.FileName)
-            MsgBox("Export Completed.")
-            ' Defaults to No, so pressing Enter does not open the file.
-            If Windows.Forms.MessageBox.Show("ต้องการเปิดเอกสารเดี๋ยวนี้หรือไม่?", "", Windows.Forms.MessageBoxButtons.YesNo, Windows.Forms.MessageBoxIcon.Question, Windows.Forms.MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
-                System.Diagnostics.Process.Start(SaveFileDialog1.FileName)
-            End If
-
-            Me.AdvBandedGridView1.Columns("HOLIDAY_FLAG").ColumnEdit = ResChk
+            Try
+                AdvBandedGridView1.ExportToXls(SaveFileDialog1.FileName)
+                MsgBox("Export Completed.")
+                ' Defaults to No, so pressing Enter does not open the file.
+                If Windows.Forms.MessageBox.Show("ต้องการเปิดเอกสารเดี๋ยวนี้หรือไม่?", "", Windows.Forms.MessageBoxButtons.YesNo, Windows.Forms.MessageBoxIcon.Question, Windows.Forms.MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+                    System.Diagnostics.Process.Start(SaveFileDialog1.FileName)
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            Finally
+                Me.AdvBandedGridView1.Columns("HOLIDAY_FLAG").ColumnEdit = ResChk
+            End Try
         End If
     End Sub
 

@@ -157,8 +157,10 @@ Public Class AttendanceTests
 
     <Fact>
     Public Sub TA01_List_EditRowInPanel_UpdateRow_ThenGridCellsSavedWithSave()
-        Employee("T9C01") : Employee("T9C02")
-        Attendance("T9C01", "2072-05-02") : Attendance("T9C02", "2072-05-02")
+        Employee("T9C01") : Employee("T9C02") : Employee("T9C03")
+        Attendance("T9C01", "2072-05-02") : Attendance("T9C02", "2072-05-02") : Attendance("T9C03", "2072-05-02")
+        ' T9C03 belongs to this branch but scanned at branch 8: listed, and saved where it is stored.
+        App.Scalar("UPDATE CS_ATTENDANCE SET BRANCH = '8' WHERE PCODE = 'T9C03'")
         Dim f = App.Open(Of TA01)(Function(m) m.NavTA01)
         Run(Sub()
                 f.CboBranch.Text = Branch
@@ -166,7 +168,7 @@ Public Class AttendanceTests
                 f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
                 f.BtnList.PerformClick()
             End Sub)
-        Assert.Equal({"T9C01", "T9C02"}, Run(Function() f.DataTable2.Rows.Cast(Of DataRow)().Select(Function(r) r("PCODE").ToString()).ToArray()))
+        Assert.Equal({"T9C01", "T9C02", "T9C03"}, Run(Function() f.DataTable2.Rows.Cast(Of DataRow)().Select(Function(r) r("PCODE").ToString()).ToArray()))
         Run(Sub()
                 f.AdvBandedGridView1.FocusedRowHandle = 0
                 f.BtnEdit.PerformClick()
@@ -192,9 +194,11 @@ Public Class AttendanceTests
 
         EditCell(f.GridControl2, 1, "OT_PLUS", "1.5")
         EditCell(f.GridControl2, 1, "REMARK", "grid")
+        EditCell(f.GridControl2, 2, "REMARK", "other branch")
         Run(Sub() f.BtnSave.PerformClick())
-        Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว โดยมีการแก้ไขทั้งสิ้น 2 แถว", LastSaid())
+        Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว โดยมีการแก้ไขทั้งสิ้น 3 แถว", LastSaid())
         Assert.Equal("1.50|grid", Db("SELECT CONCAT(OT_PLUS, '|', REMARK) FROM CS_ATTENDANCE WHERE PCODE = 'T9C02' AND SCAN_DATE = '2072-05-02'"))
+        Assert.Equal("other branch", Db("SELECT REMARK FROM CS_ATTENDANCE WHERE BRANCH = '8' AND PCODE = 'T9C03'"))
         Run(Sub() f.Close())
     End Sub
 
