@@ -19,10 +19,13 @@ Partial Public Class TA01
 
         ' The grid row is copied only when the focused handle is not -999999. The database update
         ' below runs either way, keyed on GTbxPCODE.
+        Dim EditRow As DataRow = Nothing
         If AdvBandedGridView1.FocusedRowHandle <> -999999 Then
             ' GetDataSourceRowIndex maps the view's row handle to the DataTable index. The view
             ' can be sorted or filtered, so the two need not agree.
-            With DataTable2.Rows(AdvBandedGridView1.GetDataSourceRowIndex(AdvBandedGridView1.FocusedRowHandle))
+            EditRow = DataTable2.Rows(AdvBandedGridView1.GetDataSourceRowIndex(AdvBandedGridView1.FocusedRowHandle))
+            With EditRow
+                .BeginEdit()
                 .Item("SHIFT") = GTbxSHIFT.Text
                 .Item("OT1_HOUR") = ParamText(GTbxOT1.Text)
                 .Item("OT2_HOUR") = ParamText(GTbxOT2.Text)
@@ -45,8 +48,8 @@ Partial Public Class TA01
                 .Item("SCAN_TIME6") = ParamText(GTbxSCAN_TIME6.Text)
                 .Item("SCAN_IO6") = ParamText(GTbxSCAN_IO6.Text)
 
-                ' The in-memory row changes before the database update runs, so a failed update
-                ' still leaves the grid showing the edited values.
+                ' The in-memory row edit stays open until the database update below ends, and a
+                ' failed update cancels it.
                 SplitContainer1.SplitterDistance = 0
             End With
         End If
@@ -112,10 +115,12 @@ Partial Public Class TA01
 
             sqlcomm.Parameters.AddWithValue("@USER_ID", LoginUser)
             sqlcomm.ExecuteNonQuery()
+            If EditRow IsNot Nothing Then EditRow.EndEdit()
 
 
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch ex As Exception
+            If EditRow IsNot Nothing Then EditRow.CancelEdit()
             Cursor = Cursors.Default
             MsgBox(ex.Message)
         Finally
@@ -226,8 +231,7 @@ Partial Public Class TA01
 
             Try
                 ' Up to five connect attempts, back to back with no delay. If all five fail, the
-                ' loop ends without raising, and any error from the calls below lands in the
-                ' Catch.
+                ' last connect error is raised and lands in the Catch.
                 Dim tryConnect As Integer = 5
                 While tryConnect > 0
                     Try
@@ -235,6 +239,7 @@ Partial Public Class TA01
                         Exit While
                     Catch ex As Exception
                         tryConnect -= 1
+                        If tryConnect = 0 Then Throw
                     End Try
                 End While
                 FtpConnection1.ServerDirectory = "/httpdocs/CS_XML/PAYROLL"
@@ -281,10 +286,12 @@ Partial Public Class TA01
                 SqlDataAdapter1.SelectCommand.Parameters.AddWithValue("@BRANCH", CboBranch.Text)
                 SqlDataAdapter1.SelectCommand.Parameters.AddWithValue("@USER", LoginUser)
 
-                ' Fill appends to existing rows, so clearing first leaves the grid holding only
-                ' what the stored procedure returns.
+                ' The result is filled into a copy first, so the grid is cleared and refilled
+                ' only after the stored procedure returns.
+                Dim NewRows As DataTable = DataTable2.Clone()
+                SqlDataAdapter1.Fill(NewRows)
                 DataTable2.Clear()
-                SqlDataAdapter1.Fill(DataTable2)
+                DataTable2.Merge(NewRows)
 
                 MsgBox("ประมวลผลใหม่เรียบร้อยแล้ว")
 
