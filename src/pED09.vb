@@ -1,5 +1,7 @@
 Public Class PED09
 
+    Private saveSucceeded As Boolean = False
+
     Private Sub ClearControl()
         Me.TbxUpdateUser.Text = ""
         Me.TbxUpdateTime.Text = ""
@@ -68,6 +70,7 @@ Public Class PED09
 
     Private Sub SaveData()
 
+        saveSucceeded = False
         Try
             Me.sqlconn.Open()
             Dim sqltran As SqlClient.SqlTransaction
@@ -115,6 +118,7 @@ Public Class PED09
 
             Next
             sqltran.Commit()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
 
@@ -152,9 +156,9 @@ Public Class PED09
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If ValidateSave() = False Then Exit Sub
         Call SaveData()
-        ' The reload runs even when the save failed, so unsaved grid edits are replaced by what
-        ' the database holds.
-        Call LoadDetail()
+        ' The reload runs only when the save succeeded, so unsaved grid edits stay on screen
+        ' after a failure.
+        If saveSucceeded Then Call LoadDetail()
 
     End Sub
 

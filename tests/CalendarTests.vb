@@ -222,7 +222,7 @@ Public Class CalendarTests
             Click(p.BtnSave)
             Assert.NotEqual(Saved, LastSaid())
             Assert.Equal("2099-01-01", Scalar("select convert(varchar(10), BEGIN_DATE, 120) from CS_ROUND where BONUS_YEAR = 2099 and PERIOD_NO = 1"))
-            Assert.Equal("01/01/2099", Shown(g, 0, "BEGIN_DATE"))
+            Assert.Equal("02/01/2099", Shown(g, 0, "BEGIN_DATE"))
         Finally
             Run(Sub() p.Close())
         End Try
