@@ -85,7 +85,7 @@ Partial Public Class TA01
                                  " WHERE BRANCH = @BRANCH  " & _
                                  "   and SCAN_DATE = @SCAN_DATE " & _
                                  "   and PCODE = @PCODE "
-            sqlcomm.Parameters.AddWithValue("@BRANCH", CboBranch.Text)
+            sqlcomm.Parameters.AddWithValue("@BRANCH", If(EditRow Is Nothing, CboBranch.Text, EditRow("BRANCH")))
             sqlcomm.Parameters.AddWithValue("@SCAN_DATE", ThDate2DBDate(TbxDATE.Text.Trim))
             sqlcomm.Parameters.AddWithValue("@PCODE", GTbxPCODE.Text)
 
