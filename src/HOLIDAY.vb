@@ -43,7 +43,10 @@ Public Class HOLIDAY
         End If
     End Function
 
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
+        saveSucceeded = False
         Try
             Me.sqlconn.Open()
 
@@ -86,6 +89,7 @@ Public Class HOLIDAY
             Next
 
             strtran.Commit()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch mySqlEx As Exception
             MsgBox(mySqlEx.Message)
@@ -116,8 +120,9 @@ Public Class HOLIDAY
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If Me.ValidateSave Then
             Me.SaveData()
-            ' Reloads after saving, even after a failed save, so the grid shows what is stored.
-            Me.LoadDetail()
+            ' Reloads after a save so the grid shows what is stored; after a failed save the
+            ' user's rows stay.
+            If saveSucceeded Then Me.LoadDetail()
         End If
     End Sub
 

@@ -82,7 +82,10 @@ Public Class PED00
         Return True
     End Function
 
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
+        saveSucceeded = False
         Dim action As String
         ' The add or update action comes from the search box, not from the BtnSave caption.
         If Me.TbxGCODE.IsDataExist Then ' แก้ไข
@@ -106,6 +109,7 @@ Public Class PED00
             cmd.Parameters.AddWithValue("@p_USER_ID", Configuration.LoginUser)
 
             cmd.ExecuteNonQuery()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -194,8 +198,8 @@ Public Class PED00
 
         SaveData()
         ' Reloading shows the new update user and time and switches the button to UPDATE after an
-        ' add.
-        LoadDetail()
+        ' add. After a failed save the typed values stay.
+        If saveSucceeded Then LoadDetail()
     End Sub
 
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click

@@ -8,7 +8,10 @@ Imports CrystalDecisions.Shared
 Partial Public Class PED01
     Inherits System.Windows.Forms.Form
 
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
+        saveSucceeded = False
 
         ' One procedure handles both insert and update, and this action letter picks which.
         Dim p_SAVE_TYPE As String = IIf(TbxPCODE.IsDataExist, "U", "A")
@@ -105,11 +108,10 @@ Partial Public Class PED01
             command.Parameters.AddWithValue("@p_USER_ID", LoginUser)
             command.ExecuteNonQuery()
 
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
         Catch ex As Exception
-            ' On failure the caller still reloads the record, so the screen falls back to what is
-            ' stored.
             MsgBox(ex.Message)
         Finally
             ' The form shares one connection, and Open throws if it is already open, so it must be
@@ -290,8 +292,8 @@ Partial Public Class PED01
         If ValidateSave() = True Then
             SaveData()
             ' Reloading after the save shows the stored values, including any fund number, instead
-            ' of what was typed.
-            LoadDetail()
+            ' of what was typed. After a failed save the typed values stay.
+            If saveSucceeded Then LoadDetail()
             GetFundNo()
         End If
 

@@ -127,8 +127,11 @@ Public Class PED04
         Return True
     End Function
 
+    Private saveSucceeded As Boolean
+
     '//Save current record to database
     Private Sub SaveData()
+        saveSucceeded = False
         ' The add/update choice comes from TbxPCODE.IsDataExist, not from the ADD/UPDATE caption
         ' that LoadDetail puts on BtnSave.
         Dim action As String = IIf(TbxPCODE.IsDataExist, "U", "A")
@@ -161,6 +164,7 @@ Public Class PED04
             mycmd.Parameters.AddWithValue("@p_USER_ID", Configuration.LoginUser)
 
             mycmd.ExecuteNonQuery()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
         Catch ex As Exception
@@ -223,9 +227,9 @@ Public Class PED04
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If ValidateSave() Then
             SaveData()
-            ' Reloads to show the new user and time and to set the button caption. This runs even
-            ' when SaveData reported an error.
-            LoadDetail()
+            ' Reloads to show the new user and time and to set the button caption. It is skipped
+            ' when SaveData reported an error, so the typed values stay.
+            If saveSucceeded Then LoadDetail()
         End If
 
     End Sub

@@ -155,7 +155,10 @@ Public Class PED07
             Return True
         End If
     End Function
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
+        saveSucceeded = False
         Try
             sqlconn.Open()
             Dim sqlcmd As SqlCommand = sqlconn.CreateCommand
@@ -187,6 +190,7 @@ Public Class PED07
             sqlcmd.Parameters.AddWithValue("@p_OT_PLUS", ParamText(TbxOT_PLUS.Text))
             sqlcmd.Parameters.AddWithValue("@p_USER_ID", LoginUser)
             sqlcmd.ExecuteNonQuery()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -252,9 +256,9 @@ Public Class PED07
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If ValidateSave() Then
             SaveData()
-            ' The reload runs even if the save failed, because SaveData reports errors itself and
-            ' does not return a result; after a success it shows the stored user and time.
-            LoadDetail()
+            ' The reload runs only after a successful save and shows the stored user and time;
+            ' after a failed save the typed values stay.
+            If saveSucceeded Then LoadDetail()
         End If
     End Sub
     Private Sub TbxNW_HOUR_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxNW_HOUR1.EditValueChanged, TbxNW_HOUR2.EditValueChanged, TbxNW_HOUR3.EditValueChanged, TbxNW_HOUR4.EditValueChanged, TbxNW_HOUR9.EditValueChanged, TbxNW_HOUR10.EditValueChanged, TbxNW_OTHER1.EditValueChanged, TbxNW_OTHER2.EditValueChanged

@@ -147,11 +147,14 @@ Public Class PED08
     End Function
 
 
+    Private saveSucceeded As Boolean
+
     ''' <summary>
     ''' The stored procedure receives the full record. The key values come from the same boxes
     ''' LoadDetail filled, and the user id is taken from the login.
     ''' </summary>
     Private Sub SaveData()
+        saveSucceeded = False
         Try
             sqlconn.Open()
             Dim sqlcmd As SqlClient.SqlCommand = sqlconn.CreateCommand
@@ -182,6 +185,7 @@ Public Class PED08
             sqlcmd.Parameters.AddWithValue("@p_USER_ID", LoginUser)
 
             sqlcmd.ExecuteNonQuery()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
         Catch ex As Exception
@@ -284,8 +288,8 @@ Public Class PED08
         If ValidateSave() Then
             SaveData()
             ' Reloading after the save shows the stored values along with the last user and time.
-            ' It runs even when the save reported an error.
-            LoadDetail()
+            ' It is skipped when the save reported an error, so the typed values stay.
+            If saveSucceeded Then LoadDetail()
         End If
     End Sub
 End Class

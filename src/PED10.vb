@@ -52,7 +52,10 @@ Public Class PED10
         Return True
     End Function
 
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
+        saveSucceeded = False
         Dim sumQtyDay As Integer = 0
         For Each R As DataRow In DataTable1.Rows
             ' Val turns a blank or non-numeric cell into 0, so empty months add nothing; twelve
@@ -86,6 +89,7 @@ Public Class PED10
             Next
 
             tx.Commit()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
         Catch ex As Exception
@@ -118,8 +122,8 @@ Public Class PED10
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If ValidateSave() Then
             SaveData()
-            ' Reloads whether or not the save succeeded.
-            LoadDetail()
+            ' Reloads only after a successful save, so the user's rows stay after a failure.
+            If saveSucceeded Then LoadDetail()
         End If
     End Sub
 

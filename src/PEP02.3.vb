@@ -2,7 +2,10 @@ Imports System.Data.SqlClient
 Partial Public Class PEP02
     Inherits System.Windows.Forms.Form
 
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
+        saveSucceeded = False
 
         Try
             sqlconn.Open()
@@ -130,6 +133,7 @@ Partial Public Class PEP02
             ' partial set of rows is never committed by this call. With no rows in DataTable1 the
             ' procedure never runs, yet this still commits and shows the success message.
             sqltran.Commit()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.OkOnly)
 
         Catch ex As Exception
@@ -192,9 +196,9 @@ Partial Public Class PEP02
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If ValidateSave() Then
             SaveData()
-            ' Runs even when SaveData failed, so the form shows what the database actually holds
-            ' afterwards.
-            LoadDetail()
+            ' Runs only when SaveData succeeded, so the form shows what the database holds; after a
+            ' failure the typed values stay.
+            If saveSucceeded Then LoadDetail()
         End If
     End Sub
 

@@ -86,7 +86,10 @@ Public Class PEP11
 
         Return True
     End Function
+    Private saveSucceeded As Boolean
+
     Private Sub SaveData()
+        saveSucceeded = False
         Try
             sqlconn.Open()
 
@@ -106,6 +109,7 @@ Public Class PEP11
             If sqlcomm.ExecuteNonQuery() = 0 Then
                 MsgBox("ไม่พบรหัสพนักงานนี้ ไม่สามารถบันทึกข้อมูลได้")
             Else
+                saveSucceeded = True
                 MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
             End If
 
@@ -160,8 +164,8 @@ Public Class PEP11
         If ValidateSave() Then
             SaveData()
             ' Reload after saving so the screen shows the stored user and server time, and the
-            ' button caption changes to UPDATE.
-            LoadDetail()
+            ' button caption changes to UPDATE. After a failed save the typed values stay.
+            If saveSucceeded Then LoadDetail()
         End If
     End Sub
 #End Region

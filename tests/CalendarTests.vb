@@ -204,7 +204,8 @@ Public Class CalendarTests
             Click(f.BtnSave)
             Assert.NotEqual(Saved, LastSaid())
             Assert.Equal("2098-06-01", Scalar("select convert(varchar(10), HOLIDAY_DATE, 120) from CS_HOLIDAY where YEAR(HOLIDAY_DATE) = 2098"))
-            Assert.Equal(1, Run(Function() g.Rows.Count))
+            ' The failed save keeps the user's rows on screen.
+            Assert.Equal(3, Run(Function() g.Rows.Count))
         Finally
             Run(Sub() f.Close())
         End Try
