@@ -2,7 +2,7 @@ Imports System.IO
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' Time attendance (issue 9): TA01 imports a time clock's log, computes, lists, corrects, exports,
+''' Time attendance: TA01 imports a time clock's log, computes, lists, corrects, exports,
 ''' uploads and reprocesses a branch's day; BCR03_EDIT corrects an employee's days. Employees T9...,
 ''' branch '9', dates in 2071-2079.
 ''' </summary>

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Issue 5: departments (PED00), employees (PED01), spouse and children (PED21) and employee history
-''' (PED22), opened from the menu. Codes start with "5" (this issue) and are unique per test.
+''' Departments (PED00), employees (PED01), spouse and children (PED21) and employee history
+''' (PED22), opened from the menu. Codes start with "5" and are unique per test.
 ''' </summary>
 Public Class EmployeeTests
     Private Const Saved As String = "บันทึกข้อมูลเรียบร้อยแล้ว"

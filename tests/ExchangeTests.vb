@@ -1,7 +1,7 @@
 Imports EnterpriseDT.Net.Ftp
 
 ''' <summary>
-''' TA05 (issue 10): the branch exchange of daily leave. The own branch is CS_BRANCH's row marked in
+''' TA05: the branch exchange of daily leave. The own branch is CS_BRANCH's row marked in
 ''' use ('0'); the files go through the FTP folder /httpdocs/CS_XML/PAYROLL. Codes X10*, dates 2061-2069.
 ''' </summary>
 Public Class ExchangeTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 6: leave, salary and work-time records (PED04, PED06, PED07, PED08, PED12_EDIT, PED19).
+''' Leave, salary and work-time records (PED04, PED06, PED07, PED08, PED12_EDIT, PED19).
 ''' PED12_EDIT's link is shown on the menu and is clicked; the other items are hidden by the designer,
 ''' so their screens are opened by calling the MainMenu's own LinkClicked handler of the item. Data codes
 ''' start with "L6".

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraNavBar
 
 ''' <summary>
-''' Issue 8: the yearly personnel record (PEP02), the period runs (PEP05, PEP06, PEP09), the diligence
+''' The yearly personnel record (PEP02), the period runs (PEP05, PEP06, PEP09), the diligence
 ''' flag (PEP11) and the moves of PED08's rows into the employee (PEP14, PEP15). Codes start with P8,
 ''' dates lie in 2081-2087.
 ''' </summary>

@@ -3,7 +3,7 @@ Imports System.Text.RegularExpressions
 Imports DevExpress.XtraNavBar
 
 ''' <summary>
-''' Issue 11: the menu's report links, PED01's print tab and TA01's report. The Crystal stand-in's
+''' The menu's report links, PED01's print tab and TA01's report. The Crystal stand-in's
 ''' viewer shows the report's resource name, its parameters and the server and database of its logon.
 ''' </summary>
 Public Class ReportTests
