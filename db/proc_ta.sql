@@ -45,7 +45,7 @@ END$$
 
 -- TA01 process / reprocess: rebuilds CS_ATTENDANCE of PROCESS_DATE and BRANCH from
 -- AUTHEN_EVENT_LOG, re-derives each row's CS_DAILY_DAYOFF (CS_DAILY_DAYOFF_PCODE), and returns
--- one result set shaped like TA01's list query (TA01.4.vb BtnList).
+-- one result set shaped like TA01's list query (TA01.Buttons.vb BtnList).
 -- Employees: those of the branch (EMPLOYEE_BRANCH) not cancelled and not owners, plus any
 -- non-cancelled employee with events at the branch. An event belongs to the employee whose
 -- PCODE is the device USER_ID (else whose card NUMBER is).

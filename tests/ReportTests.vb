@@ -82,7 +82,7 @@ Public Class ReportTests
                     f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3
                     f.BtnViewReport.PerformClick()
                 End Sub)
-            ' '0' is the report's value for showing all (TA01.4.vb sends SHOW_ALL '0' when ChkShowAll is checked).
+            ' '0' is the report's value for showing all (TA01.Buttons.vb sends SHOW_ALL '0' when ChkShowAll is checked).
             Assert.Equal("Report: TA01_Report.rpt" & vbCrLf & "Parameters:" & vbCrLf & "  BRANCH = R11" & vbCrLf &
                          "  SCAN_DATE = 2024-03-05" & vbCrLf & "  SHOW_ALL = 0" & vbCrLf & Logon() & vbCrLf,
                          Run(Function() f.ReportViewerMini1.CrystalReportViewer1.Text))

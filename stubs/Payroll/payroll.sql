@@ -1,9 +1,9 @@
 -- Stands in for the remote payroll server that TA05 reaches as linked server DORLEZA, database
--- CS_PAYROLL_EVDANO (TA05.4.vb: exec DORLEZA.CS_PAYROLL_EVDANO.DBO.PRP05_GET_EVDANO_DAYOFF /
+-- CS_PAYROLL_EVDANO (TA05.GetData.vb: exec DORLEZA.CS_PAYROLL_EVDANO.DBO.PRP05_GET_EVDANO_DAYOFF /
 -- PRP05_GET_NAVA_DAYOFF @BDATE1, @BDATE2, @BRANCH). A MariaDB database on the same server
 -- (sql_mode=MSSQL): one table of daily leave/OT rows per branch, and the two procedures, which
 -- return that table's rows of the day range BDATE1..BDATE2 ('yyyy-MM-dd') and branch, with the
--- columns TA05.4.vb reads (VACATION_DATE as datetime). No rows are shipped: fill the table.
+-- columns TA05.GetData.vb reads (VACATION_DATE as datetime). No rows are shipped: fill the table.
 
 CREATE DATABASE IF NOT EXISTS CS_PAYROLL_EVDANO CHARACTER SET utf8mb4 COLLATE utf8mb4_unicode_ci;
 USE CS_PAYROLL_EVDANO;

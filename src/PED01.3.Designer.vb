@@ -1,4 +1,0 @@
-Partial Class PED01
-    Inherits System.Windows.Forms.Form
-
-End Class
