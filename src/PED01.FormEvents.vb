@@ -103,7 +103,7 @@ Partial Public Class PED01
             command.Parameters.Add("@P_PHOTO", SqlDbType.Image)
             ' The photo stream is passed as an Image parameter and not through AddWithValue, so
             ' the column type does not depend on the value.
-            command.Parameters("@P_PHOTO").Value = CType(ImageBox1.GetImageStream, Object)
+            command.Parameters("@P_PHOTO").Value = ImageBox1.GetImageStream
 
             command.Parameters.AddWithValue("@p_USER_ID", LoginUser)
             command.ExecuteNonQuery()
