@@ -79,8 +79,8 @@ Partial Public Class BCR03_EDIT
             CMD = sqlconn.CreateCommand
             CMD.Transaction = T
             CMD.Connection = sqlconn
-            ' BRANCH, SCAN_DATE and PCODE pick the record and are not in the SET list. An update
-            ' never moves a record to another key.
+            ' BRANCH, SCAN_DATE and PCODE (as loaded) pick the record and are not in the SET list.
+            ' An update never moves a record to another key.
             CMD.CommandText = " update CS_ATTENDANCE " & _
                                 " set SCAN_TIME1 = @SCAN_TIME1 " & _
                               "   , SCAN_TIME2 = @SCAN_TIME2 " & _
@@ -181,8 +181,8 @@ Partial Public Class BCR03_EDIT
             cmdInsert.Parameters.AddWithValue("@USER_ID", Configuration.LoginUser)
 
             ' Only rows in the Modified state are written. EXIST "Y" updates the existing record
-            ' and EXIST "N" inserts a new one. Added or Deleted rows, or any other EXIST value,
-            ' write nothing, but they still reach the day-off call below.
+            ' and EXIST "N" inserts a new one. Added rows, or any other EXIST value, write
+            ' nothing, but they still reach the day-off call below. The screen deletes no row.
             For Each R As DataRow In DataTable1.Rows
                 If R.RowState = DataRowState.Modified And R("EXIST").ToString = "Y" Then
                     'Update
@@ -190,7 +190,7 @@ Partial Public Class BCR03_EDIT
                     ' The same ThDate2DBDate conversion feeds the update, the insert and the
                     ' day-off call, so all three address the same day.
                     CMD.Parameters("@SCAN_DATE").Value = ThDate2DBDate(R("SCAN_DATE").ToString)
-                    CMD.Parameters("@PCODE").Value = R("PCODE")
+                    CMD.Parameters("@PCODE").Value = R("PCODE", DataRowVersion.Original)
                     CMD.Parameters("@SCAN_TIME1").Value = ParamText(R("SCAN_TIME1").ToString)
                     CMD.Parameters("@SCAN_TIME2").Value = ParamText(R("SCAN_TIME2").ToString)
                     CMD.Parameters("@SCAN_TIME3").Value = ParamText(R("SCAN_TIME3").ToString)

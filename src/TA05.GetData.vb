@@ -6,7 +6,7 @@ Partial Public Class TA05
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Copies one day's records for the chosen branch and replaces matching rows in
+    ''' Copies the period's records for the chosen branch and replaces matching rows in
     ''' CS_DAILY_DAYOFF, or reports the error message.
     ''' </summary>
     Private Sub BtnGetData_Click(ByVal sender As System.Object, _
@@ -34,9 +34,9 @@ Partial Public Class TA05
             Else
                 da.SelectCommand.CommandText = "exec DORLEZA.CS_PAYROLL_EVDANO.DBO.PRP05_GET_NAVA_DAYOFF @BDATE1, @BDATE2, @BRANCH"
             End If
-            ' Both bounds take the same converted date, so the fetch covers a single day.
+            ' The fetch covers the days from the begin date to the end date.
             da.SelectCommand.Parameters.AddWithValue("@BDATE1", ThDate2DBDate(TbxGetBDATE.Text.Trim()))
-            da.SelectCommand.Parameters.AddWithValue("@BDATE2", ThDate2DBDate(TbxGetBDATE.Text.Trim()))
+            da.SelectCommand.Parameters.AddWithValue("@BDATE2", ThDate2DBDate(TbxGetEDATE.Text.Trim()))
             da.SelectCommand.Parameters.AddWithValue("@BRANCH", CboGetBranch.Text)
 
             tblOT = New DataTable()

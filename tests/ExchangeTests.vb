@@ -103,10 +103,11 @@ Public Class ExchangeTests
     End Sub
 
     <Fact>
-    Public Sub GetData_FetchesTheBranchDayFromPayroll_AndReplacesIt()
+    Public Sub GetData_FetchesTheBranchDaysFromPayroll_AndReplacesThem()
         Leave("X10G1", "1", 1, "2063-07-22", "2063-07-23")
         Scalar("delete from CS_PAYROLL_EVDANO.PR_DAILY_DAYOFF where PCODE like 'X10G%'")
-        For Each row In {({"1", "X10G1", "2063-07-22", 4.5D}), ({"1", "X10G1", "2063-07-23", 5.5D}), ({"2", "X10G2", "2063-07-22", 6.5D})}
+        For Each row In {({"1", "X10G1", "2063-07-22", 4.5D}), ({"1", "X10G1", "2063-07-23", 5.5D}), ({"1", "X10G1", "2063-07-24", 7.5D}),
+                         ({"2", "X10G2", "2063-07-22", 6.5D})}
             Scalar("insert into CS_PAYROLL_EVDANO.PR_DAILY_DAYOFF (BRANCH, PCODE, VACATION_DATE, VACATION_MONTH, VACATION_YEAR, OT1) " &
                    "values (@p0, @p1, @p2, 7, 2063, @p3)", row)
         Next
@@ -117,11 +118,13 @@ Public Class ExchangeTests
                 f.TbxGetYear.Text = "2063"
                 f.TbxGetMonth.Text = "7"
                 f.TbxGetBDATE.Text = "22/07/2063"
+                f.TbxGetEDATE.Text = "23/07/2063"
                 f.BtnGetData.PerformClick()
             End Sub)
         Assert.Equal("ดำเนินการเรียบร้อยแล้ว", LastSaid())
         Assert.Equal("4.50", OT1("X10G1", "2063-07-22"))
-        Assert.Equal("1.00", OT1("X10G1", "2063-07-23"))
+        Assert.Equal("5.50", OT1("X10G1", "2063-07-23"))
+        Assert.Null(OT1("X10G1", "2063-07-24"))
         Assert.Null(OT1("X10G2", "2063-07-22"))
         Assert.Equal(100, Run(Function() f.ProgressBarControl2.Position))
         ' Another branch goes to the other procedure and takes that branch's rows only.
